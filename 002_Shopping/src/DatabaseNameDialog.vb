@@ -1,0 +1,302 @@
+Imports DevComponents.DotNetBar
+Imports System.IO
+
+''' <summary>
+''' Dialog that names a new list file, can fill it from an existing list file, then writes it; it
+''' leaves the new file name in MainForm.NewListName.
+''' </summary>
+Public Class DatabaseNameDialog
+    Inherits RootForm
+    Public ArticleItems As New Collection
+    Public CategoryItems As New Collection
+    Public UserItems As New Collection
+    Public MeasureItems As New Collection
+    Public CurrentArticle As Product
+    Public CurrentCategory As NamedColorStyle
+    Public CurrentUser As DefaultColorStyle
+    Public CurrentMeasure As Note
+    ''' <summary>
+    ''' Column 0 is an empty slot and triples are added from column 1 on. The writer skips any
+    ''' column whose first value is 0, so this slot never reaches the file.
+    ''' </summary>
+    Public TripleValues(2, 0) As Integer
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+        UseExistingCheck.Text = GetLocalizedText("ReprendreDatas")
+        AllDataRadio.Text = GetLocalizedText("ToutesDonnes")
+        ' Any ShopCode other than "S" or "C" keeps the designer text.
+        If ShopCode = "S" Then
+            OnlyCurrentRadio.Text = GetLocalizedText("SeulementCUM")
+        End If
+        If ShopCode = "C" Then
+            OnlyCurrentRadio.Text = GetLocalizedText("SeulementCU")
+        End If
+        MessageLabel.Text = GetLocalizedText("EntrezNomBdD")
+        CancelButton.Text = GetLocalizedText("Annuler")
+        OkButton.Text = GetLocalizedText("OK")
+        Me.Text = GetLocalizedText("NouvBdD")
+    End Sub
+
+    Private Sub fNewBdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+        ' Cancel leaves NewListName empty.
+        MainForm.NewListName = ""
+        Close()
+    End Sub
+
+    Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
+
+        'Verifie si le nom est valide 
+        If Verif(DatabaseNameBox.Text) = False Then
+            Dim S As String = GetLocalizedText("NomInvalide")
+            UtilityHelpers.ShowMessage(S)
+            Exit Sub
+        End If
+
+        'Verifie si le fichier de bibli existe ou pas
+        If UtilityHelpers.WarnIfFileExists(DatabaseNameBox.Text & MainForm.DataFileExtension) Then
+            Exit Sub
+        End If
+
+        If DatabaseNameBox.Text = "" Then
+            Dim S As String = GetLocalizedText("VousDevezNomFich")
+            UtilityHelpers.ShowMessage(S)
+            Exit Sub
+        End If
+
+        ' Lecture des données à copier depuis une ancienne BdD
+        MainForm.NewListName = DatabaseNameBox.Text & MainForm.DataFileExtension
+        If UseExistingCheck.Checked Then
+            If DatabaseListBox.SelectedItems.Count = 0 Then
+                Dim S As String = GetLocalizedText("VousDevezBdD")
+                UtilityHelpers.ShowMessage(S)
+                Exit Sub
+            Else
+                ' Lecture des données de la base de donnée existante
+                LectureDansFichier(MainForm.AppDirectory & "\" & DatabaseListBox.SelectedItem & MainForm.DataFileExtension, AllDataRadio.Checked, True, True, True)
+            End If
+        End If
+
+        ' Without a source list, everything is still empty, so this writes an empty file.
+        EcrireDansFichier(MainForm.AppDirectory & "\" & MainForm.NewListName)
+
+        ' Valide on quitte
+        Close()
+
+    End Sub
+
+    Private Sub fNewBdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        ' Clear any name left over from an earlier use of this dialog.
+        MainForm.NewListName = ""
+
+        ' On recherche les différents bases de données disponibles pour recuperation des données
+
+        Dim rep As New DirectoryInfo(MainForm.AppDirectory)
+        Dim tab() As FileInfo = rep.GetFiles
+        Dim i As FileInfo
+
+        For Each i In tab
+            If i.Extension = MainForm.DataFileExtension Then
+                DatabaseListBox.Items.Add(Mid(i.Name, 1, (Len(i.Name)) - 4))
+            End If
+        Next
+
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UseExistingCheck.CheckedChanged
+        If UseExistingCheck.Checked Then
+            DatabaseListBox.Enabled = True
+            AllDataRadio.Enabled = True
+            OnlyCurrentRadio.Enabled = True
+        Else
+            DatabaseListBox.Enabled = False
+            AllDataRadio.Enabled = False
+            OnlyCurrentRadio.Enabled = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' An empty name passes because the loop runs zero times, so the empty case is checked
+    ''' separately after this.
+    ''' </summary>
+    Private Function Verif(ByVal Message As String) As Boolean
+        Dim CaractereTemp As String
+        Verif = True
+        For i As Integer = 1 To Len(Message)
+            CaractereTemp = Mid(Message, i, 1)
+            ' Code 124 is the vertical bar.
+            If CaractereTemp = "\" Or CaractereTemp = "/" Or CaractereTemp = "*" Or CaractereTemp = "?" Or CaractereTemp = """" Or CaractereTemp = "<" Or CaractereTemp = ">" Or Asc(CaractereTemp) = 124 Then
+                Verif = False
+            End If
+        Next
+    End Function
+
+    ' effectue la lecture proprement dire, en fonction de la convertion des datas
+    Private Sub LectureDansFichier(ByVal FichierData As String, ByVal fTout As Boolean, ByVal fCategories As Boolean, ByVal fUnites As Boolean, ByVal fMagasins As Boolean)
+
+        ' Start each read from one empty column and empty collections, so a second read doesn't
+        ' add to the first.
+        ReDim TripleValues(2, 0)
+        UtilityHelpers.ClearProducts(ArticleItems)
+        UtilityHelpers.ClearCartEntries(CategoryItems)
+        UtilityHelpers.ClearCartLines(UserItems)
+        UtilityHelpers.ClearOrders(MeasureItems)
+
+        Dim MaLigne As String
+        Dim MonTexte As StreamReader
+        Dim tValues() As String
+        Dim UpTab As Integer
+        Dim MagasinT As Note
+        Dim ArticleT As Product
+        Dim ArticleNT As Product
+        Dim CatT As NamedColorStyle
+        Dim UT As DefaultColorStyle
+        Dim S As String
+
+
+        Try
+            MonTexte = New StreamReader(FichierData, System.Text.Encoding.UTF8)
+            Do
+                MaLigne = MonTexte.ReadLine
+                If Not MaLigne Is Nothing Then
+                    tValues = Split(MaLigne, ";")
+                    Select Case tValues(0)
+                        Case "T"
+                            If fMagasins = True Then
+                                ' ReDim Preserve can only grow the last dimension, which is why
+                                ' each triple is a column of (2, n). For example, two T lines give
+                                ' UBound 2, with data in columns 1 and 2.
+                                UpTab = UBound(TripleValues, 2) + 1
+                                ReDim Preserve TripleValues(2, UpTab)
+                                ' Val reads only the leading number, so "12abc" gives 12 and text
+                                ' gives 0. A first value of 0 is read but then dropped by the
+                                ' writer.
+                                TripleValues(0, UpTab) = CInt(Val(tValues(1)))
+                                TripleValues(1, UpTab) = CInt(Val(tValues(2)))
+                                TripleValues(2, UpTab) = CInt(Val(tValues(3)))
+                            End If
+                        Case "M"
+                            If fMagasins = True Then
+                                MagasinT = New Note
+                                MagasinT.Text = tValues(1)
+                                ' Unlike the Val calls, a non-numeric value here throws, which
+                                ' goes to the Catch below.
+                                MagasinT.Priority = CInt(tValues(2))
+                                ' Items are keyed by their text, so a duplicate name in the source
+                                ' file throws here.
+                                MeasureItems.Add(MagasinT, MagasinT.Text)
+                            End If
+                        Case "A"
+                            If fTout = True Then
+                                ' With ShopCode "S" the price is field 3 and everything after it
+                                ' moves one place. The writer must use the same layout.
+                                If ShopCode = "S" Then
+                                    ArticleT = New Product
+                                    ArticleT.Name = tValues(1)
+                                    ArticleT.Description = tValues(2)
+                                    ArticleT.Price = CSng(UtilityHelpers.ParseDecimal(tValues(3)))
+                                    ArticleT.Sku = tValues(4)
+                                    ArticleT.Discount = CSng(UtilityHelpers.ParseDecimal(tValues(5)))
+                                    ArticleItems.Add(ArticleT, ArticleT.Name)
+                                Else
+                                    ArticleNT = New Product
+                                    ArticleNT.Name = tValues(1)
+                                    ArticleNT.Description = tValues(2)
+                                    ArticleNT.Sku = tValues(3)
+                                    ArticleNT.Discount = CSng(UtilityHelpers.ParseDecimal(tValues(4)))
+                                    ArticleItems.Add(ArticleNT, ArticleNT.Name)
+                                End If
+                            End If
+                        Case "C"
+                            If fCategories = True Then
+                                CatT = New NamedColorStyle
+                                CatT.Code = tValues(0)
+                                CatT.Label = tValues(1)
+                                CatT.Alpha = CInt(tValues(2))
+                                CatT.Red = CInt(Val(tValues(3)))
+                                CatT.Green = CInt(Val(tValues(4)))
+                                CatT.Blue = CInt(Val(tValues(5)))
+                                CategoryItems.Add(CatT, CatT.Label)
+                            End If
+
+                        Case "U"
+                            If fUnites = True Then
+                                UT = New DefaultColorStyle
+                                UT.Code = tValues(0)
+                                UT.Label = tValues(1)
+                                UserItems.Add(UT, UT.Label)
+                            End If
+
+                        Case Else
+                    End Select
+                End If
+
+            Loop Until MaLigne Is Nothing
+            MonTexte.Close()
+        Catch ex As Exception
+            S = GetLocalizedText("ErreurFichData")
+            UtilityHelpers.ShowMessage(S)
+            End
+        End Try
+    End Sub
+
+    Private Sub EcrireDansFichier(ByVal FichierData As Object)
+        Dim MaLigne As String
+        Dim MonTexte As StreamWriter
+        ' False overwrites any existing file. StreamWriter writes UTF-8 by default, which matches
+        ' the reader.
+        MonTexte = New StreamWriter(CStr(FichierData), False)
+        Dim UpTab As Integer
+
+        ' On ecrit les données dans le fichier
+        For UpTab = 0 To UBound(TripleValues, 2)
+            ' A first value of 0 marks an unused column, such as column 0.
+            If TripleValues(0, UpTab) <> 0 Then
+                MaLigne = "T;" & TripleValues(0, UpTab)
+                MaLigne = MaLigne & ";" & TripleValues(1, UpTab)
+                MaLigne = MaLigne & ";" & TripleValues(2, UpTab)
+                MonTexte.WriteLine(MaLigne)
+            End If
+        Next
+        ' The Current* fields are reused as the loop variables.
+        For Each CurrentMeasure In MeasureItems
+            MaLigne = "M;" & CurrentMeasure.Text
+            MaLigne = MaLigne & ";" & CurrentMeasure.Priority
+            MonTexte.WriteLine(MaLigne)
+        Next
+        For Each CurrentUser In UserItems
+            MaLigne = "U;" & CurrentUser.Label
+            MonTexte.WriteLine(MaLigne)
+        Next
+
+        For Each CurrentCategory In CategoryItems
+            MaLigne = "C;" & CurrentCategory.Label
+            MaLigne = MaLigne & ";" & CurrentCategory.Alpha
+            MaLigne = MaLigne & ";" & CurrentCategory.Red
+            MaLigne = MaLigne & ";" & CurrentCategory.Green
+            MaLigne = MaLigne & ";" & CurrentCategory.Blue
+            MonTexte.WriteLine(MaLigne)
+        Next
+
+        For Each CurrentArticle In ArticleItems
+            If ShopCode = "S" Then
+                MaLigne = "A;" & CurrentArticle.Name
+                MaLigne = MaLigne & ";" & CurrentArticle.Description
+                MaLigne = MaLigne & ";" & UtilityHelpers.NormalizeDecimalSeparator(CStr(CurrentArticle.Price))
+                MaLigne = MaLigne & ";" & CurrentArticle.Sku
+                MaLigne = MaLigne & ";" & UtilityHelpers.NormalizeDecimalSeparator(CStr(CurrentArticle.Discount))
+            Else
+                MaLigne = "A;" & CurrentArticle.Name
+                MaLigne = MaLigne & ";" & CurrentArticle.Description
+                MaLigne = MaLigne & ";" & CurrentArticle.Sku
+                MaLigne = MaLigne & ";" & UtilityHelpers.NormalizeDecimalSeparator(CStr(CurrentArticle.Discount))
+            End If
+            MonTexte.WriteLine(MaLigne)
+        Next
+        MonTexte.Close()
+
+    End Sub
+
+End Class

@@ -1,0 +1,20 @@
+Public Class NamedColorStyle
+    Inherits Shopping.ColorStyle
+
+    Public IsHidden As Boolean
+
+    Public Sub New()
+        Red = 255
+        Green = 255
+        Blue = 255
+        IsHidden = False
+    End Sub
+
+    ''' <summary>
+    ''' Shows the Label in lists, and returns Nothing while Label is unset.
+    ''' </summary>
+    Public Overrides Function ToString() As String
+        Return (Label)
+    End Function
+
+End Class

@@ -1,0 +1,19 @@
+Public Class Product
+
+    Public Name As String
+    Public Description As String
+    Public Price As Single = 0.0
+    Public Sku As String
+    Public Discount As Single = 0.0
+    Public Quantity As Integer
+    Public MinStock As Integer
+    Public MaxStock As Integer
+
+    ''' <summary>
+    ''' Lists show the Name, and this returns Nothing while Name is unset.
+    ''' </summary>
+    Public Overrides Function ToString() As String
+        Return Name
+    End Function
+
+End Class

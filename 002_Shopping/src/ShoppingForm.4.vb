@@ -1,0 +1,609 @@
+Imports MessBox
+Imports System.IO
+Imports DevComponents.DotNetBar
+Partial Public Class ShoppingForm
+    Inherits RootForm
+
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' "C" or "U" leaves only the category or unit tab, and any other key keeps all tabs.
+        ' _selectedItemKey must be set before the form loads.
+        Select Case _selectedItemKey
+            Case "C"
+                OptionsTabs.TabPages.Clear()
+                OptionsTabs.TabPages.Add(CategTab)
+            Case "U"
+                OptionsTabs.TabPages.Clear()
+                OptionsTabs.TabPages.Add(UnitTab)
+        End Select
+        LoadData(MainForm.CurrentListFullPath)
+        FillCategoryList()
+        FillUnitList()
+        ' Any other value leaves the three radios as designed.
+        Select Case MainForm.StartupAction
+            Case "1"
+                CashRadio.Checked = True
+            Case "2"
+                CardRadio.Checked = True
+            Case "3"
+                TransferRadio.Checked = True
+        End Select
+        If MainForm.ServerSyncEnabled = "0" Then
+            AgreeCheckBox.Checked = False
+        Else
+            AgreeCheckBox.Checked = True
+        End If
+        DescriptionLabel.Text = MainForm.AppTitle
+        TotalLabel.Text = MainForm.LicenseServerStatus
+        ' The shop list is filled only when ShopCode is "S".
+        If RootForm.ShopCode = "S" Then
+            FillShopList()
+        End If
+        SearchBox.Text = MainForm.DefaultDirectory
+        FolderPathBox.Text = MainForm.ImportDirectory
+        ' Action buttons start disabled until a matching selection enables them.
+        UtilityHelpers.SetPanelEnabled(ApplyButton, False)
+        UtilityHelpers.SetPanelEnabled(ToolbarPanel, False)
+        UtilityHelpers.SetPanelEnabled(CategoryActionsPanel, False)
+        UtilityHelpers.SetPanelEnabled(ButtonPanel, False)
+        UtilityHelpers.SetPanelEnabled(EditUnitButton, False)
+        UtilityHelpers.SetPanelEnabled(DeleteUnitButton, False)
+        UtilityHelpers.SetPanelEnabled(PaymentPanel, False)
+        UtilityHelpers.SetPanelEnabled(CheckoutPanel, False)
+        UtilityHelpers.SetPanelEnabled(MoveDownButton, False)
+        UtilityHelpers.SetPanelEnabled(MoveUpButton, False)
+        ' Cleared last so the form opens as unmodified after every field is filled.
+        _hasChanges = False
+    End Sub
+
+    Public Sub LoadData(ByVal NomFichier As String)
+        UtilityHelpers.ClearProducts(Products)
+        UtilityHelpers.ClearCartEntries(Categories)
+        UtilityHelpers.ClearCartLines(Units)
+        UtilityHelpers.ClearOrders(_colorItems)
+        ' Leaves one all-zero column at index 0. SaveData skips columns whose shop number is 0, so
+        ' this column is never written back.
+        ReDim Slots(2, 0)
+        Dim ligneFichier As String
+        Dim fichierLecture As StreamReader
+        Dim mots() As String
+        Dim unNewCateg As NamedColorStyle
+        Dim unNewUnite As DefaultColorStyle
+        Dim unNewLocalisation As Note
+        Dim troNouveau As Integer
+        Dim prChNouveau As Product
+
+        Try
+            fichierLecture = New StreamReader(NomFichier, System.Text.Encoding.UTF8)
+            Do
+                ligneFichier = fichierLecture.ReadLine
+                If Not ligneFichier Is Nothing Then
+                    mots = Split(ligneFichier, ";")
+                    Select Case mots(0)
+                        Case "T"
+                            troNouveau = UBound(Slots, 2) + 1
+                            ' Each "T;shop;category;position" line adds one column. Val turns a
+                            ' non-numeric field into 0.
+                            ReDim Preserve Slots(2, troNouveau)
+                            Slots(0, troNouveau) = Val(mots(1))
+                            Slots(1, troNouveau) = Val(mots(2))
+                            Slots(2, troNouveau) = Val(mots(3))
+                        Case "M"
+                            unNewLocalisation = New Note
+                            unNewLocalisation.Text = mots(1)
+                            unNewLocalisation.Priority = mots(2)
+                            ' _colorIndex ends as the highest shop number read. AddShop hands out
+                            ' the next one.
+                            If unNewLocalisation.Priority > _colorIndex Then
+                                _colorIndex = unNewLocalisation.Priority
+                            End If
+                            _colorItems.Add(unNewLocalisation, unNewLocalisation.Text)
+                        Case "A"
+                            prChNouveau = New Product
+                            prChNouveau.Name = mots(1)
+                            prChNouveau.Description = mots(2)
+                            ' The "A" layout depends on ShopCode. With "S" the price sits at field
+                            ' 3 and every later field moves one place, so SaveData must use the
+                            ' same layout under the same setting.
+                            If RootForm.ShopCode = "S" Then
+                                prChNouveau.Price = CSng(UtilityHelpers.ParseDecimal(mots(3)))
+                                prChNouveau.Sku = mots(4)
+                                prChNouveau.Discount = CSng(UtilityHelpers.ParseDecimal(mots(5)))
+                            Else
+                                prChNouveau.Sku = mots(3)
+                                prChNouveau.Discount = CSng(UtilityHelpers.ParseDecimal(mots(4)))
+                            End If
+                            Products.Add(prChNouveau, prChNouveau.Name)
+                        Case "C"
+                            unNewCateg = New NamedColorStyle
+                            ' Code takes the record type, so it is always "C" here.
+                            unNewCateg.Code = mots(0)
+                            unNewCateg.Label = mots(1)
+                            unNewCateg.Alpha = mots(2)
+                            ' CategoryCounter ends as the highest category number and bounds the
+                            ' position loop in FillOrderList.
+                            If unNewCateg.Alpha > CategoryCounter Then
+                                CategoryCounter = unNewCateg.Alpha
+                            End If
+                            unNewCateg.Red = Val(mots(3))
+                            unNewCateg.Green = Val(mots(4))
+                            unNewCateg.Blue = Val(mots(5))
+                            Categories.Add(unNewCateg, unNewCateg.Label)
+                        Case "U"
+                            unNewUnite = New DefaultColorStyle
+                            unNewUnite.Code = mots(0)
+                            unNewUnite.Label = mots(1)
+                            If unNewUnite.Alpha > UnitCounter Then
+                                UnitCounter = unNewUnite.Alpha
+                            End If
+                            Units.Add(unNewUnite, unNewUnite.Label)
+                    End Select
+                End If
+            Loop Until ligneFichier Is Nothing
+            fichierLecture.Close()
+        Catch
+            Dim MsgErreur As String = GetLocalizedText("ErreurFichData")
+            UtilityHelpers.ShowMessage(MsgErreur)
+            End
+        End Try
+    End Sub
+
+    Private Sub SaveData(ByVal NomFichier As String)
+        Dim LignePourEcrire As String
+        ' False overwrites the file. StreamWriter writes UTF-8 by default, matching the UTF-8
+        ' reader in LoadData. Labels are written without escaping, so a semicolon inside a label
+        ' must not occur or it splits into extra fields on the next load.
+        Dim fichierEcriture As New StreamWriter(NomFichier, False)
+        Dim ind As Integer
+        For ind = 0 To UBound(Slots, 2)
+            ' Shop number 0 marks the placeholder column left by LoadData.
+            If Slots(0, ind) <> 0 Then
+                LignePourEcrire = "T;" & Slots(0, ind)
+                LignePourEcrire = LignePourEcrire & ";" & Slots(1, ind)
+                LignePourEcrire = LignePourEcrire & ";" & Slots(2, ind)
+                fichierEcriture.WriteLine(LignePourEcrire)
+            End If
+        Next
+        For Each _colorRepo In _colorItems
+            LignePourEcrire = "M;" & _colorRepo.Text
+            LignePourEcrire = LignePourEcrire & ";" & _colorRepo.Priority
+            fichierEcriture.WriteLine(LignePourEcrire)
+        Next
+        For Each _currentUnit In Units
+            ' Units are saved by label only.
+            LignePourEcrire = "U;" & _currentUnit.Label
+            fichierEcriture.WriteLine(LignePourEcrire)
+        Next
+        For Each _currentCategory In Categories
+            LignePourEcrire = "C;" & _currentCategory.Label
+            LignePourEcrire = LignePourEcrire & ";" & _currentCategory.Alpha
+            LignePourEcrire = LignePourEcrire & ";" & _currentCategory.Red
+            LignePourEcrire = LignePourEcrire & ";" & _currentCategory.Green
+            LignePourEcrire = LignePourEcrire & ";" & _currentCategory.Blue
+            fichierEcriture.WriteLine(LignePourEcrire)
+        Next
+        For Each CurrentProduct In Products
+            LignePourEcrire = "A;" & CurrentProduct.Name
+            LignePourEcrire = LignePourEcrire & ";" & CurrentProduct.Description
+            ' Price is written only when ShopCode is "S", matching the field layout LoadData
+            ' expects.
+            If RootForm.ShopCode = "S" Then
+                LignePourEcrire = LignePourEcrire & ";" & UtilityHelpers.NormalizeDecimalSeparator(CStr(CurrentProduct.Price))
+            End If
+            LignePourEcrire = LignePourEcrire & ";" & CurrentProduct.Sku
+            LignePourEcrire = LignePourEcrire & ";" & UtilityHelpers.NormalizeDecimalSeparator(CStr(CurrentProduct.Discount))
+            fichierEcriture.WriteLine(LignePourEcrire)
+        Next
+        fichierEcriture.Close()
+    End Sub
+
+    Private Sub SaveAndClose(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveButton.Click
+        If EnsureFolderExists(SearchBox.Text, GetLocalizedText("ChoisissezRepEnr"), _
+        GetLocalizedText("RepEnregChoisi")) = True Then
+            MainForm.DefaultDirectory = SearchBox.Text
+            ' If the save folder passes but this one fails, DefaultDirectory has already been
+            ' updated while nothing is written.
+            If EnsureFolderExists(FolderPathBox.Text, _
+            GetLocalizedText("ChoisissezRepSync"), GetLocalizedText("RepSyncChoisi")) = _
+            True Then
+                MainForm.ImportDirectory = _
+                FolderPathBox.Text
+                SyncCategoryNames()
+                SyncUnitNames()
+                ' The data file is written before the settings file and before the articles view
+                ' reloads.
+                SaveData(MainForm.CurrentListFullPath)
+                ConfigFile.Save(MainForm.AppDirectory & MainForm.SettingsFileName)
+                MainForm.ArticlesView.Reload()
+                Me.Close()
+            End If
+        End If
+    End Sub
+
+    Private Sub ConfirmClose(ByVal sender As Object, ByVal e As System.EventArgs) Handles QuitButton.Click
+        ' Closing discards unsaved edits because SaveData is called only from the two save
+        ' handlers. Only Cancel keeps the window open.
+        If _hasChanges Then
+            Dim MessChoix As New MessBox.MessageBoxForm
+            Dim TxtChoix As String = GetLocalizedText("VoulezVousQuitter")
+            Dim result As MessBox.MessageResult
+            result = MessChoix.Show(TxtChoix, "", MsgBoxStyle.OKCancel + _
+            MsgBoxStyle.Exclamation, MainForm.AppTitle)
+            If result = MessBox.MessageResult.Cancel Then
+                Exit Sub
+            End If
+        End If
+        Me.Close()
+    End Sub
+
+    Private Sub SaveChanges(ByVal sender As Object, ByVal e As System.EventArgs) Handles ApplyButton.Click
+        If EnsureFolderExists(SearchBox.Text, GetLocalizedText("ChoisissezRepEnr"), _
+        GetLocalizedText("RepEnregChoisi")) = True Then
+            MainForm.DefaultDirectory = SearchBox.Text
+            If EnsureFolderExists(FolderPathBox.Text, _
+            GetLocalizedText("ChoisissezRepSync"), GetLocalizedText("RepSyncChoisi")) = _
+            True Then
+                MainForm.ImportDirectory = _
+                FolderPathBox.Text
+                SyncCategoryNames()
+                SyncUnitNames()
+                SaveData(MainForm.CurrentListFullPath)
+                ConfigFile.Save(MainForm.AppDirectory & MainForm.SettingsFileName)
+                MainForm.ArticlesView.Reload()
+                UtilityHelpers.SetPanelEnabled(ApplyButton, False)
+                ' The changed flag is cleared only when both folders pass and the save runs.
+                _hasChanges = False
+            End If
+        End If
+    End Sub
+
+    Private Sub FillCategoryList()
+        CategListView.Items.Clear()
+        CategListView.BeginUpdate()
+        For Each _currentCategory In Categories
+            Dim unItemTypesec As New ListViewItem(_currentCategory.Label)
+            ' These shared fields serve as temporaries, and every instance of the form shares
+            ' them.
+            DefaultRed = Val(_currentCategory.Red)
+            Green = Val(_currentCategory.Green)
+            Blue = Val(_currentCategory.Blue)
+            unItemTypesec.SubItems.Add(CStr(_currentCategory.Alpha))
+            unItemTypesec.SubItems.Add(_currentCategory.Label)
+            unItemTypesec.BackColor = _
+            System.Drawing.Color.FromArgb(DefaultRed, Green, Blue)
+            unItemTypesec.Tag = _currentCategory
+            CategListView.Items.Add(unItemTypesec)
+        Next
+        CategListView.EndUpdate()
+    End Sub
+
+    Private Sub CategorySelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CategListView.SelectedIndexChanged
+        ' The edit panels act on exactly one category. No selection, or several, disables them.
+        If CategListView.SelectedItems.Count = 1 Then
+            UtilityHelpers.SetPanelEnabled(ToolbarPanel, True)
+            UtilityHelpers.SetPanelEnabled(CategoryActionsPanel, True)
+            UtilityHelpers.SetPanelEnabled(ButtonPanel, True)
+        Else
+            UtilityHelpers.SetPanelEnabled(ToolbarPanel, False)
+            UtilityHelpers.SetPanelEnabled(CategoryActionsPanel, False)
+            UtilityHelpers.SetPanelEnabled(ButtonPanel, False)
+        End If
+    End Sub
+
+    Private Sub HandleCategoryCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddCategoryButton.Click
+        AddCategory()
+    End Sub
+
+    Public Sub ReadCategoriesFromList()
+        UtilityHelpers.ClearCartEntries(Categories)
+        Dim ind As Integer
+        Dim uneCateg As NamedColorStyle
+        For ind = 0 To CategListView.Items.Count - 1
+            uneCateg = New NamedColorStyle
+            uneCateg.Code = "C"
+            uneCateg.Label = CategListView.Items(ind).Text
+            uneCateg.Alpha = Val(CategListView.Items(ind).SubItems(1).Text)
+            ' Colour is kept only in BackColor, so it is read back from there. Subitem 1 supplies
+            ' the category number, and the list order becomes the saved order.
+            uneCateg.Red = Val(CategListView.Items(ind).BackColor.R.ToString)
+            uneCateg.Green = Val(CategListView.Items(ind).BackColor.G.ToString)
+            uneCateg.Blue = Val(CategListView.Items(ind).BackColor.B.ToString)
+            ' Two rows with the same label make Collection.Add raise an error.
+            Categories.Add(uneCateg, uneCateg.Label)
+        Next
+    End Sub
+
+    Public Sub ReadUnitsFromList()
+        UtilityHelpers.ClearCartLines(Units)
+        Dim ind As Integer
+        Dim uneUnite As DefaultColorStyle
+        For ind = 0 To ProductList.Items.Count - 1
+            uneUnite = New DefaultColorStyle
+            uneUnite.Code = "U"
+            uneUnite.Label = ProductList.Items(ind).Text
+            Units.Add(uneUnite, uneUnite.Label)
+        Next
+    End Sub
+
+    Public Sub ReadShopsFromList()
+        UtilityHelpers.ClearOrders(_colorItems)
+        Dim ind As Integer
+        Dim unMagas As Note
+        For ind = 0 To CartList.Items.Count - 1
+            unMagas = New Note
+            ' CInt raises an error on a non-numeric number, where Val elsewhere yields 0.
+            unMagas.Priority = CInt(CartList.Items(ind).SubItems(1).Text)
+            unMagas.Text = CartList.Items(ind).Text
+            _colorItems.Add(unMagas, unMagas.Text)
+        Next
+    End Sub
+
+    Private Sub HandleShopCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles CategoryActionsPanel.Click
+        DeleteCategory()
+    End Sub
+
+    Private Sub FillUnitList()
+        ProductList.Items.Clear()
+        ProductList.BeginUpdate()
+        For Each _currentUnit In Units
+            Dim unItemUnite As New ListViewItem(_currentUnit.Label)
+            unItemUnite.SubItems.Add(CStr(_currentUnit.Alpha))
+            unItemUnite.SubItems.Add(_currentUnit.Label)
+            unItemUnite.Tag = _currentUnit
+            ProductList.Items.Add(unItemUnite)
+        Next
+        ProductList.EndUpdate()
+    End Sub
+
+    Private Sub UnitSelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProductList.SelectedIndexChanged
+        If ProductList.SelectedItems.Count = 1 Then
+            UtilityHelpers.SetPanelEnabled(EditUnitButton, True)
+            UtilityHelpers.SetPanelEnabled(DeleteUnitButton, True)
+        Else
+            UtilityHelpers.SetPanelEnabled(EditUnitButton, False)
+            UtilityHelpers.SetPanelEnabled(DeleteUnitButton, False)
+        End If
+    End Sub
+
+    Private Sub SetUnitControlsEnabled(ByVal enabled As Boolean)
+        UtilityHelpers.SetPanelEnabled(EditUnitButton, enabled)
+        UtilityHelpers.SetPanelEnabled(DeleteUnitButton, enabled)
+    End Sub
+
+    Private Sub HandleUnitCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteUnitButton.Click
+        DeleteUnit()
+    End Sub
+
+    Private Sub HandleOrderCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddUnitButton.Click
+        AddUnit()
+    End Sub
+
+    Public Sub FillShopList()
+        CartList.Items.Clear()
+        CartList.BeginUpdate()
+        For Each _colorRepo In _colorItems
+            Dim unItemLocal As New ListViewItem(_colorRepo.Text)
+            unItemLocal.SubItems.Add(CStr(_colorRepo.Priority))
+            unItemLocal.Tag = _colorRepo
+            CartList.Items.Add(unItemLocal)
+        Next
+        CartList.EndUpdate()
+    End Sub
+
+    Private Sub OpenShopOrder(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckoutPanel.Click
+        If CartList.SelectedItems.Count = 0 Then
+            Exit Sub
+        End If
+        Dim selIndex As Integer
+        Dim selNom As String = CartList.FocusedItem.Text
+        ' Name, number and index are read before the selection is cleared. selNum is still needed
+        ' afterwards to drop that shop's placements.
+        Dim selNum As Integer = Val(CartList.FocusedItem.SubItems(1).Text)
+        selIndex = CartList.FocusedItem.Index
+        ListViewHelper.ClearListSelection(CartList)
+        ConfirmAndRemoveItem(CartList, selNom, selIndex)
+        ReadShopsFromList()
+        ClearSlotsFor(selNum)
+        CategoryList.Items.Clear()
+        CategoryList.Columns.Item(0).Text = GetLocalizedText("OrdreCateg")
+        UtilityHelpers.SetPanelEnabled(CheckoutPanel, False)
+        SetOrderControlsEnabled(False)
+        UtilityHelpers.SetPanelEnabled(ApplyButton, True)
+        _hasChanges = True
+    End Sub
+
+    Private Sub OrderSelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CartList.SelectedIndexChanged
+        SetOrderControlsEnabled(False)
+        If CartList.SelectedItems.Count = 1 Then
+            CategoryList.Columns.Item(0).Text = CartList.FocusedItem.Text
+            ' _categoryCount holds the selected shop's number. AppendOrderToPlacements writes
+            ' placements under it, so a shop must be selected before categories are moved.
+            _categoryCount = Val(CartList.FocusedItem.SubItems(1).Text)
+            FillOrderList(_categoryCount)
+            SetPanelsEnabled(True)
+            UtilityHelpers.SetPanelEnabled(PaymentPanel, True)
+            UtilityHelpers.SetPanelEnabled(CheckoutPanel, True)
+        Else
+            UtilityHelpers.SetPanelEnabled(PaymentPanel, False)
+            UtilityHelpers.SetPanelEnabled(CheckoutPanel, False)
+        End If
+    End Sub
+
+    Private Sub AddShop(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddShopButton.Click
+        Dim ChoixNomMagas As New MessBox.MessageBoxForm
+        Dim TexteChoix As String
+        Dim resultNomMagas As MessBox.MessageResult
+        Dim nNomMagas As String
+        Dim unNouvelMagas As Note
+        Dim unItemMagas As ListViewItem
+        TexteChoix = GetLocalizedText("NomMagas:")
+        resultNomMagas = ChoixNomMagas.Show(TexteChoix, "", nNomMagas, True, "", _
+            MessBox.MessBoxButtons.OKCancel, GetLocalizedText("Nouveau"))
+        If resultNomMagas = MessBox.MessageResult.Cancel Then
+            Exit Sub
+        Else
+            ' Rejecting a duplicate name here avoids a duplicate-key error in _colorItems.Add,
+            ' which is keyed by shop name.
+            If ListViewHelper.ContainsItemText(CartList, nNomMagas) Then
+                Dim MsgErreur As String = GetLocalizedText("AutreMagasDejaNom")
+                UtilityHelpers.ShowMessage(MsgErreur)
+                Exit Sub
+            End If
+            ' _colorIndex is never lowered here, so a removed shop's number is not handed out
+            ' again.
+            _colorIndex = _colorIndex + 1
+            unNouvelMagas = New Note
+            unNouvelMagas.Text = nNomMagas
+            unNouvelMagas.Priority = _colorIndex
+            _colorItems.Add(unNouvelMagas, unNouvelMagas.Text)
+            CartList.BeginUpdate()
+            unItemMagas = New ListViewItem(unNouvelMagas.Text)
+            unItemMagas.SubItems.Add(CStr(unNouvelMagas.Priority))
+            unItemMagas.Tag = unNouvelMagas
+            CartList.Items.Add(unItemMagas)
+            CartList.EndUpdate()
+        End If
+    End Sub
+
+    Private Sub FillOrderList(ByVal selNumSuivant As Integer)
+        CategoryList.Items.Clear()
+        CategoryList.BeginUpdate()
+        Dim ind As Integer
+        ' Positions are scanned from 1 to CategoryCounter, so the selected shop's categories
+        ' appear in stored order. A placement whose position exceeds CategoryCounter is never
+        ' listed. Example: columns (2,5,1) and (2,3,2) with shop 2 list category 5, then category
+        ' 3.
+        For indNumTypeSec As Integer = 1 To CategoryCounter
+            For ind = 0 To UBound(Slots, 2)
+                If Slots(2, ind) = indNumTypeSec Then
+                    If Slots(0, ind) = selNumSuivant Then
+                        For Each _currentCategory In Categories
+                            If _currentCategory.Alpha = Slots(1, ind) Then
+                                Dim unItemTypesec As New ListViewItem(_currentCategory.Label)
+                                unItemTypesec.SubItems.Add(CStr(_currentCategory.Alpha))
+                                ' Subitem 1 carries the category number that
+                                ' AppendOrderToPlacements writes back. Subitem 2 holds the shop
+                                ' number.
+                                unItemTypesec.SubItems.Add(CStr(selNumSuivant))
+                                unItemTypesec.BackColor = _
+                                System.Drawing.Color.FromArgb(Val(_currentCategory.Red), _
+                                Val(_currentCategory.Green), Val(_currentCategory.Blue))
+                                CategoryList.Items.Add(unItemTypesec)
+                                ' Marks categories already placed so the second pass appends only
+                                ' the unplaced ones.
+                                _currentCategory.IsHidden = True
+                            End If
+                        Next
+                    End If
+                End If
+            Next
+        Next
+        ' Unplaced categories follow the ordered ones in collection order. The flag is cleared on
+        ' placed ones so the next call starts with every category unmarked.
+        For Each _currentCategory In Categories
+            If Not _currentCategory.IsHidden Then
+                Dim unItemTypesec As New ListViewItem(_currentCategory.Label)
+                unItemTypesec.BackColor = _
+                System.Drawing.Color.FromArgb(Val(_currentCategory.Red), _
+                Val(_currentCategory.Green), Val(_currentCategory.Blue))
+                unItemTypesec.SubItems.Add(CStr(_currentCategory.Alpha))
+                unItemTypesec.SubItems.Add(CStr(selNumSuivant))
+                CategoryList.Items.Add(unItemTypesec)
+            Else
+                _currentCategory.IsHidden = False
+            End If
+        Next
+        CategoryList.EndUpdate()
+    End Sub
+
+    Private Sub ShowOrderPanels(ByVal sender As Object, ByVal e As System.EventArgs) Handles CategoryList.SelectedIndexChanged
+        ' Enabled on any selection change, including deselection. MoveListItem itself ignores
+        ' anything but exactly one selected item.
+        UtilityHelpers.SetPanelEnabled(MoveUpButton, True)
+        UtilityHelpers.SetPanelEnabled(MoveDownButton, True)
+    End Sub
+
+    Public Sub MoveListItem(ByVal liste As System.Windows.Forms.ListView, _
+    ByVal iVers As Integer)
+        Dim selNomIT As String
+        Dim selCouleurIT As System.Drawing.Color
+        Dim selNumIT As String
+        Dim selIndex As Integer
+        With liste
+            If .SelectedItems.Count <> 1 Then
+                Exit Sub
+            End If
+            selIndex = .FocusedItem.Index
+            ' The edge checks cover only steps of -1 and 1. A larger iVers can index past the
+            ' list.
+            If selIndex = 0 And iVers = -1 Then
+                Exit Sub
+            End If
+            If selIndex = liste.Items.Count - 1 And _
+            iVers = 1 Then
+                Exit Sub
+            End If
+            selNomIT = .FocusedItem.Text
+            selNumIT = .FocusedItem.SubItems(1).Text
+            selCouleurIT = .FocusedItem.BackColor
+            .BeginUpdate()
+            ' Items are not moved. Their text, subitem 1 and back colour are swapped with the
+            ' neighbour, while Tag and further subitems stay at their positions.
+            .Items(selIndex).Text = .Items(selIndex + iVers).Text
+            .Items(selIndex).SubItems(1).Text = _
+            .Items(selIndex + iVers).SubItems(1).Text
+            .Items(selIndex).BackColor = _
+            .Items(selIndex + iVers).BackColor
+            .Items(selIndex + iVers).Text = selNomIT
+            .Items(selIndex + iVers).SubItems(1).Text = selNumIT
+            .Items(selIndex + iVers).BackColor = selCouleurIT
+            ' Moves the selection with the swapped content so repeated clicks keep moving the same
+            ' entry.
+            .Items(selIndex + iVers).Selected = True
+            .Items(selIndex + iVers).Focused = True
+            .EndUpdate()
+        End With
+    End Sub
+
+    Private Sub MoveItemUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles MoveUpButton.Click
+        MoveListItem(CategoryList, -1)
+        ' Runs even when the move was refused at an edge, so the form is still marked changed.
+        AppendOrderToPlacements()
+        UtilityHelpers.SetPanelEnabled(ApplyButton, True)
+        _hasChanges = True
+    End Sub
+
+    Private Sub MoveItemDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MoveDownButton.Click
+        MoveListItem(CategoryList, 1)
+        AppendOrderToPlacements()
+        UtilityHelpers.SetPanelEnabled(ApplyButton, True)
+        _hasChanges = True
+    End Sub
+
+    Private Sub SetOrderControlsEnabled(ByVal enabled As Boolean)
+        UtilityHelpers.SetPanelEnabled(MoveUpButton, enabled)
+        UtilityHelpers.SetPanelEnabled(MoveDownButton, enabled)
+        If Not enabled Then
+            ListViewHelper.ClearListSelection(CategoryList)
+        End If
+    End Sub
+
+    Private Sub AppendOrderToPlacements()
+        ' Rebuilds this shop's placements from the visible order. Positions are ind + 1 to match
+        ' the 1-based loop in FillOrderList. Example: rows for categories 5 and 3 under shop 2
+        ' append (2,5,1) and (2,3,2).
+        ClearSlotsFor(_categoryCount)
+        Dim ind, indNouveau As Integer
+        For ind = 0 To CategoryList.Items.Count - 1
+            indNouveau = UBound(Slots, 2) + 1
+            ' Each appended column resizes the array once, one ReDim Preserve per list row.
+            ReDim Preserve Slots(2, indNouveau)
+            Slots(0, indNouveau) = _categoryCount
+            Slots(1, indNouveau) = Val(CategoryList.Items(ind).SubItems(1).Text)
+            Slots(2, indNouveau) = ind + 1
+        Next
+    End Sub
+
+    Private Sub RefreshOrderList(ByVal sender As Object, ByVal e As System.EventArgs)
+        FillOrderList(CInt(Val(CartList.FocusedItem.SubItems(1).Text)))
+    End Sub
+End Class

@@ -1,0 +1,514 @@
+Imports MessBox
+Imports System.IO
+Partial Public Class ShoppingForm
+    Inherits RootForm
+
+    Friend Shadows WithEvents CancelButton As DevComponents.DotNetBar.PanelEx
+
+    ''' <summary>
+    ''' Setting SearchBox.Text below also raises OnFolderChanged, which sets the same flags again.
+    ''' </summary>
+    Private Sub OnBrowseFolderClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseFolderButton.Click
+        ExportFolderDialog.ShowNewFolderButton = True
+        ExportFolderDialog.SelectedPath = SearchBox.Text
+
+        Dim monresultat As Windows.Forms.DialogResult = ExportFolderDialog.ShowDialog()
+        If monresultat = Windows.Forms.DialogResult.OK Then
+            SearchBox.Text = ExportFolderDialog.SelectedPath
+            UtilityHelpers.SetPanelEnabled(ApplyButton, True)
+            _hasChanges = True
+        End If
+    End Sub
+
+    Private Sub OnBrowsePathClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowsePathButton.Click
+        ' The new-folder button is hidden here, so this path can only be picked from folders that
+        ' already exist.
+        ExportFolderDialog.ShowNewFolderButton = False
+        ExportFolderDialog.SelectedPath = FolderPathBox.Text
+
+        Dim monresultat As Windows.Forms.DialogResult = ExportFolderDialog.ShowDialog()
+        If monresultat = Windows.Forms.DialogResult.OK Then
+            FolderPathBox.Text = ExportFolderDialog.SelectedPath
+            UtilityHelpers.SetPanelEnabled(ApplyButton, True)
+            _hasChanges = True
+        End If
+    End Sub
+
+    Private Sub OnFolderChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchBox.TextChanged
+        UtilityHelpers.SetPanelEnabled(ApplyButton, True)
+        _hasChanges = True
+    End Sub
+    Private Sub OnPathTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FolderPathBox.TextChanged
+        UtilityHelpers.SetPanelEnabled(ApplyButton, True)
+        _hasChanges = True
+    End Sub
+
+    ''' <summary>
+    ''' Returns True only when the folder exists or was just created. A blank path shows nomr and
+    ''' returns False. Declining creation or a failed Create also returns False.
+    ''' </summary>
+    Private Function EnsureFolderExists(ByVal nom As String, ByVal nomr As String, ByVal nomcomplet As String) As Boolean
+        If Trim(nom) = "" Then
+            UtilityHelpers.ShowMessage(nomr)
+            Return False
+        End If
+        EnsureFolderExists = False
+        Dim dirInfo As System.IO.DirectoryInfo = New System.IO.DirectoryInfo(nom)
+        If Not dirInfo.Exists Then
+            Dim mb As MessageBoxForm
+            Dim mess As String
+            mess = nomcomplet & GetLocalizedText("_nExistePas")
+            mess &= vbCrLf & GetLocalizedText("VoulezVousCreer")
+            mb = New MessageBoxForm
+            Dim retour As MessageResult = mb.Show(mess, "", MessageButtons.YesNo, MainForm.AppTitle)
+            If retour = MessageResult.Yes Then
+                Try
+                    dirInfo.Create()
+                    EnsureFolderExists = True
+                Catch ex As Exception
+                    mess = GetLocalizedText("ImpossibleCrerRep")
+                    UtilityHelpers.ShowMessage(mess)
+                End Try
+            End If
+        Else
+            EnsureFolderExists = True
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Only an explicit No aborts. The caller must pass an index taken before the list changed.
+    ''' </summary>
+    Public Sub ConfirmAndRemoveItem(ByVal liste As ListView, ByVal sLabel As String, ByVal iIndex As Integer)
+        Dim mb As MessageBoxForm
+        Dim mess As String = GetLocalizedText("VoulezSupprimer") & " """
+        mess = mess & sLabel & """ ?"
+        mb = New MessageBoxForm
+        Dim retour As MessageResult = mb.Show(mess, "", MessageButtons.YesNo, MainForm.AppTitle)
+        If retour = MessageResult.No Then Exit Sub
+        liste.BeginUpdate()
+        liste.Items.RemoveAt(iIndex)
+        liste.EndUpdate()
+    End Sub
+
+    ''' <summary>
+    ''' Column 0 is never examined. Each column whose row 0 equals the category number has all three
+    ''' rows set to 0, so Slots needs at least three rows.
+    ''' </summary>
+    Public Sub ClearSlotsFor(ByVal iNumCateg As Integer)
+        Dim i As Integer
+        For i = 1 To UBound(Slots, 2)
+            If Slots(0, i) = iNumCateg Then
+                Slots(0, i) = 0
+                Slots(1, i) = 0
+                Slots(2, i) = 0
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' OK, Cancel and Apply are always switched together.
+    ''' </summary>
+    Private Sub SetPanelsEnabled(ByVal bValid As Boolean)
+        UtilityHelpers.SetPanelEnabled(OkButton, bValid)
+        UtilityHelpers.SetPanelEnabled(CancelButton, bValid)
+        UtilityHelpers.SetPanelEnabled(ApplyButton, bValid)
+    End Sub
+
+    ''' <summary>
+    ''' e.Label is Nothing when the edit ends without a change, and Trim turns that into "", so
+    ''' blank and unchanged edits are both cancelled and the old text stays. Only the Tag object is
+    ''' renamed here; SubItems(2) keeps the old name for SyncCategoryNames.
+    ''' </summary>
+    Private Sub OnCategoryLabelEdited(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles CategListView.AfterLabelEdit
+        Dim CategEnCours As NamedColorStyle
+        Dim sLabel As String
+        sLabel = Trim(e.Label)
+
+        If sLabel = "" Then
+            e.CancelEdit = True
+        Else
+            CategEnCours = CategListView.Items(e.Item).Tag
+            CategEnCours.Label = sLabel
+
+            CategoryList.Items.Clear()
+            ListViewHelper.ClearListSelection(CartList)
+            SetPanelsEnabled(True)
+            _hasChanges = True
+        End If
+    End Sub
+
+    Private Sub OnColorClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CategoryColorButton.Click
+        ChangeCategoryColor()
+    End Sub
+
+    Private Sub OnCategoryBeginEdit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditCategoryButton.Click
+        If CategListView.SelectedItems.Count = 1 Then
+            CategListView.SelectedItems(0).BeginEdit()
+        End If
+    End Sub
+
+    Private Sub OnUnitLabelEdited(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles ProductList.AfterLabelEdit
+        Dim UnitEnCours As DefaultColorStyle
+        Dim sLabel As String
+        sLabel = Trim(e.Label)
+
+        If sLabel = "" Then
+            e.CancelEdit = True
+        Else
+            UnitEnCours = ProductList.Items(e.Item).Tag
+            UnitEnCours.Label = sLabel
+            SetPanelsEnabled(True)
+            _hasChanges = True
+        End If
+    End Sub
+
+    Private Sub OnUnitBeginEdit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditUnitButton.Click
+        If ProductList.SelectedItems.Count = 1 Then
+            ProductList.SelectedItems(0).BeginEdit()
+        End If
+    End Sub
+
+    Private Sub OnProductLabelEdited(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles CartList.AfterLabelEdit
+        Dim NoteEnCours As Note
+        Dim sLabel As String
+        sLabel = Trim(e.Label)
+
+        If sLabel = "" Then
+            e.CancelEdit = True
+        Else
+            NoteEnCours = CartList.Items(e.Item).Tag
+            NoteEnCours.Text = sLabel
+            SetPanelsEnabled(True)
+            _hasChanges = True
+        End If
+    End Sub
+
+    Private Sub OnProductBeginEdit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditProductButton.Click
+        If CartList.SelectedItems.Count = 1 Then
+            CartList.SelectedItems(0).BeginEdit()
+        End If
+    End Sub
+
+    Private Sub OnUnitKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ProductList.KeyDown
+        If e.KeyCode = Keys.F2 And ProductList.SelectedItems.Count = 1 Then
+            ProductList.SelectedItems(0).BeginEdit()
+        End If
+    End Sub
+
+    Private Sub OnProductKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CartList.KeyDown
+        If e.KeyCode = Keys.F2 And CartList.SelectedItems.Count = 1 Then
+            CartList.SelectedItems(0).BeginEdit()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Click is handled rather than CheckedChanged, and Checked is tested again. The value goes to
+    ''' MainForm at once, before Apply.
+    ''' </summary>
+    Private Sub OnModeOneChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CashRadio.Click
+        If CashRadio.Checked Then
+            MainForm.StartupAction = "1"
+        End If
+        UtilityHelpers.SetPanelEnabled(ApplyButton, True)
+    End Sub
+
+    Private Sub OnModeTwoChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CardRadio.Click
+        If CardRadio.Checked Then
+            MainForm.StartupAction = "2"
+        End If
+        UtilityHelpers.SetPanelEnabled(ApplyButton, True)
+    End Sub
+
+    Private Sub OnModeThreeChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransferRadio.Click
+        If TransferRadio.Checked Then
+            MainForm.StartupAction = "3"
+        End If
+        UtilityHelpers.SetPanelEnabled(ApplyButton, True)
+    End Sub
+
+    ''' <summary>
+    ''' The option is stored as the string "1" or "0".
+    ''' </summary>
+    Private Sub OnOptionToggled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AgreeCheckBox.Click
+        If AgreeCheckBox.Checked Then
+            MainForm.ServerSyncEnabled = "1"
+        Else
+            MainForm.ServerSyncEnabled = "0"
+        End If
+        UtilityHelpers.SetPanelEnabled(ApplyButton, True)
+    End Sub
+
+    ''' <summary>
+    ''' The reply is split into lines on LF and fields on ";". The first field is matched against
+    ''' ShopCode and the second becomes the status, so "X;active" with ShopCode X shows "active". If
+    ''' several lines match, the last one wins. The second field is read only on a match.
+    ''' </summary>
+    Private Sub CheckOnlineStatus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckOnlineButton.Click
+
+        Dim chaineget As String = "?id=" & MainForm.LicenseId
+        chaineget &= "&cle=" & MainForm.LicenseKey
+        Dim premierfiltre() As String
+        Dim secfiltre() As String
+        Dim i As Integer
+        chaineget &= "&appli=" & MainForm.AppTitle & " - " & RootForm.LanguageCode
+        chaineget &= "&inst=" & MainForm.InstallId
+        chaineget &= "&mode=Manu"
+
+        OnlineService.ReportUsage(chaineget)
+
+        premierfiltre = Split(OnlineService.FetchInfo(), vbLf)
+        For i = 0 To premierfiltre.Length - 1
+            secfiltre = Split(premierfiltre(i), ";")
+            If secfiltre(0) = RootForm.ShopCode Then
+                MainForm.LicenseServerStatus = secfiltre(1)
+                TotalLabel.Text = MainForm.LicenseServerStatus
+            End If
+        Next
+        ' The note follows the shared AutoSaveEnabled flag, not the reply above.
+        If Not AutoSaveEnabled Then
+            NoteLabel.Text = GetLocalizedText("NoInternet")
+        Else
+            NoteLabel.Text = ""
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' SubItems(2) holds the name as of the last sync. When the visible text differs, every product
+    ''' whose Sku still carries the old name is moved to the new one. For example, "Fruit" renamed
+    ''' to "Fresh" rewrites Sku "Fruit" to "Fresh", then SubItems(2) becomes "Fresh" so the next
+    ''' pass sees no change.
+    ''' </summary>
+    Private Sub SyncCategoryNames()
+        Dim i As Integer
+
+        For i = 0 To CategListView.Items.Count - 1
+            If CategListView.Items(i).Text <> CategListView.Items(i).SubItems(2).Text Then
+                For Each CurrentProduct In Products
+                    If CurrentProduct.Sku = CategListView.Items(i).SubItems(2).Text Then
+                        CurrentProduct.Sku = CategListView.Items(i).Text
+                    End If
+                Next
+            End If
+            CategListView.Items(i).SubItems(2).Text = CategListView.Items(i).Text
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Same as SyncCategoryNames, but units are matched through Product.Description.
+    ''' </summary>
+    Private Sub SyncUnitNames()
+        Dim i As Integer
+
+        For i = 0 To ProductList.Items.Count - 1
+            If ProductList.Items(i).Text <> ProductList.Items(i).SubItems(2).Text Then
+                For Each CurrentProduct In Products
+                    If CurrentProduct.Description = ProductList.Items(i).SubItems(2).Text Then
+                        CurrentProduct.Description = ProductList.Items(i).Text
+                    End If
+                Next
+            End If
+            ProductList.Items(i).SubItems(2).Text = ProductList.Items(i).Text
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Products point to a category by its label in Sku, so a category still named there is
+    ''' refused. The check reads FocusedItem, while the guard only counts the selection.
+    ''' </summary>
+    Private Sub DeleteCategory()
+        Dim IntCat As Integer
+        Dim sLabel As String
+        If CategListView.SelectedItems.Count = 0 Then Exit Sub
+
+        sLabel = CategListView.FocusedItem.Text
+        ' The index is taken before the selection is cleared, because ConfirmAndRemoveItem removes
+        ' by index.
+        IntCat = CategListView.FocusedItem.Index
+
+        ' The loop variable is the public field CurrentProduct, so after any of these loops it
+        ' holds a product from the scan, not what it held before.
+        For Each CurrentProduct In Products
+            If CurrentProduct.Sku = sLabel Then
+                Dim mess As String
+                mess = GetLocalizedText("CategUtilisee")
+                mess &= vbCrLf & GetLocalizedText("SuppPasPossible")
+                UtilityHelpers.ShowMessage(mess)
+                Exit Sub
+            End If
+        Next
+
+        ListViewHelper.ClearListSelection(CategListView)
+        ConfirmAndRemoveItem(CategListView, sLabel, IntCat)
+        ' ConfirmAndRemoveItem returns nothing, so these steps run whether or not the user
+        ' confirmed; the collection is rebuilt from what the list now holds.
+        ReadCategoriesFromList()
+        CategoryList.Items.Clear()
+        If Not CartList.FocusedItem Is Nothing Then
+            CartList.FocusedItem.Selected = False
+            CartList.FocusedItem.Focused = False
+        End If
+        UtilityHelpers.SetPanelEnabled(CategoryActionsPanel, False)
+        UtilityHelpers.SetPanelEnabled(ApplyButton, True)
+        _hasChanges = True
+
+    End Sub
+
+    Private Sub ChangeCategoryColor()
+
+        If CategListView.SelectedItems.Count <> 1 Then Exit Sub
+
+        Dim chosencolor As New ColorDialog
+        chosencolor.Color = CategListView.FocusedItem.BackColor
+        If chosencolor.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Dim CategEnCours As NamedColorStyle
+            CategEnCours = CategListView.FocusedItem.Tag
+            CategEnCours.Red = chosencolor.Color.R
+            CategEnCours.Green = chosencolor.Color.G
+            CategEnCours.Blue = chosencolor.Color.B
+            CategListView.FocusedItem.BackColor = chosencolor.Color
+            ListViewHelper.ClearListSelection(CategListView)
+            CategoryList.Items.Clear()
+            ListViewHelper.ClearListSelection(CartList)
+            _hasChanges = True
+            SetPanelsEnabled(True)
+        End If
+    End Sub
+
+    Private Sub AddUnit()
+        Dim mb As New MessageBoxForm
+        Dim Unit As DefaultColorStyle
+        Dim NewListViewItem As ListViewItem
+        Dim ok As MessageResult
+        Dim sLabel As String
+        ok = mb.Show(GetLocalizedText("NomUnit:"), "", sLabel, True, "", MessageButtons.OkCancel, GetLocalizedText("Nouveau"))
+        If ok = MessageResult.Cancel Then Exit Sub
+
+        ' Units are keyed by label in a VBA Collection, and a duplicate key throws, so the name is
+        ' checked against the list first.
+        If ListViewHelper.ContainsItemText(ProductList, sLabel) Then
+            UtilityHelpers.ShowMessage(GetLocalizedText("AutreUnitDejaNom"))
+            Exit Sub
+        End If
+        ' The counter is raised before use: with UnitCounter at 4, the new unit gets Alpha 5.
+        UnitCounter = UnitCounter + 1
+        Unit = New DefaultColorStyle
+        Unit.Code = "U"
+        Unit.Label = sLabel
+        Unit.Alpha = UnitCounter
+        Units.Add(Unit, Unit.Label)
+        ProductList.BeginUpdate()
+        ' Column layout: text is the label, SubItems(1) the Alpha number, SubItems(2) the
+        ' last-synced label that SyncUnitNames compares against.
+        NewListViewItem = New ListViewItem(Unit.Label)
+        NewListViewItem.SubItems.Add(CStr(Unit.Alpha))
+        NewListViewItem.SubItems.Add(Unit.Label)
+        NewListViewItem.Tag = Unit
+        ProductList.Items.Add(NewListViewItem)
+        ProductList.EndUpdate()
+
+    End Sub
+
+    Private Sub AddCategory()
+        Dim mb As New MessageBoxForm
+        Dim CategNew As NamedColorStyle
+        Dim NewListViewItem As ListViewItem
+        Dim choosecol As ColorDialog
+        Dim ok As MessageResult
+        Dim sLabel As String
+        ok = mb.Show(GetLocalizedText("NomCateg:"), "", sLabel, True, "", MessageButtons.OkCancel, GetLocalizedText("Nouveau"))
+        If ok = MessageResult.Cancel Then Exit Sub
+
+        If ListViewHelper.ContainsItemText(CategListView, sLabel) Then
+            UtilityHelpers.ShowMessage(GetLocalizedText("AutreCategDejaNom"))
+            Exit Sub
+        End If
+        ' The dialog's result is not checked. If it is cancelled, Color keeps the White set here,
+        ' so the category is still added, in white.
+        choosecol = New ColorDialog
+        choosecol.Color = Color.White
+        choosecol.ShowDialog()
+        CategoryCounter = CategoryCounter + 1
+        CategNew = New NamedColorStyle
+        CategNew.Code = "C"
+        CategNew.Label = sLabel
+        CategNew.Alpha = CategoryCounter
+        CategNew.Red = choosecol.Color.R
+        CategNew.Green = choosecol.Color.G
+        CategNew.Blue = choosecol.Color.B
+        ' Keyed by label like Units; the duplicate check above keeps Add from throwing.
+        Categories.Add(CategNew, CategNew.Label)
+        CategListView.BeginUpdate()
+        NewListViewItem = New ListViewItem(CategNew.Label)
+        NewListViewItem.SubItems.Add(CStr(CategNew.Alpha))
+        NewListViewItem.SubItems.Add(CategNew.Label)
+        NewListViewItem.BackColor = choosecol.Color
+        NewListViewItem.Tag = CategNew
+        CategListView.Items.Add(NewListViewItem)
+        CategListView.EndUpdate()
+        ' Clear removes the columns as well as the items, unlike Items.Clear used elsewhere.
+        CategoryList.Clear()
+        _hasChanges = True
+        SetPanelsEnabled(True)
+
+    End Sub
+
+    Private Sub DeleteUnit()
+        Dim iIntCat As Integer
+        Dim sLabel As String
+        If ProductList.SelectedItems.Count = 0 Then Exit Sub
+
+        sLabel = ProductList.FocusedItem.Text
+        iIntCat = ProductList.FocusedItem.Index
+
+        For Each CurrentProduct In Products
+            If CurrentProduct.Description = sLabel Then
+                Dim mess As String
+                mess = GetLocalizedText("UnitUtilisee")
+                mess &= vbCrLf & GetLocalizedText("SuppPasPossible")
+                UtilityHelpers.ShowMessage(mess)
+                Exit Sub
+            End If
+        Next
+
+        ListViewHelper.ClearListSelection(ProductList)
+        ConfirmAndRemoveItem(ProductList, sLabel, iIntCat)
+        ReadUnitsFromList()
+
+        UtilityHelpers.SetPanelEnabled(DeleteUnitButton, False)
+        UtilityHelpers.SetPanelEnabled(ApplyButton, True)
+        _hasChanges = True
+
+    End Sub
+
+    Private Sub OnDeleteCategoryClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteCategoryButton.Click
+        DeleteCategory()
+    End Sub
+
+    Private Sub OnCategoryEditClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RenameCategoryButton.Click
+        If CategListView.SelectedItems.Count = 1 Then
+            CategListView.SelectedItems(0).BeginEdit()
+        End If
+    End Sub
+
+    Private Sub OnChangeColorClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChangeColorButton.Click
+        ChangeCategoryColor()
+    End Sub
+
+    Private Sub OnAddCategoryClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddCategoryButton.Click
+        AddCategory()
+    End Sub
+
+    Private Sub OnDeleteUnitClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RemoveUnitButton.Click
+        DeleteUnit()
+    End Sub
+
+    Private Sub OnUnitEditClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RenameUnitButton.Click
+        If ProductList.SelectedItems.Count = 1 Then
+            ProductList.SelectedItems(0).BeginEdit()
+        End If
+    End Sub
+
+    Private Sub OnAddUnitClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddUnitButton.Click
+        AddUnit()
+    End Sub
+End Class

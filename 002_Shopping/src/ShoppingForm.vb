@@ -1,0 +1,234 @@
+Option Explicit On
+
+Imports DevComponents.DotNetBar
+
+Partial Public Class ShoppingForm
+    Inherits RootForm
+
+#Region " Windows Form Designer generated code "
+
+    Friend WithEvents CategColorMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents UnitEditListView As System.Windows.Forms.ListView
+    Friend WithEvents CategOrderListView As System.Windows.Forms.ListView
+    Friend WithEvents NewUnitButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents UnitContextMenu As System.Windows.Forms.ContextMenu
+    Friend WithEvents NewCategMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents DeleteUnitMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents CategoryActionsPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents EditUnitMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents AddMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents DeleteCategMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents CategContextMenu As System.Windows.Forms.ContextMenu
+    Friend WithEvents InternetLabel As System.Windows.Forms.Label
+    Friend WithEvents CheckInternetButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents NewUnitMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents UsedVersionLabel As System.Windows.Forms.Label
+    Friend WithEvents NewShopButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents NewCategButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents CategNameHeader As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColorPickerPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents DeleteShopButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents ColorCancelButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents ColorOkButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents SaveFolderLabel As System.Windows.Forms.Label
+    Friend WithEvents AvailableVersionLabel As System.Windows.Forms.Label
+    Friend WithEvents Panel23 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents ShopNameHeader As System.Windows.Forms.ColumnHeader
+    Friend WithEvents AvailableVersionValueLabel As System.Windows.Forms.Label
+    Friend WithEvents FirstPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents UsedVersionValueLabel As System.Windows.Forms.Label
+    Friend WithEvents UnitNameHeader As System.Windows.Forms.ColumnHeader
+    Friend WithEvents CheckInternetBox As System.Windows.Forms.CheckBox
+    Friend WithEvents LastListRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents NewListRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents FolderBrowserDialog As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents NoListRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents OpenLabel As System.Windows.Forms.Label
+    Friend WithEvents Panel8 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents Panel4 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents Panel3 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents EditShopButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents EditUnitButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents CategListView As System.Windows.Forms.ListView
+    Friend WithEvents Panel10 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents Panel6 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents Panel5 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents Panel2 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents Panel7 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents MiscTab As System.Windows.Forms.TabPage
+    Friend WithEvents FilesTab As System.Windows.Forms.TabPage
+    Friend WithEvents CategColorButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents EditCategButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents SyncFolderLabel As System.Windows.Forms.Label
+    Friend WithEvents FolderPathBox As System.Windows.Forms.TextBox
+    Friend WithEvents SaveFolderTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CategOrderHeader As System.Windows.Forms.ColumnHeader
+    Friend WithEvents MoveUpButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents MoveDownButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents ShopTab As System.Windows.Forms.TabPage
+    Friend WithEvents ColorDialog As System.Windows.Forms.ColorDialog
+    Friend WithEvents EditShopListView As System.Windows.Forms.ListView
+    Friend WithEvents UnitTab As System.Windows.Forms.TabPage
+    Friend WithEvents StatusBarPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents ReportFilesButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents CategTab As System.Windows.Forms.TabPage
+    Friend WithEvents ApplyButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents ArticleSplitter As System.Windows.Forms.Splitter
+    Friend WithEvents OptionsTabs As System.Windows.Forms.TabControl
+    Friend WithEvents OkButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents SyncFolderButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents DeleteUnitButton As PanelEx
+#End Region
+
+#Region "Déclarations des variables"
+    '-- Déclaration des variables
+    '-- propres au module
+    Public DataFilePath As String
+    ''' <summary>
+    ''' These collections are created when the field is initialised, so they are never Nothing once
+    ''' the constructor body runs. Visual Basic Collection indices start at 1, not 0.
+    ''' </summary>
+    Public Products As Collection = New Collection
+    Public CurrentProduct As Product
+    Public Categories As Collection = New Collection
+    Public _currentCategory As NamedColorStyle
+    Public Units As Collection = New Collection
+    Public _currentUnit As DefaultColorStyle
+    Public _colorItems As Collection = New Collection
+    Public _colorRepo As Note
+
+#End Region
+
+#Region "Chargement"
+    Public Sub New()
+
+        InitializeComponent()
+
+        ' Captions are set after InitializeComponent because the controls only exist from then on.
+        ' Each caption replaces the designer text. Every key must exist in the translated texts.
+        Me.CategTab.Text = GetLocalizedText("Categ")
+        Me.ButtonPanel.Text = GetLocalizedText("Couleur")
+        Me.ToolbarPanel.Text = GetLocalizedText("Modifier")
+        Me.NewCategButton.Text = GetLocalizedText("Nouveau")
+        Me.CategoryActionsPanel.Text = GetLocalizedText("Supprimer")
+
+        Me.CategNameHeader.Text = GetLocalizedText("Categ")
+        Me.UnitTab.Text = GetLocalizedText("Unit")
+        Me.NewUnitButton.Text = GetLocalizedText("Nouveau")
+        Me.EditUnitButton.Text = GetLocalizedText("Modifier")
+        Me.DeleteUnitButton.Text = GetLocalizedText("Supprimer")
+        Me.UnitNameHeader.Text = GetLocalizedText("Unit")
+        Me.ShopTab.Text = GetLocalizedText("Magas")
+        Me.MoveDownButton.Text = GetLocalizedText("Descendre")
+        Me.MoveUpButton.Text = GetLocalizedText("Monter")
+        Me.CategOrderHeader.Text = GetLocalizedText("OrdreCateg")
+        Me.CartPanel.Text = GetLocalizedText("Nouveau")
+        Me.CheckoutPanel.Text = GetLocalizedText("Supprimer")
+        Me.PaymentPanel.Text = GetLocalizedText("Modifier")
+        Me.ShopNameHeader.Text = GetLocalizedText("Magas")
+
+
+        Me.FilesTab.Text = GetLocalizedText("Fichiers")
+        Me.TitleLabel.Text = GetLocalizedText("RepertSynchro:")
+        Me.SaveFolderLabel.Text = GetLocalizedText("RepertEnreg:")
+
+
+        Me.ColorOkButton.Text = GetLocalizedText("OK")
+        Me.ColorCancelButton.Text = GetLocalizedText("Annuler")
+        Me.ColorPickerPanel.Text = GetLocalizedText("ChoixCouleur")
+        Me.OkButton.Text = GetLocalizedText("OK")
+        Me.CancelButton.Text = GetLocalizedText("Annuler")
+        Me.ApplyButton.Text = GetLocalizedText("Appliquer")
+
+        Me.DetailsTab.Text = GetLocalizedText("Options")
+        Me.SubtotalLabel.Text = GetLocalizedText("CommencerAvec")
+        Me.TransferRadio.Text = GetLocalizedText("LastList")
+        Me.CardRadio.Text = GetLocalizedText("NewList")
+        Me.CashRadio.Text = GetLocalizedText("NoList")
+        Me.AgreeCheckBox.Text = GetLocalizedText("CheckInternet")
+        Me.PriceLabel.Text = GetLocalizedText("VotreVersion")
+        Me.QuantityLabel.Text = GetLocalizedText("VersionDispo")
+        Me.CheckInternetButton.Text = GetLocalizedText("Verifier")
+
+
+        Me.Text = GetLocalizedText("Parametres")
+
+        ' The same keys as the category buttons are reused here, so the menu items and the buttons
+        ' always show matching captions.
+        Me.EditMenuItem.Text = GetLocalizedText("Couleur")
+        Me.AddMenuItem.Text = GetLocalizedText("Modifier")
+        Me.DeleteCategMenuItem.Text = GetLocalizedText("Supprimer")
+        Me.SaveMenuItem.Text = GetLocalizedText("Nouveau")
+
+        ' When ShopCode is "C", the sync folder label, its path box and SearchPanel are hidden.
+        ' The save folder row stays visible.
+        If ShopCode = "C" Then
+            Me.TitleLabel.Visible = False
+            Me.FolderPathBox.Visible = False
+            Me.SearchPanel.Visible = False
+        End If
+        ' Clearing first drops the pages the designer placed, so the Add calls below alone decide
+        ' which tabs show and in what order. The fields still hold the removed pages, so each one
+        ' can be added back.
+        OptionsTabs.TabPages.Clear()
+        OptionsTabs.TabPages.Add(Me.CategTab)
+        OptionsTabs.TabPages.Add(Me.UnitTab)
+        ' ShopTab is added only when ShopCode is "S", so tab indices are not fixed. Without it
+        ' FilesTab sits at index 2 and DetailsTab at 3; with it they move to 3 and 4. Select tabs
+        ' by reference, not by index.
+        If ShopCode = "S" Then
+            OptionsTabs.TabPages.Add(Me.ShopTab)
+        End If
+        OptionsTabs.TabPages.Add(Me.FilesTab)
+        OptionsTabs.TabPages.Add(Me.DetailsTab)
+    End Sub
+
+    ''' <summary>
+    ''' The components container is released only when disposing is True, meaning Dispose was called
+    ''' directly and not from a finalizer. The base call must run in both cases.
+    ''' </summary>
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (_components Is Nothing) Then
+                _components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+#End Region
+
+#Region "SectionEsthetique Article"
+    Public _categChanged As Boolean = False
+    Public _unitChanged As Boolean = False
+    Public _shopChanged As Boolean = False
+    ''' <summary>
+    ''' These colour components are Shared, so every instance of this form reads and writes the same
+    ''' values. Each starts at 255, the top of the 0 to 255 range, which makes the default colour
+    ''' white.
+    ''' </summary>
+    Public Shared DefaultRed As Integer = 255
+    Public Shared Green As Integer = 255
+    Public Shared Blue As Integer = 255
+    Public _categoryCount As Integer
+    Public CategoryCounter As Integer = 0
+    Public UnitCounter As Integer = 0
+    Public _colorIndex As Integer = 0
+    ''' <summary>
+    ''' Being Shared, this setting survives between openings of the dialog.
+    ''' </summary>
+    Public Shared AutoSaveEnabled As Boolean = True
+    Public _lastFolder As String
+    ''' <summary>
+    ''' Visual Basic array bounds are upper indices, so this is 3 rows by 1 column: 3 integers,
+    ''' Slots(0..2, 0).
+    ''' </summary>
+    Public Slots(2, 0) As Integer
+    Public _selectedItemKey As String = ""
+    Private _hasChanges As Boolean
+    Private _components As System.ComponentModel.IContainer
+
+
+#End Region
+
+End Class
