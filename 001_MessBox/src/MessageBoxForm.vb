@@ -113,7 +113,7 @@ Friend Class MessageBoxForm
             Case MessBox.MessageButtons.CancelOK
                 Me.m_clickedBouton = MessBox.MessageResult.Cancel
             Case MessBox.MessageButtons.OK
-                Me.m_clickedBouton = MessBox.MessageResult.None
+                Me.m_clickedBouton = MessBox.MessageResult.OK
             Case MessBox.MessageButtons.YesNo
                 Me.m_clickedBouton = MessBox.MessageResult.Yes
             Case MessBox.MessageButtons.CancelYesNo
