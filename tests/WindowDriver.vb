@@ -2,26 +2,45 @@ Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>Answers the modal windows a test opens, as a user would, from the message loop.</summary>
+''' <summary>Answers the windows a test opens, as a user would, from a timer that runs inside every message loop.</summary>
 Public Module WindowDriver
-    ''' <summary>Runs each action in turn on the next newly shown window whose type is named windowType.</summary>
+    Private ReadOnly Seen As New List(Of Form)
+
+    ''' <summary>A step: the action to run on the next newly shown window whose type is named windowType.</summary>
+    Public Function Upon(ByVal windowType As String, ByVal action As Action(Of Form)) As Tuple(Of String, Action(Of Form))
+        Return Tuple.Create(windowType, action)
+    End Function
+
+    ''' <summary>Runs each action in turn on the next newly shown window of windowType.</summary>
     Public Sub Answer(ByVal windowType As String, ByVal ParamArray actions() As Action(Of Form))
-        Dim seen As New List(Of Form)
+        Steps(actions.Select(Function(a) Upon(windowType, a)).ToArray())
+    End Sub
+
+    ''' <summary>Runs the steps in order; after 30 s any modal window still open is closed, so a test fails instead of hanging.</summary>
+    Public Sub Steps(ByVal ParamArray script() As Tuple(Of String, Action(Of Form)))
         Dim index As Integer = 0
-        Dim handler As EventHandler = Nothing
-        handler = Sub(sender, e)
-                      For Each f As Form In Application.OpenForms
-                          If f.GetType().Name = windowType AndAlso f.Visible AndAlso Not seen.Contains(f) Then
-                              seen.Add(f)
-                              Dim act As Action(Of Form) = actions(index)
-                              index += 1
-                              If index = actions.Length Then RemoveHandler Application.Idle, handler
-                              act(f)
-                              Exit For
-                          End If
-                      Next
-                  End Sub
-        AddHandler Application.Idle, handler
+        Dim deadline As Date = Now.AddSeconds(30)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub(sender, e)
+                                   If Now > deadline Then
+                                       timer.Stop()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                           If f.Modal Then f.Close()
+                                       Next
+                                       Return
+                                   End If
+                                   For Each f As Form In Application.OpenForms
+                                       If f.GetType().Name = script(index).Item1 AndAlso f.Visible AndAlso Not Seen.Contains(f) Then
+                                           Seen.Add(f)
+                                           Dim act As Action(Of Form) = script(index).Item2
+                                           index += 1
+                                           If index = script.Length Then timer.Stop()
+                                           act(f)
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
     End Sub
 
     Public Function Find(ByVal window As Control, ByVal name As String) As Control
@@ -39,4 +58,24 @@ Public Module WindowDriver
     Public Sub Raise(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
         GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {args})
     End Sub
+
+    ''' <summary>Types an answer into a MessBox input dialog and presses its OK (or Cancel) button.</summary>
+    Public Function Reply(ByVal text As String, Optional ByVal ok As Boolean = True) As Action(Of Form)
+        Return Sub(f)
+                   Find(f, "txtReponse").Text = text
+                   Click(f, If(ok, "bt3", "bt2"))
+               End Sub
+    End Function
+
+    ''' <summary>Reads a MessBox dialog's message into a list, then presses its first button.</summary>
+    Public Function Note(ByVal messages As List(Of String), Optional ByVal button As String = "bt2") As Action(Of Form)
+        Return Sub(f)
+                   messages.Add(Find(f, "Msg").Text)
+                   Click(f, button)
+               End Sub
+    End Function
+
+    Public Function CallPrivate(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
+        Return target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, args)
+    End Function
 End Module

@@ -86,7 +86,7 @@ Inherits RootForm
         Else
             'Voulez-vous supprimer le fichier BdD ?
             Dim sMessage As String = GetLocalizedText("VoulezSuppFichier")
-            Dim Box As New MessBox.MessageBoxForm
+            Dim Box As New MessBox.MessageDialog
             If Box.Show(sMessage, "", MessBox.MessageButtons.YesNo, MainForm.AppTitle) = MessBox.MessageResult.No Then
                 Exit Sub
             End If

@@ -126,8 +126,8 @@ Public Class ExportForm
 
     ' Mag
     If MainForm.ActiveListWindow Is Nothing = False Then
-      MainForm.ActiveListWindow.StoreListView.ListViewItemSorter = New ListViewColumnComparer(1)
-      MainForm.ActiveListWindow.StoreListView.Sort()
+      MainForm.ActiveListWindow.ItemsListView.ListViewItemSorter = New ListViewColumnComparer(1)
+      MainForm.ActiveListWindow.ItemsListView.Sort()
     End If
 
   End Sub

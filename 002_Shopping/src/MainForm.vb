@@ -154,7 +154,11 @@ Public Class MainForm
         ' InitializeComponent, so no UI is built for an expired copy.
         If IsLicensed = False And IsTrialExpired Then End
 
+        ' InitializeComponent reads the title from the resources; the licence or trial title set
+        ' above is kept.
+        Dim title As String = Text
         InitializeComponent()
+        Text = title
 
         If ServerSyncEnabled = "1" Then 'envoi identifiants
             Dim Valeurs As String
@@ -234,10 +238,10 @@ Public Class MainForm
         Dim NomListe As String
 
         Dim max As Integer = MdiChildren.Length + 1
-        Dim mb As New MessBox.MessageBoxForm
+        Dim mb As New MessBox.MessageDialog
         Dim ll As String = GetLocalizedText("Liste_") & " " & CStr(max)
         If x = True Then
-            If mb.Show(GetLocalizedText("NouvListe"), "", NomListe, True, ll, MessBox.MessageButtons.OKAnnuler, AppTitle) = MessBox.MessageResult.Annuler Then Exit Sub
+            If mb.Show(GetLocalizedText("NouvListe"), "", NomListe, True, ll, MessBox.MessageButtons.CancelOK, AppTitle) = MessBox.MessageResult.Cancel Then Exit Sub
         End If
 
         Dim f As New ListWindow()
@@ -801,7 +805,7 @@ Public Class MainForm
         Dim NomFichier As String
 
         If x.FilePath = "" Then
-            Dim nomfic As String = Day(Today) & " " & Month(Today) & " " & Year(Today)
+            Dim nomfic As String = DateAndTime.Day(Today) & " " & Month(Today) & " " & Year(Today)
             Dim ss As SaveFileDialog
             ss = Me.SaveDialog
             ss.InitialDirectory = DefaultDirectory
@@ -1312,7 +1316,7 @@ Public Class MainForm
     Private Sub Rename()
         Dim y As String
 
-        Dim x As MessBox.MessageBoxForm
+        Dim x As MessBox.MessageDialog
         Dim mb1 As MessBox.MessageResult
         If TabStrip.SelectedTab Is Nothing = False Then
             If ActiveListWindow.FilePath <> "" Then
@@ -1321,10 +1325,10 @@ Public Class MainForm
                 UtilityHelpers.ShowMessage(mess)
                 Exit Sub
             End If
-            x = New MessBox.MessageBoxForm
+            x = New MessBox.MessageDialog
             Dim fenNom As String = TabStrip.SelectedTab.Text
-            mb1 = x.Show("", "", y, True, fenNom, MessBox.MessageButtons.OKAnnuler, AppTitle)
-            If mb1 = MessBox.MessageResult.OK_2 And Trim(y) <> "" Then
+            mb1 = x.Show("", "", y, True, fenNom, MessBox.MessageButtons.CancelOK, AppTitle)
+            If mb1 = MessBox.MessageResult.OK And Trim(y) <> "" Then
 
                 TabStrip.SelectedTab.Text = Trim(y)
                 ActiveListWindow.Text = Trim(y)

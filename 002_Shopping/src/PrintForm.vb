@@ -183,16 +183,16 @@ Partial Public Class PrintForm
         With MainForm.ActiveListWindow
             ' The comparer is left on the main window's list, so that list stays sorted after this
             ' dialog closes.
-            .lvElement.ListViewItemSorter = x1
-            .lvElement.Sort()
+            .ItemsListView.ListViewItemSorter = x1
+            .ItemsListView.Sort()
 
-            For s = 0 To .lvElement.Items.Count - 1
+            For s = 0 To .ItemsListView.Items.Count - 1
                 ' The array is kept one row longer than the list, so UBound(_articleRows, 2)
                 ' equals the item count and the last row stays empty. Loops stop at UBound - 1,
                 ' printing stops when liness reaches UBound, and the header shows UBound as the
                 ' article count.
                 ReDim Preserve _articleRows(6, s + 1)
-                z = .lvElement.Items(s)
+                z = .ItemsListView.Items(s)
                 ' Column 0 holds the category and column 1 the item name; ligneMagasin later fills
                 ' column 5 with the category Alpha and column 6 with the store rank.
                 _articleRows(0, s) = z.SubItems(1).Text

@@ -196,7 +196,7 @@ Partial Public Class ShoppingForm
         fichierEcriture.Close()
     End Sub
 
-    Private Sub SaveAndClose(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveButton.Click
+    Private Sub SaveAndClose(ByVal sender As Object, ByVal e As System.EventArgs) Handles OkButton.Click
         If EnsureFolderExists(SearchBox.Text, GetLocalizedText("ChoisissezRepEnr"), _
         GetLocalizedText("RepEnregChoisi")) = True Then
             MainForm.DefaultDirectory = SearchBox.Text
@@ -219,15 +219,14 @@ Partial Public Class ShoppingForm
         End If
     End Sub
 
-    Private Sub ConfirmClose(ByVal sender As Object, ByVal e As System.EventArgs) Handles QuitButton.Click
+    Private Sub ConfirmClose(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelButton.Click
         ' Closing discards unsaved edits because SaveData is called only from the two save
         ' handlers. Only Cancel keeps the window open.
         If _hasChanges Then
-            Dim MessChoix As New MessBox.MessageBoxForm
+            Dim MessChoix As New MessBox.MessageDialog
             Dim TxtChoix As String = GetLocalizedText("VoulezVousQuitter")
             Dim result As MessBox.MessageResult
-            result = MessChoix.Show(TxtChoix, "", MsgBoxStyle.OKCancel + _
-            MsgBoxStyle.Exclamation, MainForm.AppTitle)
+            result = MessChoix.Show(TxtChoix, "", MessageButtons.CancelOK, MainForm.AppTitle)
             If result = MessBox.MessageResult.Cancel Then
                 Exit Sub
             End If
@@ -289,7 +288,7 @@ Partial Public Class ShoppingForm
         End If
     End Sub
 
-    Private Sub HandleCategoryCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddCategoryButton.Click
+    Private Sub HandleCategoryCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewCategButton.Click
         AddCategory()
     End Sub
 
@@ -373,7 +372,7 @@ Partial Public Class ShoppingForm
         DeleteUnit()
     End Sub
 
-    Private Sub HandleOrderCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddUnitButton.Click
+    Private Sub HandleOrderCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewUnitButton.Click
         AddUnit()
     End Sub
 
@@ -428,8 +427,8 @@ Partial Public Class ShoppingForm
         End If
     End Sub
 
-    Private Sub AddShop(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddShopButton.Click
-        Dim ChoixNomMagas As New MessBox.MessageBoxForm
+    Private Sub AddShop(ByVal sender As Object, ByVal e As System.EventArgs) Handles CartPanel.Click
+        Dim ChoixNomMagas As New MessBox.MessageDialog
         Dim TexteChoix As String
         Dim resultNomMagas As MessBox.MessageResult
         Dim nNomMagas As String
@@ -437,7 +436,7 @@ Partial Public Class ShoppingForm
         Dim unItemMagas As ListViewItem
         TexteChoix = GetLocalizedText("NomMagas:")
         resultNomMagas = ChoixNomMagas.Show(TexteChoix, "", nNomMagas, True, "", _
-            MessBox.MessBoxButtons.OKCancel, GetLocalizedText("Nouveau"))
+            MessBox.MessageButtons.CancelOK, GetLocalizedText("Nouveau"))
         If resultNomMagas = MessBox.MessageResult.Cancel Then
             Exit Sub
         Else

@@ -8,7 +8,7 @@ Partial Public Class ShoppingForm
     ''' <summary>
     ''' Setting SearchBox.Text below also raises OnFolderChanged, which sets the same flags again.
     ''' </summary>
-    Private Sub OnBrowseFolderClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseFolderButton.Click
+    Private Sub OnBrowseFolderClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilterPanel.Click
         ExportFolderDialog.ShowNewFolderButton = True
         ExportFolderDialog.SelectedPath = SearchBox.Text
 
@@ -20,7 +20,7 @@ Partial Public Class ShoppingForm
         End If
     End Sub
 
-    Private Sub OnBrowsePathClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowsePathButton.Click
+    Private Sub OnBrowsePathClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchPanel.Click
         ' The new-folder button is hidden here, so this path can only be picked from folders that
         ' already exist.
         ExportFolderDialog.ShowNewFolderButton = False
@@ -55,11 +55,11 @@ Partial Public Class ShoppingForm
         EnsureFolderExists = False
         Dim dirInfo As System.IO.DirectoryInfo = New System.IO.DirectoryInfo(nom)
         If Not dirInfo.Exists Then
-            Dim mb As MessageBoxForm
+            Dim mb As MessageDialog
             Dim mess As String
             mess = nomcomplet & GetLocalizedText("_nExistePas")
             mess &= vbCrLf & GetLocalizedText("VoulezVousCreer")
-            mb = New MessageBoxForm
+            mb = New MessageDialog
             Dim retour As MessageResult = mb.Show(mess, "", MessageButtons.YesNo, MainForm.AppTitle)
             If retour = MessageResult.Yes Then
                 Try
@@ -79,10 +79,10 @@ Partial Public Class ShoppingForm
     ''' Only an explicit No aborts. The caller must pass an index taken before the list changed.
     ''' </summary>
     Public Sub ConfirmAndRemoveItem(ByVal liste As ListView, ByVal sLabel As String, ByVal iIndex As Integer)
-        Dim mb As MessageBoxForm
+        Dim mb As MessageDialog
         Dim mess As String = GetLocalizedText("VoulezSupprimer") & " """
         mess = mess & sLabel & """ ?"
-        mb = New MessageBoxForm
+        mb = New MessageDialog
         Dim retour As MessageResult = mb.Show(mess, "", MessageButtons.YesNo, MainForm.AppTitle)
         If retour = MessageResult.No Then Exit Sub
         liste.BeginUpdate()
@@ -137,11 +137,11 @@ Partial Public Class ShoppingForm
         End If
     End Sub
 
-    Private Sub OnColorClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CategoryColorButton.Click
+    Private Sub OnColorClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPanel.Click
         ChangeCategoryColor()
     End Sub
 
-    Private Sub OnCategoryBeginEdit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditCategoryButton.Click
+    Private Sub OnCategoryBeginEdit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarPanel.Click
         If CategListView.SelectedItems.Count = 1 Then
             CategListView.SelectedItems(0).BeginEdit()
         End If
@@ -183,7 +183,7 @@ Partial Public Class ShoppingForm
         End If
     End Sub
 
-    Private Sub OnProductBeginEdit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditProductButton.Click
+    Private Sub OnProductBeginEdit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaymentPanel.Click
         If CartList.SelectedItems.Count = 1 Then
             CartList.SelectedItems(0).BeginEdit()
         End If
@@ -243,7 +243,7 @@ Partial Public Class ShoppingForm
     ''' ShopCode and the second becomes the status, so "X;active" with ShopCode X shows "active". If
     ''' several lines match, the last one wins. The second field is read only on a match.
     ''' </summary>
-    Private Sub CheckOnlineStatus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckOnlineButton.Click
+    Private Sub CheckOnlineStatus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckInternetButton.Click
 
         Dim chaineget As String = "?id=" & MainForm.LicenseId
         chaineget &= "&cle=" & MainForm.LicenseKey
@@ -375,12 +375,12 @@ Partial Public Class ShoppingForm
     End Sub
 
     Private Sub AddUnit()
-        Dim mb As New MessageBoxForm
+        Dim mb As New MessageDialog
         Dim Unit As DefaultColorStyle
         Dim NewListViewItem As ListViewItem
         Dim ok As MessageResult
         Dim sLabel As String
-        ok = mb.Show(GetLocalizedText("NomUnit:"), "", sLabel, True, "", MessageButtons.OkCancel, GetLocalizedText("Nouveau"))
+        ok = mb.Show(GetLocalizedText("NomUnit:"), "", sLabel, True, "", MessageButtons.CancelOK, GetLocalizedText("Nouveau"))
         If ok = MessageResult.Cancel Then Exit Sub
 
         ' Units are keyed by label in a VBA Collection, and a duplicate key throws, so the name is
@@ -409,13 +409,13 @@ Partial Public Class ShoppingForm
     End Sub
 
     Private Sub AddCategory()
-        Dim mb As New MessageBoxForm
+        Dim mb As New MessageDialog
         Dim CategNew As NamedColorStyle
         Dim NewListViewItem As ListViewItem
         Dim choosecol As ColorDialog
         Dim ok As MessageResult
         Dim sLabel As String
-        ok = mb.Show(GetLocalizedText("NomCateg:"), "", sLabel, True, "", MessageButtons.OkCancel, GetLocalizedText("Nouveau"))
+        ok = mb.Show(GetLocalizedText("NomCateg:"), "", sLabel, True, "", MessageButtons.CancelOK, GetLocalizedText("Nouveau"))
         If ok = MessageResult.Cancel Then Exit Sub
 
         If ListViewHelper.ContainsItemText(CategListView, sLabel) Then
@@ -480,35 +480,35 @@ Partial Public Class ShoppingForm
 
     End Sub
 
-    Private Sub OnDeleteCategoryClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteCategoryButton.Click
+    Private Sub OnDeleteCategoryClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteCategMenuItem.Click
         DeleteCategory()
     End Sub
 
-    Private Sub OnCategoryEditClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RenameCategoryButton.Click
+    Private Sub OnCategoryEditClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddMenuItem.Click
         If CategListView.SelectedItems.Count = 1 Then
             CategListView.SelectedItems(0).BeginEdit()
         End If
     End Sub
 
-    Private Sub OnChangeColorClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChangeColorButton.Click
+    Private Sub OnChangeColorClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles EditMenuItem.Click
         ChangeCategoryColor()
     End Sub
 
-    Private Sub OnAddCategoryClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddCategoryButton.Click
+    Private Sub OnAddCategoryClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveMenuItem.Click
         AddCategory()
     End Sub
 
-    Private Sub OnDeleteUnitClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RemoveUnitButton.Click
+    Private Sub OnDeleteUnitClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearMenuItem.Click
         DeleteUnit()
     End Sub
 
-    Private Sub OnUnitEditClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RenameUnitButton.Click
+    Private Sub OnUnitEditClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintMenuItem.Click
         If ProductList.SelectedItems.Count = 1 Then
             ProductList.SelectedItems(0).BeginEdit()
         End If
     End Sub
 
-    Private Sub OnAddUnitClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddUnitButton.Click
+    Private Sub OnAddUnitClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitMenuItem.Click
         AddUnit()
     End Sub
 End Class

@@ -12,7 +12,7 @@ Public Class ColorEx
                 Return SystemColors.ControlDark
             Case eColorSchemePart.ItemText, eColorSchemePart.PanelText, eColorSchemePart.BarDockedText, eColorSchemePart.ButtonPressedText
                 Return SystemColors.ControlText
-            Case eColorSchemePart.PanelBackground
+            Case eColorSchemePart.PanelBackground, eColorSchemePart.PanelBackground2
                 Return SystemColors.Control
         End Select
         Return fallback
@@ -48,6 +48,7 @@ Public Enum eColorSchemePart
     PanelBorder
     PanelText
     PanelBackground
+    PanelBackground2
     ButtonPressedBorder
     ButtonPressedText
 End Enum

@@ -1,0 +1,54 @@
+Imports Microsoft.Win32
+
+''' <summary>Prepares the application folder the tests run the program from, and starts and closes its main window.</summary>
+Public Module App
+    Public ReadOnly Folder As String = IO.Path.GetDirectoryName(GetType(MainForm).Assembly.Location)
+    Public ReadOnly Source As String = IO.Path.GetFullPath(IO.Path.Combine(Folder, "..", "..", "..", "..", "002_Shopping", "src"))
+    Public Const TrialKey As String = "S-3-8-30"
+    Public ReadOnly Messages As New List(Of String)
+
+    ''' <summary>The shipped settings and database, with the start action given, the internet check off and optional other settings.</summary>
+    Public Sub Reset(Optional ByVal startup As String = "1", Optional ByVal extra As String = "")
+        IO.File.Copy(IO.Path.Combine(Source, "Maison.bsh"), IO.Path.Combine(Folder, "Maison.bsh"), True)
+        Dim settings As String = IO.File.ReadAllText(IO.Path.Combine(Source, "Shopping.cfg"))
+        settings = settings.Replace("""Commencer"" Value=""2""", """Commencer"" Value=""" & startup & """").Replace("""Internet"" Value=""1""", """Internet"" Value=""0""")
+        IO.File.WriteAllText(IO.Path.Combine(Folder, "Shopping.cfg"), settings.Replace("</Configuration>", extra & "</Configuration>"))
+        IO.File.Delete(IO.Path.Combine(Folder, "Shop.cfg"))
+    End Sub
+
+    Public Sub SetTrial(ByVal encodedExpiry As String)
+        If encodedExpiry Is Nothing Then
+            Registry.CurrentUser.DeleteSubKey(TrialKey, False)
+        Else
+            Registry.CurrentUser.CreateSubKey(TrialKey).SetValue("Value", encodedExpiry)
+        End If
+    End Sub
+
+    ''' <summary>The registry value of an expiry date days from today, in the program's own encoding.</summary>
+    Public Function EncodedExpiry(ByVal days As Integer) As String
+        Dim probe As New MainForm
+        probe.TrialDays = days
+        Return CStr(CallPrivate(probe, "EncodeExpiryDate"))
+    End Function
+
+    ''' <summary>Builds and shows the main window as Program does; the trial message goes to Messages, then the steps run.</summary>
+    Public Function StartMain(ByVal ParamArray script() As Tuple(Of String, Action(Of Form))) As MainForm
+        Messages.Clear()
+        Steps({Upon("MessageBoxForm", Note(Messages))}.Concat(script).ToArray())
+        Dim main As New MainForm
+        main.InitializeApplication()
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    ''' <summary>Closes the main window without questions, keeping the shared articles bar for the next one.</summary>
+    Public Sub CloseMain(ByVal main As Form)
+        MainForm.ArticlesView.Parent = Nothing
+        For Each child As ListWindow In main.MdiChildren
+            child.IsModified = False
+        Next
+        main.Close()
+        MainForm.ActiveListWindow = Nothing
+    End Sub
+End Module
