@@ -14,6 +14,7 @@ Public Module App
         settings = settings.Replace("""Commencer"" Value=""2""", """Commencer"" Value=""" & startup & """").Replace("""Internet"" Value=""1""", """Internet"" Value=""0""")
         IO.File.WriteAllText(IO.Path.Combine(Folder, "Shopping.cfg"), settings.Replace("</Configuration>", extra & "</Configuration>"))
         IO.File.Delete(IO.Path.Combine(Folder, "Shop.cfg"))
+        MainForm.ActiveListWindow = Nothing
     End Sub
 
     Public Sub SetTrial(ByVal encodedExpiry As String)
@@ -40,6 +41,29 @@ Public Module App
         main.Show()
         Application.DoEvents()
         Return main
+    End Function
+
+    ''' <summary>Clicks the menu or toolbar entry of that name, as a user does.</summary>
+    Public Sub Menu(ByVal main As MainForm, ByVal name As String)
+        Dim entries = main.BarManager.Bars.SelectMany(Function(b) b.Controls.OfType(Of ToolStrip)()).SelectMany(Function(s) Flatten(s.Items))
+        entries.First(Function(i) i.Name = name).PerformClick()
+    End Sub
+
+    Private Function Flatten(ByVal items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
+        Return items.Cast(Of ToolStripItem)().SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripDropDownItem, Flatten(CType(i, ToolStripDropDownItem).DropDownItems), {})))
+    End Function
+
+    ''' <summary>Double-clicks an article of the articles bar.</summary>
+    Public Sub PickArticle(ByVal name As String)
+        Dim articles As ListView = MainForm.ArticlesView.lvArt1
+        articles.SelectedItems.Clear()
+        articles.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = name).Selected = True
+        Raise(articles, "OnDoubleClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>The rows of a list window as text: every column and the colour.</summary>
+    Public Function Rows(ByVal window As ListWindow) As String
+        Return String.Join("|", window.ItemsListView.Items.Cast(Of ListViewItem)().Select(Function(r) String.Join(";", r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text)) & ";" & r.BackColor.ToArgb()))
     End Function
 
     ''' <summary>Closes the main window without questions, keeping the shared articles bar for the next one.</summary>

@@ -25,17 +25,24 @@ Public Module WindowDriver
                                    If Now > deadline Then
                                        timer.Stop()
                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                           If f.Modal Then f.Close()
+                                           If Not {"MainForm", "ListWindow"}.Contains(f.GetType().Name) Then
+                                               Console.Error.WriteLine("Closing unanswered " & f.GetType().FullName & ": " & f.Text)
+                                               f.Close()
+                                           End If
                                        Next
                                        Return
                                    End If
                                    For Each f As Form In Application.OpenForms
-                                       If f.GetType().Name = script(index).Item1 AndAlso f.Visible AndAlso Not Seen.Contains(f) Then
+                                       If (f.GetType().Name = script(index).Item1 OrElse f.GetType().FullName = script(index).Item1) AndAlso f.Visible AndAlso Not Seen.Contains(f) Then
                                            Seen.Add(f)
+                                           ' A dialog whose window is hidden and shown again (the file dialogs) counts as new.
+                                           Dim shown As Form = f
+                                           AddHandler f.VisibleChanged, Sub() If Not shown.Visible Then Seen.Remove(shown)
                                            Dim act As Action(Of Form) = script(index).Item2
                                            index += 1
                                            If index = script.Length Then timer.Stop()
-                                           act(f)
+                                           ' Run after the tick, so a window the action opens has a live timer to answer it.
+                                           f.BeginInvoke(New Action(Sub() act(shown)))
                                            Exit For
                                        End If
                                    Next
@@ -59,6 +66,11 @@ Public Module WindowDriver
         GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {args})
     End Sub
 
+    ''' <summary>Answers Yes to a question of Windows Forms' own message box, such as the save dialog's overwrite question.</summary>
+    Public Function Confirm() As Tuple(Of String, Action(Of Form))
+        Return Upon("System.Windows.Forms.MessageBox+MessageBoxForm", Sub(f) f.DialogResult = DialogResult.OK)
+    End Function
+
     ''' <summary>Types an answer into a MessBox input dialog and presses its OK (or Cancel) button.</summary>
     Public Function Reply(ByVal text As String, Optional ByVal ok As Boolean = True) As Action(Of Form)
         Return Sub(f)
@@ -72,6 +84,19 @@ Public Module WindowDriver
         Return Sub(f)
                    messages.Add(Find(f, "Msg").Text)
                    Click(f, button)
+               End Sub
+    End Function
+
+    ''' <summary>Types a path into a file dialog and presses Open or Save, or Cancel when path is Nothing.</summary>
+    Public Function PickFile(ByVal path As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim controls = f.Controls.Cast(Of Control)()
+                   If path Is Nothing Then
+                       controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
+                   Else
+                       controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = path
+                       controls.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+                   End If
                End Sub
     End Function
 
