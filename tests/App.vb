@@ -15,6 +15,7 @@ Public Module App
         IO.File.WriteAllText(IO.Path.Combine(Folder, "Shopping.cfg"), settings.Replace("</Configuration>", extra & "</Configuration>"))
         IO.File.Delete(IO.Path.Combine(Folder, "Shop.cfg"))
         MainForm.ActiveListWindow = Nothing
+        WindowDriver.StopAll()
     End Sub
 
     Public Sub SetTrial(ByVal encodedExpiry As String)
@@ -37,6 +38,7 @@ Public Module App
         Messages.Clear()
         Steps({Upon("MessageBoxForm", Note(Messages))}.Concat(script).ToArray())
         Dim main As New MainForm
+        MainForm.ArticlesView = New ArticlePanel
         main.InitializeApplication()
         main.Show()
         Application.DoEvents()

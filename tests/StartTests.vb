@@ -19,6 +19,7 @@ Public Class StartTests
                                    tab = main.TabStrip.SelectedTab.Text
                                    App.CloseMain(main)
                                End Sub))
+        MainForm.ArticlesView = New ArticlePanel
         Program.Main()
         Assert.Equal("Shopping 2.0.4", splashTitle)
         Assert.Contains("Welcome to Shopping 2.0.4", messages.Single())

@@ -5,6 +5,13 @@ Imports System.Reflection
 ''' <summary>Answers the windows a test opens, as a user would, from a timer that runs inside every message loop.</summary>
 Public Module WindowDriver
     Private ReadOnly Seen As New List(Of Form)
+    Private ReadOnly Running As New List(Of Timer)
+
+    ''' <summary>Drops the steps that earlier tests left unanswered.</summary>
+    Public Sub StopAll()
+        Running.ForEach(Sub(t) t.Stop())
+        Running.Clear()
+    End Sub
 
     ''' <summary>A step: the action to run on the next newly shown window whose type is named windowType.</summary>
     Public Function Upon(ByVal windowType As String, ByVal action As Action(Of Form)) As Tuple(Of String, Action(Of Form))
@@ -47,6 +54,7 @@ Public Module WindowDriver
                                        End If
                                    Next
                                End Sub
+        Running.Add(timer)
         timer.Start()
     End Sub
 

@@ -14,9 +14,27 @@ Public Class ArticlePanel
 
     Public WithEvents lvArt1 As New ListView
     Public CategoryList As New ListBox
+    Public ArticleTools As New FlowLayoutPanel
+    Public NameBox As New TextBox
+    Public CategoryBox As New ComboBox
+    Public UnitBox As New ComboBox
+    Public PriceBox As New TextBox
+    Public WithEvents AddButton As New Button
+    Public WithEvents DeleteButton As New Button
 
     Public Sub New()
         MyBase.New()
+        ArticleTools.Dock = DockStyle.Top
+        ArticleTools.AutoSize = True
+        NameBox.Width = 110
+        CategoryBox.Width = 100
+        CategoryBox.DropDownStyle = ComboBoxStyle.DropDownList
+        UnitBox.Width = 60
+        UnitBox.DropDownStyle = ComboBoxStyle.DropDownList
+        PriceBox.Width = 45
+        AddButton.Text = GetResourceText("Nouveau")
+        DeleteButton.Text = GetResourceText("Supprimer")
+        ArticleTools.Controls.AddRange(New Control() {NameBox, CategoryBox, UnitBox, PriceBox, AddButton, DeleteButton})
         lvArt1.Dock = DockStyle.Fill
         lvArt1.View = View.Details
         lvArt1.FullRowSelect = True
@@ -29,6 +47,7 @@ Public Class ArticlePanel
         CategoryList.Height = 95
         CategoryList.Sorted = True
         Controls.Add(lvArt1)
+        Controls.Add(ArticleTools)
         Controls.Add(CategoryList)
     End Sub
 
@@ -45,6 +64,8 @@ Public Class ArticlePanel
         ReDim Counters(2, 0)
         lvArt1.Items.Clear()
         CategoryList.Items.Clear()
+        CategoryBox.Items.Clear()
+        UnitBox.Items.Clear()
         Dim fields() As String
         Dim column As Integer
         Try
@@ -69,6 +90,7 @@ Public Class ArticlePanel
                         OptionsData.Code = fields(0)
                         OptionsData.Label = fields(1)
                         OrderList.Add(OptionsData, OptionsData.Label)
+                        UnitBox.Items.Add(OptionsData.Label)
                     Case "C"
                         SecondaryData = New NamedColorStyle
                         SecondaryData.Code = fields(0)
@@ -79,6 +101,7 @@ Public Class ArticlePanel
                         SecondaryData.Blue = Val(fields(5))
                         CartList.Add(SecondaryData, SecondaryData.Label)
                         CategoryList.Items.Add(SecondaryData.Label)
+                        CategoryBox.Items.Add(SecondaryData.Label)
                     Case "A"
                         PrimaryData = New Product
                         PrimaryData.Name = fields(1)
@@ -103,6 +126,8 @@ Public Class ArticlePanel
             row.BackColor = Color.FromArgb(Red, Green, Blue)
             lvArt1.Items.Add(row)
         Next
+        If CategoryBox.Items.Count > 0 Then CategoryBox.SelectedIndex = 0
+        If UnitBox.Items.Count > 0 Then UnitBox.SelectedIndex = 0
     End Sub
 
     Public Sub Reload()
@@ -149,5 +174,48 @@ Public Class ArticlePanel
         PrimaryData = ProductList(lvArt1.SelectedItems(0).Text)
         SelectCategory(PrimaryData.Description)
         MainForm.ActiveListWindow.AddArticle(PrimaryData.Name, PrimaryData.Description, PrimaryData.Sku, PrimaryData.Price, Color.FromArgb(Red, Green, Blue))
+    End Sub
+
+    ''' <summary>Adds the article typed in the tools to the current database; a blank or used name and a bad price are refused.</summary>
+    Private Sub AddButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AddButton.Click
+        Dim name As String = Trim(NameBox.Text)
+        Dim price As Double
+        If name = "" Then
+            UtilityHelpers.ShowMessage(GetResourceText("VousDevezNomFich"))
+            Exit Sub
+        End If
+        If ListViewHelper.ContainsItemText(lvArt1, name) Then
+            UtilityHelpers.ShowMessage(GetResourceText("AutreArticleDejaNom"))
+            Exit Sub
+        End If
+        Try
+            price = UtilityHelpers.ParseDecimal(PriceBox.Text)
+        Catch ex As FormatException
+            UtilityHelpers.ShowMessage(GetResourceText("PrixInvalide"))
+            Exit Sub
+        End Try
+        PrimaryData = New Product
+        PrimaryData.Name = name
+        PrimaryData.Description = CategoryBox.Text
+        PrimaryData.Sku = UnitBox.Text
+        PrimaryData.Price = CSng(price)
+        ProductList.Add(PrimaryData, name)
+        SaveAndShow()
+        NameBox.Clear()
+        PriceBox.Clear()
+    End Sub
+
+    Private Sub DeleteButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteButton.Click
+        If lvArt1.SelectedItems.Count = 0 Then Exit Sub
+        ProductList.Remove(lvArt1.SelectedItems(0).Text)
+        SaveAndShow()
+    End Sub
+
+    ''' <summary>Writes the change to the current database, reloads the bar and updates its title.</summary>
+    Private Sub SaveAndShow()
+        Save(MainForm.CurrentListFullPath, True)
+        For Each f As Form In Application.OpenForms
+            If TypeOf f Is MainForm Then CType(f, MainForm).UpdateListBarTitle(Mid(MainForm.ListFolder, 2), lvArt1.Items.Count)
+        Next
     End Sub
 End Class

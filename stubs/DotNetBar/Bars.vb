@@ -255,6 +255,13 @@ Public Class DockSite
     Inherits Panel
     Public BackgroundImageAlpha As Byte
 
+    ''' <summary>A dock site takes the size of its bars, not its form's scale.</summary>
+    Protected Overrides Sub ScaleCore(ByVal dx As Single, ByVal dy As Single)
+    End Sub
+
+    Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
+    End Sub
+
     ''' <summary>Sizes the site to its bars: stacked on the top and bottom, side by side on the left and right.</summary>
     Friend Sub Arrange()
         Dim extent As Integer = 0
