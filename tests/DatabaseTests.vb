@@ -168,7 +168,7 @@ Public Class DatabaseTests
             bar.AddButton.PerformClick()
         Next
         Assert.Equal({"You must give a name.", "Another article already has this name.", "The price is not valid."}, Messages)
-        Assert.Contains("A;Tea;Household;3.5;kg;0", Lines("Maison"))
+        Assert.Contains("A;Tea;kg;3.5;Household;0", Lines("Maison"))
         Assert.Equal("Articles - Database : ""Maison"" - 6 articles", main.BarManager.Bars("BarListe").Text)
         bar.lvArt1.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Milk").Selected = True
         bar.DeleteButton.PerformClick()

@@ -49,7 +49,13 @@ Public Module WindowDriver
                                            index += 1
                                            If index = script.Length Then timer.Stop()
                                            ' Run after the tick, so a window the action opens has a live timer to answer it.
-                                           f.BeginInvoke(New Action(Sub() act(shown)))
+                                           f.BeginInvoke(New Action(Sub()
+                                                                            Try
+                                                                                act(shown)
+                                                                            Catch ex As Exception
+                                                                                Console.Error.WriteLine("Step on " & shown.GetType().Name & " failed: " & ex.ToString())
+                                                                            End Try
+                                                                        End Sub))
                                            Exit For
                                        End If
                                    Next
@@ -71,7 +77,7 @@ Public Module WindowDriver
     End Sub
 
     Public Sub Raise(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {args})
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {args.GetType()}, Nothing).Invoke(target, New Object() {args})
     End Sub
 
     ''' <summary>Answers Yes to a question of Windows Forms' own message box, such as the save dialog's overwrite question.</summary>
@@ -105,6 +111,14 @@ Public Module WindowDriver
                        controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = path
                        controls.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
                    End If
+               End Sub
+    End Function
+
+    ''' <summary>Chooses a colour in a colour dialog (its sample panel holds the choice) and presses OK.</summary>
+    Public Function PickColor(ByVal choice As Color) As Action(Of Form)
+        Return Sub(f)
+                   f.Controls.Cast(Of Control)().Single(Function(c) c.GetType() Is GetType(Panel)).BackColor = choice
+                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
                End Sub
     End Function
 

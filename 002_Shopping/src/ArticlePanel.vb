@@ -1,8 +1,9 @@
 Imports System.IO
 
 ''' <summary>
-''' The articles bar: the current database's articles (lvArt1) and categories (CategoryList). A
-''' double-click puts an article on the active list.
+''' The articles bar: the current database's articles (lvArt1) and categories (CategoryList). An
+''' article's unit is its Description and its category its Sku. A double-click puts an article on
+''' the active list.
 ''' </summary>
 Public Class ArticlePanel
     Inherits MainPanel
@@ -119,10 +120,10 @@ Public Class ArticlePanel
         End Try
         For Each PrimaryData In ProductList
             Dim row As New ListViewItem(PrimaryData.Name)
-            row.SubItems.Add(PrimaryData.Description)
             row.SubItems.Add(PrimaryData.Sku)
+            row.SubItems.Add(PrimaryData.Description)
             row.SubItems.Add(PrimaryData.Price.ToString("C"))
-            SelectCategory(PrimaryData.Description)
+            SelectCategory(PrimaryData.Sku)
             row.BackColor = Color.FromArgb(Red, Green, Blue)
             lvArt1.Items.Add(row)
         Next
@@ -172,8 +173,8 @@ Public Class ArticlePanel
     Private Sub lvArt1_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles lvArt1.DoubleClick
         If MainForm.ActiveListWindow Is Nothing OrElse lvArt1.SelectedItems.Count = 0 Then Exit Sub
         PrimaryData = ProductList(lvArt1.SelectedItems(0).Text)
-        SelectCategory(PrimaryData.Description)
-        MainForm.ActiveListWindow.AddArticle(PrimaryData.Name, PrimaryData.Description, PrimaryData.Sku, PrimaryData.Price, Color.FromArgb(Red, Green, Blue))
+        SelectCategory(PrimaryData.Sku)
+        MainForm.ActiveListWindow.AddArticle(PrimaryData.Name, PrimaryData.Sku, PrimaryData.Description, PrimaryData.Price, Color.FromArgb(Red, Green, Blue))
     End Sub
 
     ''' <summary>Adds the article typed in the tools to the current database; a blank or used name and a bad price are refused.</summary>
@@ -196,8 +197,8 @@ Public Class ArticlePanel
         End Try
         PrimaryData = New Product
         PrimaryData.Name = name
-        PrimaryData.Description = CategoryBox.Text
-        PrimaryData.Sku = UnitBox.Text
+        PrimaryData.Description = UnitBox.Text
+        PrimaryData.Sku = CategoryBox.Text
         PrimaryData.Price = CSng(price)
         ProductList.Add(PrimaryData, name)
         SaveAndShow()

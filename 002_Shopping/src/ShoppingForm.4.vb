@@ -15,7 +15,7 @@ Partial Public Class ShoppingForm
                 OptionsTabs.TabPages.Clear()
                 OptionsTabs.TabPages.Add(UnitTab)
         End Select
-        LoadData(MainForm.CurrentListFullPath)
+        LoadData(DataFilePath)
         FillCategoryList()
         FillUnitList()
         ' Any other value leaves the three radios as designed.
@@ -308,6 +308,7 @@ Partial Public Class ShoppingForm
             uneCateg.Blue = Val(CategListView.Items(ind).BackColor.B.ToString)
             ' Two rows with the same label make Collection.Add raise an error.
             Categories.Add(uneCateg, uneCateg.Label)
+            CategListView.Items(ind).Tag = uneCateg
         Next
     End Sub
 
@@ -320,6 +321,7 @@ Partial Public Class ShoppingForm
             uneUnite.Code = "U"
             uneUnite.Label = ProductList.Items(ind).Text
             Units.Add(uneUnite, uneUnite.Label)
+            ProductList.Items(ind).Tag = uneUnite
         Next
     End Sub
 
@@ -333,6 +335,7 @@ Partial Public Class ShoppingForm
             unMagas.Priority = CInt(CartList.Items(ind).SubItems(1).Text)
             unMagas.Text = CartList.Items(ind).Text
             _colorItems.Add(unMagas, unMagas.Text)
+            CartList.Items(ind).Tag = unMagas
         Next
     End Sub
 
