@@ -686,7 +686,7 @@ Public Class MainForm
                     Dim file As System.IO.FileInfo
                     For Each file In filesPIN
 
-                        If UCase(file.ToString) = UCase("Shopping.cou") Then fichierOk = True
+                        If UCase(file.Name) = UCase("Shopping.cou") Then fichierOk = True
 
                     Next
 
