@@ -150,7 +150,20 @@ Public Class Bar
         m_caption.Height = 20
         m_caption.TextAlign = ContentAlignment.MiddleLeft
         m_caption.Font = New Font(Font, FontStyle.Bold)
+        ' The caption's menu moves the bar to another side, as dragging it does in the library.
+        m_caption.ContextMenuStrip = New ContextMenuStrip
+        For Each side As eDockSide In {eDockSide.Left, eDockSide.Right, eDockSide.Top, eDockSide.Bottom}
+            Dim target As eDockSide = side
+            m_caption.ContextMenuStrip.Items.Add(side.ToString(), Nothing, Sub(sender, e) DockSide = target)
+        Next
     End Sub
+
+    ''' <summary>The name the layout file knows the bar by: its Name, else its Text.</summary>
+    Friend ReadOnly Property LayoutKey() As String
+        Get
+            Return If(Name <> "", Name, Text)
+        End Get
+    End Property
 
     Public Property CaptionBackColor() As Color
         Get
@@ -399,14 +412,14 @@ Public Class DotNetBarManager
         Return Nothing
     End Function
 
-    ''' <summary>Writes each bar's name, side and size.</summary>
+    ''' <summary>Writes each bar's name (or text), side and width.</summary>
     Public Sub SaveLayout(ByVal fileName As String)
         Dim writer As New XmlTextWriter(fileName, Text.Encoding.UTF8)
         writer.Formatting = Formatting.Indented
         writer.WriteStartElement("bars")
         For Each b As Bar In Bars
             writer.WriteStartElement("bar")
-            writer.WriteAttributeString("name", b.Name)
+            writer.WriteAttributeString("name", b.LayoutKey)
             writer.WriteAttributeString("side", b.DockSide.ToString())
             writer.WriteAttributeString("width", b.Width.ToString())
             writer.WriteEndElement()
@@ -421,7 +434,7 @@ Public Class DotNetBarManager
         document.Load(fileName)
         If document.DocumentElement.Name <> "bars" Then Throw New XmlException("Not a bar layout: " & fileName)
         For Each node As XmlElement In document.DocumentElement.SelectNodes("bar")
-            Dim b As Bar = Bars(node.GetAttribute("name"))
+            Dim b As Bar = Bars.Find(Function(x) x.LayoutKey = node.GetAttribute("name"))
             If b IsNot Nothing Then
                 b.Width = CInt(node.GetAttribute("width"))
                 For Each item As BaseItem In b.Items
