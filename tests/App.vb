@@ -10,6 +10,7 @@ Public Module App
     ''' <summary>The shipped settings and database, with the start action given, the internet check off and optional other settings.</summary>
     Public Sub Reset(Optional ByVal startup As String = "1", Optional ByVal extra As String = "")
         IO.File.Copy(IO.Path.Combine(Source, "Maison.bsh"), IO.Path.Combine(Folder, "Maison.bsh"), True)
+        IO.File.Copy(IO.Path.Combine(Source, "Test.txt"), IO.Path.Combine(Folder, "Test.txt"), True)
         Dim settings As String = IO.File.ReadAllText(IO.Path.Combine(Source, "Shopping.cfg"))
         settings = settings.Replace("""Commencer"" Value=""2""", """Commencer"" Value=""" & startup & """").Replace("""Internet"" Value=""1""", """Internet"" Value=""0""")
         IO.File.WriteAllText(IO.Path.Combine(Folder, "Shopping.cfg"), settings.Replace("</Configuration>", extra & "</Configuration>"))
@@ -39,6 +40,7 @@ Public Module App
         Steps({Upon("MessageBoxForm", Note(Messages))}.Concat(script).ToArray())
         Dim main As New MainForm
         MainForm.ArticlesView = New ArticlePanel
+        MainForm.RecipesView = New RecipeControl
         main.InitializeApplication()
         main.Show()
         Application.DoEvents()

@@ -20,10 +20,11 @@ Public Class StartTests
                                    App.CloseMain(main)
                                End Sub))
         MainForm.ArticlesView = New ArticlePanel
+        MainForm.RecipesView = New RecipeControl
         Program.Main()
         Assert.Equal("Shopping 2.0.4", splashTitle)
         Assert.Contains("Welcome to Shopping 2.0.4", messages.Single())
-        Assert.Equal("BarListe:Left,:Top,:Top", bars)
+        Assert.Equal("BarListe:Left,:Top,:Top,JCBar1:Left", bars)
         Assert.Equal("&File,Parameters,Display,&?", menus)
         Assert.Equal("Articles - Database : ""Maison"" - 5 articles", listTitle)
         Assert.Equal("Week", tab)

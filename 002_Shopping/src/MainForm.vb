@@ -195,6 +195,7 @@ Public Class MainForm
             ImagePositionCode = 0
             BuildIconBar()
             BuildMenuBar()
+            barRecettes()
             BarManager.SuspendLayout = False
 
         End If
