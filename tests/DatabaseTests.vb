@@ -5,10 +5,6 @@ Public Class DatabaseTests
         Return IO.File.ReadAllLines(IO.Path.Combine(App.Folder, name & ".bsh"))
     End Function
 
-    Private Shared Sub Press(ByVal button As Control)
-        Raise(button, "OnClick", EventArgs.Empty)
-    End Sub
-
     Private Shared Function NameDialog(ByVal name As String, Optional ByVal copyFrom As String = Nothing, Optional ByVal allData As Boolean = True) As Tuple(Of String, Action(Of Form))
         Return Upon("DatabaseNameDialog", Sub(f)
                                               Dim d = CType(f, DatabaseNameDialog)

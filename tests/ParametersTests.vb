@@ -11,10 +11,6 @@ Public Class ParametersTests
         Return IO.File.ReadAllLines(IO.Path.Combine(App.Folder, "Maison.bsh"))
     End Function
 
-    Private Shared Sub Press(ByVal button As Control)
-        Raise(button, "OnClick", EventArgs.Empty)
-    End Sub
-
     Private Shared Sub SelectRow(ByVal list As ListView, ByVal text As String)
         Dim row As ListViewItem = list.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = text)
         row.Focused = True

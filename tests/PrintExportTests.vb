@@ -16,10 +16,6 @@ Public Class PrintExportTests
         Return main
     End Function
 
-    Private Shared Sub Press(ByVal button As Control)
-        Raise(button, "OnClick", EventArgs.Empty)
-    End Sub
-
     Private Shared Sub PumpUntil(ByVal done As Func(Of Boolean))
         Dim deadline As Date = Now.AddSeconds(30)
         Do Until done() OrElse Now > deadline

@@ -1,10 +1,6 @@
 Public Class RegisterTests
     Private ReadOnly Messages As New List(Of String)
 
-    Private Shared Sub Press(ByVal button As Control)
-        Raise(button, "OnClick", EventArgs.Empty)
-    End Sub
-
     <Fact>
     Public Sub RegistrationEnablesOkOnlyWithNamesAndKeyAndRefusesAWrongKey()
         App.Reset()

@@ -72,6 +72,11 @@ Public Module WindowDriver
         Raise(Find(window, name), "OnClick", EventArgs.Empty)
     End Sub
 
+    ''' <summary>Clicks a button of the forms, PanelEx ones included.</summary>
+    Public Sub Press(ByVal button As Control)
+        Raise(button, "OnClick", EventArgs.Empty)
+    End Sub
+
     Public Sub Press(ByVal target As Control, ByVal key As Char)
         Raise(target, "OnKeyPress", New KeyPressEventArgs(key))
     End Sub
