@@ -70,9 +70,8 @@ Public Module App
         Return String.Join("|", window.ItemsListView.Items.Cast(Of ListViewItem)().Select(Function(r) String.Join(";", r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text)) & ";" & r.BackColor.ToArgb()))
     End Function
 
-    ''' <summary>Closes the main window without questions, keeping the shared articles bar for the next one.</summary>
+    ''' <summary>Closes the main window without questions.</summary>
     Public Sub CloseMain(ByVal main As Form)
-        MainForm.ArticlesView.Parent = Nothing
         For Each child As ListWindow In main.MdiChildren
             child.IsModified = False
         Next

@@ -215,6 +215,11 @@ Public Class ArticlePanel
     ''' <summary>Writes the change to the current database, reloads the bar and updates its title.</summary>
     Private Sub SaveAndShow()
         Save(MainForm.CurrentListFullPath, True)
+        ShowTitle()
+    End Sub
+
+    ''' <summary>Titles the bar with the current database and its article count.</summary>
+    Friend Sub ShowTitle()
         For Each f As Form In Application.OpenForms
             If TypeOf f Is MainForm Then CType(f, MainForm).UpdateListBarTitle(Mid(MainForm.ListFolder, 2), lvArt1.Items.Count)
         Next

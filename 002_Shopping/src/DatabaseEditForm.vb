@@ -85,9 +85,7 @@ Public Class DatabaseEditForm
             MainForm.ListFolder = "\" & newName & MainForm.DataFileExtension
             MainForm.CurrentListFullPath = MainForm.AppDirectory & MainForm.ListFolder
             ConfigFile.Save(MainForm.AppDirectory + MainForm.SettingsFileName)
-            For Each f As Form In Application.OpenForms
-                If TypeOf f Is MainForm Then CType(f, MainForm).UpdateListBarTitle(newName & MainForm.DataFileExtension, MainForm.ArticlesView.lvArt1.Items.Count)
-            Next
+            MainForm.ArticlesView.ShowTitle()
         End If
         Close()
     End Sub

@@ -124,9 +124,20 @@ Public Class ItemsContainerStyle
     Public Style As eDotNetBarStyle
 End Class
 
+''' <summary>A panel that keeps the size it is given when its form scales to its font: bars and dock sites size themselves.</summary>
+Public Class UnscaledPanel
+    Inherits Panel
+
+    Protected Overrides Sub ScaleCore(ByVal dx As Single, ByVal dy As Single)
+    End Sub
+
+    Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
+    End Sub
+End Class
+
 ''' <summary>A menu bar, a toolbar, or a dock container with a caption; placed in its manager's dock sites.</summary>
 Public Class Bar
-    Inherits Panel
+    Inherits UnscaledPanel
 
     Public ReadOnly Items As New List(Of BaseItem)
     Public ReadOnly ItemsContainer As New ItemsContainerStyle
@@ -195,13 +206,6 @@ Public Class Bar
         End Set
     End Property
 
-    ''' <summary>A bar keeps the size it is given when its form scales to its font.</summary>
-    Protected Overrides Sub ScaleCore(ByVal dx As Single, ByVal dy As Single)
-    End Sub
-
-    Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
-    End Sub
-
     ''' <summary>Builds the bar's controls from its items, with images from the manager's current list.</summary>
     Public Sub RecalcLayout()
         SuspendLayout()
@@ -265,15 +269,8 @@ End Class
 
 ''' <summary>A panel on one side of the form that holds the bars docked there.</summary>
 Public Class DockSite
-    Inherits Panel
+    Inherits UnscaledPanel
     Public BackgroundImageAlpha As Byte
-
-    ''' <summary>A dock site takes the size of its bars, not its form's scale.</summary>
-    Protected Overrides Sub ScaleCore(ByVal dx As Single, ByVal dy As Single)
-    End Sub
-
-    Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
-    End Sub
 
     ''' <summary>Sizes the site to its bars: stacked on the top and bottom, side by side on the left and right.</summary>
     Friend Sub Arrange()
