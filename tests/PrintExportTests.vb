@@ -27,6 +27,8 @@ Public Class PrintExportTests
     ''' <summary>Prints through the dialog and returns the printed rows (category/article) and the total.</summary>
     Private Function Print(ByVal main As MainForm, ByVal shop As String) As String
         Dim printed As String = Nothing
+        ' Without a printer Mono's preview stops on its own message box: fail instead.
+        Assert.NotEmpty(Printing.PrinterSettings.InstalledPrinters)
         Steps(Upon("PrintForm", Sub(f)
                                     Dim d = CType(f, PrintForm)
                                     If shop Is Nothing Then d.AlphaRadio.Checked = True Else d.StoreRadio.Checked = True : d.StoreList.SelectedItem = shop
