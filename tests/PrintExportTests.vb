@@ -147,9 +147,14 @@ Public Class PrintExportTests
     <Fact>
     Public Sub ImportRefusesWithoutTheFileOrWithMissingOrUsedNames()
         Dim main = StartWithList()
+        MainForm.ImportDirectory = ""
         Steps(Upon("MessageBoxForm", Note(Messages)))
         App.Menu(main, "bImport")
-        Assert.Equal({"There is no Shopping.cou file to import in the synchronisation folder."}, Messages)
+        MainForm.ImportDirectory = Folder
+        Steps(Upon("MessageBoxForm", Note(Messages)))
+        App.Menu(main, "bImport")
+        Assert.Equal({"The folder cannot be found.", "There is no Shopping.cou file to import in the synchronisation folder."}, Messages)
+        Assert.Contains(main, Application.OpenForms.OfType(Of MainForm))
         Export(main, "Market")
         Messages.Clear()
         Steps(Upon("ImportForm", Sub(f)

@@ -679,8 +679,8 @@ Public Class MainForm
                 ' The import needs a file named Shopping.cou in ImportDirectory, matched
                 ' without regard to case. Any exception in this block, including one from the
                 ' import dialog, shows the directory-not-found message.
-                Dim dir As New System.IO.DirectoryInfo(ImportDirectory)
                 Try
+                    Dim dir As New System.IO.DirectoryInfo(ImportDirectory)
 
                     Dim filesPIN() As System.IO.FileInfo = dir.GetFiles()
                     Dim fichierOk As Boolean = False
