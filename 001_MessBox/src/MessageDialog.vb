@@ -22,6 +22,7 @@ Public Class MessageDialog
 
         ' Overwritten whatever button was clicked, even with the text box off.
         Resultat = Box.ResponseBox.Text
+        Box.Dispose()
 
         Return Box.ClickedBouton
     End Function
@@ -39,6 +40,7 @@ Public Class MessageDialog
         Box.StatusPanel.Text = TextStatus
         Box.ConfigureMode(JCBouton, False, "")
         Box.ShowDialog()
+        Box.Dispose()
         Return Box.ClickedBouton
     End Function
     '----
@@ -52,6 +54,7 @@ Public Class MessageDialog
         Box.MessageLabel.Text = Message
         Box.ConfigureMode(MessageButtons.OK, False, "")
         Box.ShowDialog()
+        Box.Dispose()
         Return Box.ClickedBouton
     End Function
 End Class
