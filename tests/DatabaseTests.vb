@@ -60,23 +60,28 @@ Public Class DatabaseTests
     Public Sub NewDatabaseRefusesBlankInvalidAndExistingNamesAndACopyWithoutSource()
         App.Reset()
         Remove("Office")
+        IO.File.WriteAllLines(IO.Path.Combine(App.Folder, "Bad.bsh"), {"M;Market;1", "M;Market;2"})
         Dim main = App.StartMain()
         Steps(Upon("DatabaseNameDialog", Sub(f)
                                              Dim d = CType(f, DatabaseNameDialog)
-                                             For Each name As String In {"", "a/b", "Maison"}
+                                             For Each name As String In {"", "a/b", "a:b", "Maison"}
                                                  d.DatabaseNameBox.Text = name
                                                  Press(d.OkButton)
                                              Next
                                              d.DatabaseNameBox.Text = "Office"
                                              d.UseExistingCheck.Checked = True
                                              Press(d.OkButton)
+                                             d.DatabaseListBox.SelectedItem = "Bad"
+                                             Press(d.OkButton)
                                              Press(d.CancelButton)
                                          End Sub),
-              Upon("MessageBoxForm", Note(Messages)), Upon("MessageBoxForm", Note(Messages)),
-              Upon("MessageBoxForm", Note(Messages)), Upon("MessageBoxForm", Note(Messages)))
+              Upon("MessageBoxForm", Note(Messages)), Upon("MessageBoxForm", Note(Messages)), Upon("MessageBoxForm", Note(Messages)),
+              Upon("MessageBoxForm", Note(Messages)), Upon("MessageBoxForm", Note(Messages)), Upon("MessageBoxForm", Note(Messages)))
         App.Menu(main, "bNewBdd")
-        Assert.Equal({"You must give a name.", "This name is not valid.", "A file with this name already exists.", "Choose the database to copy from."}, Messages)
+        Remove("Bad")
+        Assert.Equal({"You must give a name.", "This name is not valid.", "This name is not valid.", "A file with this name already exists.", "Choose the database to copy from.", "The database file cannot be read."}, Messages)
         Assert.Equal("\Maison.bsh", MainForm.ListFolder)
+        Assert.False(IO.File.Exists(IO.Path.Combine(App.Folder, "Office.bsh")))
         App.CloseMain(main)
     End Sub
 

@@ -100,15 +100,25 @@ Public Class ListTests
         App.Reset()
         Dim main = App.StartMain()
         Dim path As String = IO.Path.Combine(Folder, "a.lsh")
-        NewList(main, "A")
+        Dim first = NewList(main, "A")
         App.PickArticle("Milk")
         SaveAs(main, path)
         Dim second = NewList(main, "B")
         App.PickArticle("Soap")
         SaveAs(main, path, Confirm(), Upon("MessageBoxForm", Note(Messages)))
-        Assert.Equal({"This list is open in another window."}, Messages)
         Assert.Equal("", second.FilePath)
         Assert.StartsWith("L;Milk;", IO.File.ReadAllText(path).Trim(ChrW(&HFEFF)))
+        ' A plain save of the first list, after the dialog last saved the second, saves it.
+        SaveAs(main, IO.Path.Combine(Folder, "b.lsh"))
+        first.Activate()
+        App.PickArticle("Butter")
+        App.Menu(main, "bSave")
+        Assert.Equal({"This list is open in another window."}, Messages)
+        Assert.Contains("L;Butter;", IO.File.ReadAllText(path))
+        ' A cancelled Save As keeps the list's file.
+        Steps(Upon("DialogForm", PickFile(Nothing)))
+        App.Menu(main, "bSaveAs")
+        Assert.Equal(path, first.FilePath)
         App.CloseMain(main)
     End Sub
 

@@ -34,6 +34,8 @@ Public Class ParametersTests
                                        added = d.CategListView.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Bakery").BackColor
                                        Press(d.NewCategButton)
                                        EditLabel(d.CategListView, "Dairy", "Milk products")
+                                       SelectRow(d.CategListView, "Milk products")
+                                       Press(d.CategoryActionsPanel)
                                        SelectRow(d.CategListView, "Household")
                                        Press(d.CategoryActionsPanel)
                                        SelectRow(d.CategListView, "Bakery")
@@ -42,10 +44,11 @@ Public Class ParametersTests
                                    End Sub),
               Upon("MessageBoxForm", Reply("Bakery")), Upon("DialogForm", PickColor(Color.FromArgb(250, 200, 100))),
               Upon("MessageBoxForm", Reply("bakery")), Upon("MessageBoxForm", Note(Messages)),
-              Upon("MessageBoxForm", Note(Messages)),
+              Upon("MessageBoxForm", Note(Messages)), Upon("MessageBoxForm", Note(Messages)),
               Upon("DialogForm", PickColor(Color.FromArgb(10, 20, 30))))
         App.Menu(main, "bCateg")
-        Assert.Equal({"Another category already has this name.", "This category is used by an article and cannot be deleted." & vbCrLf & "It cannot be deleted."}, Messages)
+        Dim used As String = "This category is used by an article and cannot be deleted." & vbCrLf & "It cannot be deleted."
+        Assert.Equal({"Another category already has this name.", used, used}, Messages)
         Dim lines = Database()
         Assert.Equal(Color.FromArgb(250, 200, 100).ToArgb(), added.ToArgb())
         Assert.Contains("C;Bakery;4;10;20;30", lines)
@@ -68,12 +71,15 @@ Public Class ParametersTests
                                        SelectRow(d.ProductList, "box")
                                        Press(d.DeleteUnitButton)
                                        EditLabel(d.ProductList, "piece", "pc")
+                                       SelectRow(d.ProductList, "pc")
+                                       Press(d.DeleteUnitButton)
                                        Press(d.OkButton)
                                    End Sub),
               Upon("MessageBoxForm", Reply("box")), Upon("MessageBoxForm", Reply("KG")), Upon("MessageBoxForm", Note(Messages)),
-              Upon("MessageBoxForm", Note(Messages)), Upon("MessageBoxForm", Note(Messages)))
+              Upon("MessageBoxForm", Note(Messages)), Upon("MessageBoxForm", Note(Messages)), Upon("MessageBoxForm", Note(Messages)))
         App.Menu(main, "bUni")
-        Assert.Equal({"Another unit already has this name.", "This unit is used by an article and cannot be deleted." & vbCrLf & "It cannot be deleted.", "Do you want to delete ""box"" ?"}, Messages)
+        Dim used As String = "This unit is used by an article and cannot be deleted." & vbCrLf & "It cannot be deleted."
+        Assert.Equal({"Another unit already has this name.", used, "Do you want to delete ""box"" ?", used}, Messages)
         Dim lines = Database()
         Assert.Equal({"U;kg", "U;l", "U;pc"}, lines.Where(Function(l) l.StartsWith("U;")).OrderBy(Function(l) l))
         Assert.Contains("A;Soap;pc;1.5;Household;0", lines)
@@ -84,6 +90,7 @@ Public Class ParametersTests
     Public Sub ShopsAreNumberedOrderedWithUpAndDownAndDeletedWithTheirPlacements()
         Dim main = Start()
         Dim order As String = Nothing
+        Dim placements As Integer
         Steps(Upon("ShoppingForm", Sub(f)
                                        Dim d = CType(f, ShoppingForm)
                                        Press(d.CartPanel)
@@ -92,15 +99,19 @@ Public Class ParametersTests
                                        SelectRow(d.CategoryList, "Dairy")
                                        Press(d.MoveDownButton)
                                        Press(d.ApplyButton)
+                                       SelectRow(d.CartList, "Market")
+                                       Press(d.CheckoutPanel)
+                                       placements = Enumerable.Range(0, UBound(d.Slots, 2) + 1).Count(Function(i) d.Slots(0, i) = 1)
                                        EditLabel(d.CartList, "Corner", "Corner shop")
                                        SelectRow(d.CartList, "Market")
                                        Press(d.CheckoutPanel)
                                        Press(d.OkButton)
                                    End Sub),
-              Upon("MessageBoxForm", Reply("Corner")), Upon("MessageBoxForm", Note(Messages)))
+              Upon("MessageBoxForm", Reply("Corner")), Upon("MessageBoxForm", Note(Messages, "bt3")), Upon("MessageBoxForm", Note(Messages)))
         App.Menu(main, "bMagas")
         Assert.Equal("Dairy,Fruit and vegetables,Household", order)
-        Assert.Equal({"Do you want to delete ""Market"" ?"}, Messages)
+        Assert.Equal(3, placements)
+        Assert.Equal({"Do you want to delete ""Market"" ?", "Do you want to delete ""Market"" ?"}, Messages)
         Dim lines = Database()
         Assert.Equal({"M;Corner shop;2"}, lines.Where(Function(l) l.StartsWith("M;")))
         Assert.Empty(lines.Where(Function(l) l.StartsWith("T;")))
@@ -163,6 +174,13 @@ Public Class ParametersTests
         App.Menu(main, "bCateg")
         Assert.True(stillOpen)
         Assert.Equal(2, Messages.Count)
+        Steps(Upon("ShoppingForm", Sub(f)
+                                       Press(CType(f, ShoppingForm).CartPanel)
+                                       Press(CType(f, ShoppingForm).CancelButton)
+                                   End Sub),
+              Upon("MessageBoxForm", Reply("Corner")), Upon("MessageBoxForm", Note(Messages, "bt3")))
+        App.Menu(main, "bMagas")
+        Assert.Equal(3, Messages.Count)
         Assert.Contains("C;Dairy;2;255;255;200", Database())
         App.CloseMain(main)
     End Sub

@@ -48,6 +48,44 @@ Public Class PrintExportTests
         Dim main = StartWithList()
         Assert.Equal("Dairy,Fruit and vegetables,Fruit and vegetables,Household=" & CSng(9.25), Print(main, Nothing))
         Assert.Equal("Household,Dairy,Fruit and vegetables,Fruit and vegetables=" & CSng(9.25), Print(main, "Market"))
+        ' A category with no place in the shop comes after the placed ones.
+        Dim database As String = IO.Path.Combine(App.Folder, "Maison.bsh")
+        IO.File.WriteAllLines(database, IO.File.ReadAllLines(database).Where(Function(l) l <> "T;1;2;2"))
+        Assert.Equal("Household,Fruit and vegetables,Fruit and vegetables,Dairy=" & CSng(9.25), Print(main, "Market"))
+        App.CloseMain(main)
+    End Sub
+
+    ''' <summary>Prints the list from the print dialog into page images.</summary>
+    Private Shared Function Pages(ByVal main As MainForm) As Bitmap()
+        Dim printed As Bitmap() = Nothing
+        Steps(Upon("PrintForm", Sub(f)
+                                    Dim d = CType(f, PrintForm)
+                                    Dim controller As New Printing.PreviewPrintController
+                                    d.Document.PrintController = controller
+                                    d.Document.Print()
+                                    printed = controller.GetPreviewPageInfo().Select(Function(p) CType(p.Image, Bitmap)).ToArray()
+                                    Press(d.CancelPanel)
+                                End Sub))
+        App.Menu(main, "bPrint")
+        Return printed
+    End Function
+
+    Private Shared Function Pixels(ByVal page As Bitmap, ByVal area As Rectangle) As Integer()
+        Return Enumerable.Range(area.Top, area.Height).SelectMany(Function(y) Enumerable.Range(area.Left, area.Width).Select(Function(x) page.GetPixel(x, y).ToArgb())).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ACategoryTitleThatDoesNotFitStartsTheNextPage()
+        App.Reset()
+        IO.File.WriteAllLines(IO.Path.Combine(App.Folder, "Maison.bsh"), Enumerable.Range(1, 26).SelectMany(Function(i) {"C;Cat" & i.ToString("00") & ";" & i & ";200;255;200", "A;Item" & i.ToString("00") & ";piece;1;Cat" & i.ToString("00") & ";0"}))
+        Dim main = App.StartMain()
+        Steps(Upon("MessageBoxForm", Reply("Week")))
+        App.Menu(main, "bNewList")
+        For i As Integer = 1 To 26
+            App.PickArticle("Item" & i.ToString("00"))
+        Next
+        ' Cat26's title no longer fits at the foot of page one's second column: it starts page two and leaves page one's header (its logo) alone.
+        Assert.All(Pages(main), Sub(page) Assert.Single(Pixels(page, New Rectangle(62, 32, 186, 20)).Distinct()))
         App.CloseMain(main)
     End Sub
 
@@ -68,7 +106,12 @@ Public Class PrintExportTests
                                 End Sub),
               Upon("MessageBoxForm", Note(Messages)))
         App.Menu(main, "bPrint")
-        Assert.Equal({"There is no list to print.", "Select a shop."}, Messages)
+        ' An unreadable database ends only the print dialog.
+        IO.File.AppendAllText(IO.Path.Combine(App.Folder, "Maison.bsh"), "M;Corner;x" & vbCrLf)
+        Steps(Upon("MessageBoxForm", Note(Messages)))
+        App.Menu(main, "bPrint")
+        Assert.Equal({"There is no list to print.", "Select a shop.", "The database file cannot be read."}, Messages)
+        Assert.Empty(Application.OpenForms.OfType(Of PrintForm))
         App.CloseMain(main)
     End Sub
 
@@ -116,7 +159,13 @@ Public Class PrintExportTests
         PumpUntil(Function() Not Application.OpenForms.OfType(Of ExportForm).Any())
         MainForm.ImportDirectory = IO.Path.Combine(Folder, "missing")
         ExportTo(main, "Market")
-        Assert.Equal({"Select a shop.", "The folder cannot be found."}, Messages)
+        ' An unreadable database ends only the export dialog.
+        IO.File.AppendAllText(IO.Path.Combine(App.Folder, "Maison.bsh"), "M;Corner;x" & vbCrLf)
+        Steps(Upon("MessageBoxForm", Note(Messages)))
+        App.Menu(main, "bExport")
+        PumpUntil(Function() Messages.Count = 3 AndAlso Not Application.OpenForms.OfType(Of ExportForm).Any())
+        Assert.Equal({"Select a shop.", "The folder cannot be found.", "The database file cannot be read."}, Messages)
+        Assert.Empty(Application.OpenForms.OfType(Of ExportForm))
         App.CloseMain(main)
     End Sub
 

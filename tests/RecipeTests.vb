@@ -33,11 +33,15 @@ Public Class RecipeTests
     End Sub
 
     <Fact>
-    Public Sub SaveWritesTheRecipeTextToTheDataFile()
+    Public Sub SaveWritesTheRecipeTextToTheDataFileAndKeepsItsRecipes()
         Dim recipes = Loaded()
+        Dim before As String = Tree(recipes.RecipeTree.Nodes)
         recipes.RecipeText.Lines = {"First step.", "Second step."}
         recipes.SaveButton.PerformClick()
-        Assert.Equal({"#Ind. debut#", "2", "First step.", "Second step.", "#Ind. Fin#"}, IO.File.ReadAllLines(IO.Path.Combine(App.Folder, "Test.txt")))
+        Assert.Equal({"#Ind. debut#", "2", "First step.", "Second step.", "#Ind. Fin#"}, IO.File.ReadAllLines(IO.Path.Combine(App.Folder, "Test.txt")).Reverse().Take(5).Reverse())
+        Dim again As New RecipeControl
+        again.CreateControl()
+        Assert.Equal(before, Tree(again.RecipeTree.Nodes))
     End Sub
 
     <Fact>
@@ -48,6 +52,11 @@ Public Class RecipeTests
         recipes.TestOutButton.PerformClick()
         recipes.RecipeTree.Nodes.Clear()
         recipes.TestInButton.PerformClick()
+        Assert.Equal(before, Tree(recipes.RecipeTree.Nodes))
+        recipes.RecipeTree.SelectedNode = Nothing
+        recipes.DeleteMenuItem.PerformClick()
+        recipes.RecipeTree.SelectedNode = recipes.RecipeTree.Nodes(1)
+        recipes.DeleteMenuItem.PerformClick()
         Assert.Equal(before, Tree(recipes.RecipeTree.Nodes))
         recipes.RecipeTree.SelectedNode = Recipe(recipes, "Apple cake")
         recipes.DeleteMenuItem.PerformClick()

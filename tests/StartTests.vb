@@ -98,6 +98,13 @@ Public Class StartTests
                      {MainForm.ImportDirectory, MainForm.DefaultDirectory, MainForm.StartupAction, MainForm.ServerSyncEnabled, MainForm.CurrentListPath,
                       MainForm.ListFolder, MainForm.InstallId, MainForm.LicenseKeyPart2, MainForm.LicenseKeyPart1, MainForm.LicenseKey})
         Assert.Equal("/app\Other.bsh", MainForm.CurrentListFullPath)
+        Dim told As Boolean
+        Steps(Upon("System.Windows.Forms.MessageBox+MessageBoxForm", Sub(f)
+                                                                       told = True
+                                                                       f.DialogResult = DialogResult.OK
+                                                                   End Sub))
+        ConfigFile.Save(IO.Path.Combine(file & "-missing", "Shopping.cfg"))
+        Assert.True(told)
     End Sub
 
     <Fact>

@@ -45,9 +45,6 @@ Module ConfigFile
             ' Plain concatenation with no separator added, so AppDirectory must end with one, e.g.
             ' "C:\App\" + "Lists" gives "C:\App\Lists".
             MainForm.CurrentListFullPath = MainForm.AppDirectory + MainForm.ListFolder
-            If Not dX Is Nothing Then
-                dX.Close()
-            End If
 
         Catch e As System.Exception
             ' Any read or parse failure lands here, and settings read before the failure stay
@@ -58,6 +55,10 @@ Module ConfigFile
             oValue = oValue + "Un nouveau fichier de configuration sera créé "
             oValue = oValue + "quand vous aurez défini les répertoires par défaut (Préférences)."
             MsgBox(oValue, MsgBoxStyle.Critical)
+        Finally
+            If Not dX Is Nothing Then
+                dX.Close()
+            End If
         End Try
     End Sub
     ''' <summary>
@@ -65,9 +66,9 @@ Module ConfigFile
     ''' the next save.
     ''' </summary>
     Public Sub Save(ByVal cf As String)
-        ' Errors are swallowed, so a failed save gives no message.
+        ' A failed save closes the file and shows the error.
+        Dim dX As System.Xml.XmlTextWriter = Nothing
         Try
-            Dim dX As System.Xml.XmlTextWriter = Nothing
             dX = New System.Xml.XmlTextWriter(cf, Nothing)
             dX.Formatting = Xml.Formatting.Indented
             dX.WriteStartDocument(False)
@@ -130,6 +131,8 @@ Module ConfigFile
             dX.Flush()
             dX.Close()
         Catch e As System.Exception
+            If Not dX Is Nothing Then dX.Close()
+            MsgBox(e.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

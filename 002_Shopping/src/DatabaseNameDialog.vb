@@ -66,17 +66,18 @@ Public Class DatabaseNameDialog
         End If
 
         ' Lecture des données à copier depuis une ancienne BdD
-        MainForm.NewListName = DatabaseNameBox.Text & MainForm.DataFileExtension
         If UseExistingCheck.Checked Then
             If DatabaseListBox.SelectedItems.Count = 0 Then
                 Dim S As String = GetLocalizedText("VousDevezBdD")
                 UtilityHelpers.ShowMessage(S)
                 Exit Sub
             Else
-                ' Lecture des données de la base de donnée existante
-                LectureDansFichier(MainForm.AppDirectory & "\" & DatabaseListBox.SelectedItem & MainForm.DataFileExtension, AllDataRadio.Checked, True, True, True)
+                ' Lecture des données de la base de donnée existante; a source that cannot be
+                ' read leaves the dialog open.
+                If Not LectureDansFichier(MainForm.AppDirectory & "\" & DatabaseListBox.SelectedItem & MainForm.DataFileExtension, AllDataRadio.Checked, True, True, True) Then Exit Sub
             End If
         End If
+        MainForm.NewListName = DatabaseNameBox.Text & MainForm.DataFileExtension
 
         ' Without a source list, everything is still empty, so this writes an empty file.
         EcrireDansFichier(MainForm.AppDirectory & "\" & MainForm.NewListName)
@@ -127,14 +128,14 @@ Public Class DatabaseNameDialog
         For i As Integer = 1 To Len(Message)
             CaractereTemp = Mid(Message, i, 1)
             ' Code 124 is the vertical bar.
-            If CaractereTemp = "\" Or CaractereTemp = "/" Or CaractereTemp = "*" Or CaractereTemp = "?" Or CaractereTemp = """" Or CaractereTemp = "<" Or CaractereTemp = ">" Or Asc(CaractereTemp) = 124 Then
+            If CaractereTemp = "\" Or CaractereTemp = "/" Or CaractereTemp = "*" Or CaractereTemp = "?" Or CaractereTemp = """" Or CaractereTemp = "<" Or CaractereTemp = ">" Or CaractereTemp = ":" Or Asc(CaractereTemp) = 124 Then
                 Verif = False
             End If
         Next
     End Function
 
     ' effectue la lecture proprement dire, en fonction de la convertion des datas
-    Private Sub LectureDansFichier(ByVal FichierData As String, ByVal fTout As Boolean, ByVal fCategories As Boolean, ByVal fUnites As Boolean, ByVal fMagasins As Boolean)
+    Private Function LectureDansFichier(ByVal FichierData As String, ByVal fTout As Boolean, ByVal fCategories As Boolean, ByVal fUnites As Boolean, ByVal fMagasins As Boolean) As Boolean
 
         ' Start each read from one empty column and empty collections, so a second read doesn't
         ' add to the first.
@@ -145,7 +146,7 @@ Public Class DatabaseNameDialog
         UtilityHelpers.ClearOrders(MeasureItems)
 
         Dim MaLigne As String
-        Dim MonTexte As StreamReader
+        Dim MonTexte As StreamReader = Nothing
         Dim tValues() As String
         Dim UpTab As Integer
         Dim MagasinT As Note
@@ -235,12 +236,14 @@ Public Class DatabaseNameDialog
 
             Loop Until MaLigne Is Nothing
             MonTexte.Close()
+            Return True
         Catch ex As Exception
+            If Not MonTexte Is Nothing Then MonTexte.Close()
             S = GetLocalizedText("ErreurFichData")
             UtilityHelpers.ShowMessage(S)
-            End
+            Return False
         End Try
-    End Sub
+    End Function
 
     Private Sub EcrireDansFichier(ByVal FichierData As Object)
         Dim MaLigne As String

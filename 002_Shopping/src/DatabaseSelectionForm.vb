@@ -66,6 +66,8 @@ Inherits RootForm
     End Sub
 
     Private Sub DatabaseList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DatabaseList.DoubleClick
+        ' A double-click beside the names picks nothing.
+        If DatabaseList.SelectedItems.Count = 0 Then Exit Sub
         If _deleteMode = True Then
             'Supprimer le fichier BdD
             DeleteDatabaseFile(DatabaseList.SelectedItem)

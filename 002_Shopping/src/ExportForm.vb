@@ -49,7 +49,7 @@ Public Class ExportForm
 
     ' Initialisation de toute la structure d'une conception
     Dim gcc As String
-    Dim fic As IO.StreamReader
+    Dim fic As IO.StreamReader = Nothing
     Dim tablo() As String
     Dim NT As Integer
 
@@ -119,9 +119,12 @@ Public Class ExportForm
       fic.Close()
 
     Catch
+      If Not fic Is Nothing Then fic.Close()
       Dim msg As String = GetLocalizedText("ErreurFichData")
       UtilityHelpers.ShowMessage(msg)
-      End
+      ' The form is shown without waiting, so it is closed once its Load has ended.
+      Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
+      Exit Sub
     End Try
 
     ' Mag
@@ -156,8 +159,8 @@ Public Class ExportForm
     Dim out As String
     Dim i As Integer
     Dim SP As Integer
+    Dim fic As IO.StreamWriter = Nothing
     Try
-      Dim fic As IO.StreamWriter
       fic = New IO.StreamWriter(NF, False)
 
       ' Export Utilisateur
@@ -230,8 +233,8 @@ Public Class ExportForm
       Dim msg As String = GetLocalizedText("ExportOK")
       UtilityHelpers.ShowMessage(msg)
     Catch
-      ' Every failure, not only a missing directory, shows this message, and the writer is then
-      ' left open.
+      ' Every failure, not only a missing directory, shows this message; the writer is closed.
+      If Not fic Is Nothing Then fic.Close()
       Dim ToolMsg As String = GetLocalizedText("RepertoireNonTrouve")
       UtilityHelpers.ShowMessage(ToolMsg)
     End Try

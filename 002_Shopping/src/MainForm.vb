@@ -196,6 +196,16 @@ Public Class MainForm
             BuildIconBar()
             BuildMenuBar()
             barRecettes()
+
+            'Recharger la position des barres si elle existe
+            Try
+                ' A saved layout restores every bar's position, so it is read once all the bars
+                ' exist. If the file is missing or invalid, the list bar falls back to the left side.
+                BarManager.LoadLayout(AppDirectory + LayoutFileName)
+            Catch
+                'If the layout string is invalid
+                BarManager.Bars("BarListe").DockSide = DevComponents.DotNetBar.eDockSide.Left
+            End Try
             BarManager.SuspendLayout = False
 
         End If
@@ -585,16 +595,6 @@ Public Class MainForm
 
         dci.MinimumSize = New Size(310, 310)
 
-        'Recharger la position de la barre si elle existe
-        Try
-            ' A saved layout restores every bar's position. If the file is missing or invalid,
-            ' the list bar falls back to the left side.
-            BarManager.LoadLayout(AppDirectory + LayoutFileName)
-        Catch
-            'If the layout string is invalid
-            b.DockSide = DevComponents.DotNetBar.eDockSide.Left
-        End Try
-
     End Sub
 
     Private Sub barRecettes()
@@ -843,6 +843,9 @@ Public Class MainForm
 
                 If RetrD = System.Windows.Forms.DialogResult.OK Then
                     NomFichier = Me.SaveDialog.FileName
+                Else
+                    ' Cancelled: the list keeps its path.
+                    Exit Sub
                 End If
 
             Else
@@ -855,7 +858,7 @@ Public Class MainForm
         For i = 0 To MdiChildren.Length - 1
             Dim f As ListWindow
             f = MdiChildren(i)
-            If Me.SaveDialog.FileName = f.FilePath And Not f.FilePath Is ActiveListWindow.FilePath Then
+            If NomFichier <> "" And NomFichier = f.FilePath And Not f Is x Then
                 Dim mess As String
                 mess = GetLocalizedText("ListeOuverte")
                 UtilityHelpers.ShowMessage(mess)
@@ -937,6 +940,7 @@ Public Class MainForm
             Dim strZ2 As String
             Dim tableauStr As String()
             Dim lv As ListViewItem
+            Try
             Do
                 strZ2 = fstto.ReadLine
                 If Not strZ2 Is Nothing Then
@@ -969,7 +973,9 @@ Public Class MainForm
                     f.ItemsListView.Items.Add(lv)
                 End If
             Loop Until strZ2 Is Nothing
-            fstto.Close()
+            Finally
+                fstto.Close()
+            End Try
 
             f.FilePath = nomficC
             'Met a jour le dernier fichier ouvert
@@ -1262,6 +1268,7 @@ Public Class MainForm
 
             Dim strZ2 As String
             Dim tableauStr As String()
+            Try
             Do
                 strZ2 = fstto.ReadLine
                 If Not strZ2 Is Nothing Then
@@ -1291,7 +1298,9 @@ Public Class MainForm
 
                 End If
             Loop Until strZ2 Is Nothing
-            fstto.Close()
+            Finally
+                fstto.Close()
+            End Try
 
             ' The path is built with "/" and a fixed ".lsh" extension, whatever the edition.
             f.FilePath = DefaultDirectory & "/" & PendingListName & ".lsh"

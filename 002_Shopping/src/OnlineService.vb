@@ -25,13 +25,13 @@ Module OnlineService
     ''' Returns Nothing on any failure, so callers must check for it.
     ''' </summary>
     Public Function FetchInfo() As String
+        Dim WResp As WebResponse = Nothing
         Try
             Dim myEnc As System.Text.Encoding
             myEnc = System.Text.Encoding.GetEncoding("iso-8859-1")
             Dim WReq As WebRequest
             WReq = WebRequest.Create("http://services.listservice.example/info.txt")
             WReq.Timeout = 5000
-            Dim WResp As WebResponse
             WResp = WReq.GetResponse()
             ' Replaces the Latin-1 choice above, so the body is decoded as UTF-8.
             myEnc = System.Text.Encoding.GetEncoding("utf-8")
@@ -42,6 +42,7 @@ Module OnlineService
             FetchInfo = objReader.ReadToEnd().ToString
             WResp.Close()
         Catch eX As Exception
+            If Not WResp Is Nothing Then WResp.Close()
         End Try
     End Function
 End Module

@@ -155,27 +155,33 @@ Public Class PageCollection
         ' FileMode.Create replaces any existing file.
         Dim objBinary As New BinaryWriter(objFStream)
 
-        Serialize(objBinary, False)
-        objBinary.Flush()
-        objBinary.Close()
+        Try
+            Serialize(objBinary, False)
+            objBinary.Flush()
+        Finally
+            objBinary.Close()
 
-        objFStream.Close()
+            objFStream.Close()
+        End Try
     End Sub
 
     ' Load the whole collection from a file
     Sub LoadFromFile(ByVal strFilename As String)
         ' Load the pages
-        Dim objFStream As New FileStream(strFilename, FileMode.Open, FileAccess.ReadWrite)
+        Dim objFStream As New FileStream(strFilename, FileMode.Open, FileAccess.Read)
         Dim objBinary As New BinaryReader(objFStream)
 
         ' Empty the collection before reading it in
         Clear()
 
         ' Clear empties only the pages. Serialize clears Labels itself.
-        Serialize(objBinary, True)
-        objBinary.Close()
+        Try
+            Serialize(objBinary, True)
+        Finally
+            objBinary.Close()
 
-        objFStream.Close()
+            objFStream.Close()
+        End Try
     End Sub
 
 End Class

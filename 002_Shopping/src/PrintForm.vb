@@ -109,7 +109,7 @@ Partial Public Class PrintForm
         StoreList.Items.Clear()
         Dim ligne As String
         Dim MyTab() As String
-        Dim Liires As IO.StreamReader
+        Dim Liires As IO.StreamReader = Nothing
 
         'lecture fichier
         Try
@@ -170,10 +170,12 @@ Partial Public Class PrintForm
             'Si erreur lecture
             Dim ErrorMessageReadData As String = GetLocalizedText("ErreurFichData")
 
-            ' Any read error, including a line with too few fields, shows the message and then End
-            ' stops the whole application, not only this dialog.
+            ' Any read error, including a line with too few fields, shows the message and then
+            ' closes this dialog.
+            If Not Liires Is Nothing Then Liires.Close()
             UtilityHelpers.ShowMessage(ErrorMessageReadData)
-            End
+            Me.Close()
+            Exit Sub
         End Try
 
         'tri croissant des articles
@@ -280,9 +282,13 @@ Partial Public Class PrintForm
         Dim r As Integer
         'Parcourir la liste et traiter les articles restants
         For r = 0 To UBound(_articleRows, 2) - 1
-            If Val(_articleRows(6, r)) <> Nothing Then
+            If _articleRows(6, r) <> "0" Then
                 MaxConfigCatByMag = MaxConfigCatByMag + 1
-                _sortedRows(1, r) = _articleRows(1, r)
+                Dim x As Integer
+                For x = 0 To 6
+                    _sortedRows(x, CptArtImpr) = _articleRows(x, r)
+                Next
+                CptArtImpr = CptArtImpr + 1
                 'Mettre à jour la colonne pour ne pas le traiter une deuxiemme fois
                 _articleRows(6, r) = "0"
             End If
@@ -320,7 +326,10 @@ Partial Public Class PrintForm
         Document.PrinterSettings.Copies = 1
 
         'init de dessin de page
+        CS_pen.Dispose()
         CS_pen = New Pen(Color.Blue, 1.0F) 'Define a pen for line drawing.
+        ' A new run starts without a current category, so page one has its first title.
+        _currentCategory = ""
 
         ' PaperSize is reported in portrait, in hundredths of an inch, even though Landscape is
         ' set, so "height" here is the long horizontal side. For Letter (1100 x 850), chsheight =
@@ -372,7 +381,7 @@ Partial Public Class PrintForm
             End If
 
             ' When this sets PageFinie the loop exits with HasMorePages still True, so the next
-            ' page resumes at the following row.
+            ' page resumes at the following row, or at this one when its title did not fit.
             DessinerLigneBody(liness, e)
 
             'incrémenter la variable pr pointer à la ligne suivante
@@ -487,6 +496,10 @@ Partial Public Class PrintForm
                 If colonnex > colonnewidth * 2 Then
                     PageFinie = True
                     colonnex = margint + 10
+                    ' This row starts the next page instead, with its title.
+                    liness = liness - 1
+                    _currentCategory = ""
+                    Exit Sub
                 End If
 
                 topdimension = colonnedimension.Top

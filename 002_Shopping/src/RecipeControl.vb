@@ -41,8 +41,9 @@ Public Class RecipeControl
     End Sub
 
     Private Sub SaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
-        ' False overwrites the file instead of appending.
-        Dim writer As New IO.StreamWriter(MainForm.AppDirectory & "\Test.txt", False, System.Text.Encoding.UTF8)
+        ' True appends after the recipes instead of overwriting them; LoadDataFile skips the lines
+        ' outside its sections.
+        Dim writer As New IO.StreamWriter(MainForm.AppDirectory & "\Test.txt", True, System.Text.Encoding.UTF8)
         Dim index As Integer
 
         writer.WriteLine("#Ind. debut#")
@@ -209,7 +210,7 @@ Public Class RecipeControl
 
         ' Groups rows by first-level name: one root per distinct name, one child per row with
         ' that name, and under each child every recipe whose Headers hold the same pair.
-        For row = 1 To UBound(_treeRows, 2) Step 1
+        For row = 0 To UBound(_treeRows, 2) Step 1
             For seenIndex = 1 To UBound(seen, 1) Step 1
                 If _treeRows(0, row) = seen(seenIndex) Then
                     found = True
@@ -222,7 +223,7 @@ Public Class RecipeControl
 
                 Me.RecipeTree.Nodes.Add(New TreeNode(CStr(_treeRows(0, row))))
 
-                For other = 1 To UBound(_treeRows, 2) Step 1
+                For other = 0 To UBound(_treeRows, 2) Step 1
                     If _treeRows(0, row) = _treeRows(0, other) Then
                         Me.RecipeTree.Nodes(rootIndex).Nodes.Add(New TreeNode(CStr(_treeRows(1, other))))
 
@@ -328,8 +329,10 @@ Public Class RecipeControl
         For index = 0 To IngredientList.Items.Count - 1
             ' Quantity is rescaled from the previous guest count, e.g. 300 for 4 guests
             ' becomes 300 / 4 * 6 = 450 for 6. With _baseServings at 0 the division gives
-            ' Infinity or NaN.
-            IngredientList.Items(index).SubItems(2).Text = CDbl(IngredientList.Items(index).SubItems(2).Text) / _baseServings * Val(ServingsComboBox.Text)
+            ' Infinity or NaN, so quantities with no guest count are left as they are.
+            If _baseServings <> 0 Then
+                IngredientList.Items(index).SubItems(2).Text = CDbl(IngredientList.Items(index).SubItems(2).Text) / _baseServings * Val(ServingsComboBox.Text)
+            End If
         Next
 
         ' Stored after rescaling so the next change scales from the quantities now shown.
@@ -455,7 +458,8 @@ Public Class RecipeControl
 
     Private Sub DeleteMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteMenuItem.Click
         ' Only the selected node is removed; other nodes showing the same recipe stay in the
-        ' tree.
+        ' tree. Only a recipe node can be deleted.
+        If RecipeTree.SelectedNode Is Nothing OrElse RecipeTree.SelectedNode.Tag Is Nothing Then Exit Sub
         _store.RemovePage(CType(RecipeTree.SelectedNode.Tag, Page))
         RecipeTree.SelectedNode.Remove()
     End Sub

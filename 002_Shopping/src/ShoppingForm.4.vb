@@ -402,7 +402,7 @@ Partial Public Class ShoppingForm
         Dim selNum As Integer = Val(CartList.FocusedItem.SubItems(1).Text)
         selIndex = CartList.FocusedItem.Index
         ListViewHelper.ClearListSelection(CartList)
-        ConfirmAndRemoveItem(CartList, selNom, selIndex)
+        If Not ConfirmAndRemoveItem(CartList, selNom, selIndex) Then Exit Sub
         ReadShopsFromList()
         ClearSlotsFor(selNum)
         CategoryList.Items.Clear()
@@ -463,6 +463,7 @@ Partial Public Class ShoppingForm
             unItemMagas.Tag = unNouvelMagas
             CartList.Items.Add(unItemMagas)
             CartList.EndUpdate()
+            _hasChanges = True
         End If
     End Sub
 

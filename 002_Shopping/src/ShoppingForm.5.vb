@@ -76,19 +76,21 @@ Partial Public Class ShoppingForm
     End Function
 
     ''' <summary>
-    ''' Only an explicit No aborts. The caller must pass an index taken before the list changed.
+    ''' Only an explicit No aborts, and then False is returned. The caller must pass an index taken
+    ''' before the list changed.
     ''' </summary>
-    Public Sub ConfirmAndRemoveItem(ByVal liste As ListView, ByVal sLabel As String, ByVal iIndex As Integer)
+    Public Function ConfirmAndRemoveItem(ByVal liste As ListView, ByVal sLabel As String, ByVal iIndex As Integer) As Boolean
         Dim mb As MessageDialog
         Dim mess As String = GetLocalizedText("VoulezSupprimer") & " """
         mess = mess & sLabel & """ ?"
         mb = New MessageDialog
         Dim retour As MessageResult = mb.Show(mess, "", MessageButtons.YesNo, MainForm.AppTitle)
-        If retour = MessageResult.No Then Exit Sub
+        If retour = MessageResult.No Then Return False
         liste.BeginUpdate()
         liste.Items.RemoveAt(iIndex)
         liste.EndUpdate()
-    End Sub
+        Return True
+    End Function
 
     ''' <summary>
     ''' Column 0 is never examined. Each column whose row 0 equals the category number has all three
@@ -312,8 +314,9 @@ Partial Public Class ShoppingForm
     End Sub
 
     ''' <summary>
-    ''' Products point to a category by its label in Sku, so a category still named there is
-    ''' refused. The check reads FocusedItem, while the guard only counts the selection.
+    ''' Products point to a category by its label in Sku, so a category still named there under
+    ''' its last-synced name (SubItems(2)) is refused. The check reads FocusedItem, while the guard
+    ''' only counts the selection.
     ''' </summary>
     Private Sub DeleteCategory()
         Dim IntCat As Integer
@@ -328,7 +331,7 @@ Partial Public Class ShoppingForm
         ' The loop variable is the public field CurrentProduct, so after any of these loops it
         ' holds a product from the scan, not what it held before.
         For Each CurrentProduct In Products
-            If CurrentProduct.Sku = sLabel Then
+            If CurrentProduct.Sku = CategListView.FocusedItem.SubItems(2).Text Then
                 Dim mess As String
                 mess = GetLocalizedText("CategUtilisee")
                 mess &= vbCrLf & GetLocalizedText("SuppPasPossible")
@@ -338,9 +341,8 @@ Partial Public Class ShoppingForm
         Next
 
         ListViewHelper.ClearListSelection(CategListView)
-        ConfirmAndRemoveItem(CategListView, sLabel, IntCat)
-        ' ConfirmAndRemoveItem returns nothing, so these steps run whether or not the user
-        ' confirmed; the collection is rebuilt from what the list now holds.
+        If Not ConfirmAndRemoveItem(CategListView, sLabel, IntCat) Then Exit Sub
+        ' The collection is rebuilt from what the list now holds.
         ReadCategoriesFromList()
         CategoryList.Items.Clear()
         If Not CartList.FocusedItem Is Nothing Then
@@ -405,6 +407,7 @@ Partial Public Class ShoppingForm
         NewListViewItem.Tag = Unit
         ProductList.Items.Add(NewListViewItem)
         ProductList.EndUpdate()
+        _hasChanges = True
 
     End Sub
 
@@ -461,7 +464,7 @@ Partial Public Class ShoppingForm
         iIntCat = ProductList.FocusedItem.Index
 
         For Each CurrentProduct In Products
-            If CurrentProduct.Description = sLabel Then
+            If CurrentProduct.Description = ProductList.FocusedItem.SubItems(2).Text Then
                 Dim mess As String
                 mess = GetLocalizedText("UnitUtilisee")
                 mess &= vbCrLf & GetLocalizedText("SuppPasPossible")
@@ -471,7 +474,7 @@ Partial Public Class ShoppingForm
         Next
 
         ListViewHelper.ClearListSelection(ProductList)
-        ConfirmAndRemoveItem(ProductList, sLabel, iIntCat)
+        If Not ConfirmAndRemoveItem(ProductList, sLabel, iIntCat) Then Exit Sub
         ReadUnitsFromList()
 
         UtilityHelpers.SetPanelEnabled(DeleteUnitButton, False)
