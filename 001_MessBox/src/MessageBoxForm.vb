@@ -4,7 +4,7 @@
 ''' </summary>
 Friend Class MessageBoxForm
 
-    Private m_ttMsgBox As MessBox.MessageButtons
+    Private m_buttons As MessBox.MessageButtons
     Private m_clickedBouton As MessageResult
 
     ''' <summary>
@@ -26,7 +26,7 @@ Friend Class MessageBoxForm
         'Add any initialization after the InitializeComponent() call
         Call Me.DoInitialiseResourceText_En()
         ' Defaults in case the form is shown without a ConfigureMode call.
-        m_ttMsgBox = MessBox.MessageButtons.CancelOK
+        m_buttons = MessBox.MessageButtons.CancelOK
         m_clickedBouton = MessBox.MessageResult.None
     End Sub
 
@@ -34,8 +34,8 @@ Friend Class MessageBoxForm
     ''' Call once before showing. Captions are copied into the buttons here, so changing OkText and
     ''' the others afterwards does not relabel them.
     ''' </summary>
-    Friend Sub ConfigureMode(ByVal typechaine As MessBox.MessageButtons, ByVal VisibleChamp As Boolean, ByVal MsgChamp As String)
-        Me.m_ttMsgBox = typechaine
+    Friend Sub ConfigureMode(ByVal buttons As MessBox.MessageButtons, ByVal VisibleChamp As Boolean, ByVal MsgChamp As String)
+        Me.m_buttons = buttons
         ' With the answer field shown, the buttons, status panel and form all move down 40 px (70
         ' to 110, 108 to 148, 160 to 200) to make room for it.
         Select Case VisibleChamp
@@ -58,13 +58,13 @@ Friend Class MessageBoxForm
 
         ' Values other than the four listed leave button texts and visibility as the designer set
         ' them.
-        Select Case typechaine
+        Select Case buttons
             ' Button roles per mode: CancelOK has Primary=Cancel and Secondary=OK. YesNo has
             ' Primary=Yes and Secondary=No. CancelYesNo has Tertiary=Yes, Primary=No and
             ' Secondary=Cancel. The click handlers below must match this table.
             Case MessBox.MessageButtons.CancelOK
                 TertiaryButton.Visible = False
-                PrimaryButton.Text = Me._Annuler
+                PrimaryButton.Text = Me.CancelText
                 PrimaryButton.Visible = True
                 SecondaryButton.Text = Me.OkText
                 SecondaryButton.Visible = True
@@ -88,7 +88,7 @@ Friend Class MessageBoxForm
                 TertiaryButton.Focus()
                 PrimaryButton.Text = Me.NoText
                 PrimaryButton.Visible = True
-                SecondaryButton.Text = Me._Annuler
+                SecondaryButton.Text = Me.CancelText
                 SecondaryButton.Visible = True
         End Select
     End Sub
@@ -96,7 +96,7 @@ Friend Class MessageBoxForm
     ''' Tertiary is only visible in CancelYesNo, so the other branches only return None.
     ''' </summary>
     Private Sub TertiaryButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TertiaryButton.Click
-        Select Case Me.m_ttMsgBox
+        Select Case Me.m_buttons
             Case MessBox.MessageButtons.CancelOK
                 Me.m_clickedBouton = MessBox.MessageResult.None
             Case MessBox.MessageButtons.OK
@@ -109,7 +109,7 @@ Friend Class MessageBoxForm
         Me.Close()
     End Sub
     Private Sub PrimaryButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrimaryButton.Click
-        Select Case Me.m_ttMsgBox
+        Select Case Me.m_buttons
             Case MessBox.MessageButtons.CancelOK
                 Me.m_clickedBouton = MessBox.MessageResult.Cancel
             Case MessBox.MessageButtons.OK
@@ -122,7 +122,7 @@ Friend Class MessageBoxForm
         Me.Close()
     End Sub
     Private Sub SecondaryButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondaryButton.Click
-        Select Case Me.m_ttMsgBox
+        Select Case Me.m_buttons
             Case MessBox.MessageButtons.CancelOK
                 Me.m_clickedBouton = MessBox.MessageResult.OK
             Case MessBox.MessageButtons.OK
@@ -135,13 +135,13 @@ Friend Class MessageBoxForm
         Me.Close()
     End Sub
     ''' <summary>
-    ''' Enter triggers the affirmative button and Escape (character 27) the cancelling one. OK mode
+    ''' Enter triggers the affirmative button and Escape the cancelling one. OK mode
     ''' has no Escape shortcut.
     ''' </summary>
     Private Sub MsgBox_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
-        Select Case Me.m_ttMsgBox
+        Select Case Me.m_buttons
             Case MessBox.MessageButtons.CancelOK
-                If eventArgs.KeyChar = Chr(27) Then
+                If eventArgs.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Escape) Then
                     PrimaryButton_Click(eventSender, eventArgs)
                 End If
                 If eventArgs.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Return) Then
@@ -155,14 +155,14 @@ Friend Class MessageBoxForm
                 If eventArgs.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Return) Then
                     PrimaryButton_Click(eventSender, eventArgs)
                 End If
-                If eventArgs.KeyChar = Microsoft.VisualBasic.ChrW(27) Then
+                If eventArgs.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Escape) Then
                     SecondaryButton_Click(eventSender, eventArgs)
                 End If
             Case MessBox.MessageButtons.CancelYesNo
                 If eventArgs.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Return) Then
                     TertiaryButton_Click(eventSender, eventArgs)
                 End If
-                If eventArgs.KeyChar = Microsoft.VisualBasic.ChrW(27) Then
+                If eventArgs.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Escape) Then
                     SecondaryButton_Click(eventSender, eventArgs)
                 End If
         End Select
@@ -172,9 +172,9 @@ Friend Class MessageBoxForm
     ''' focus. Keep both handlers in step.
     ''' </summary>
     Private Sub ResponseBox_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles ResponseBox.KeyPress
-        Select Case Me.m_ttMsgBox
+        Select Case Me.m_buttons
             Case MessBox.MessageButtons.CancelOK
-                If eventArgs.KeyChar = Chr(27) Then
+                If eventArgs.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Escape) Then
                     PrimaryButton_Click(eventSender, eventArgs)
                 End If
                 If eventArgs.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Return) Then
@@ -188,20 +188,20 @@ Friend Class MessageBoxForm
                 If eventArgs.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Return) Then
                     PrimaryButton_Click(eventSender, eventArgs)
                 End If
-                If eventArgs.KeyChar = Microsoft.VisualBasic.ChrW(27) Then
+                If eventArgs.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Escape) Then
                     SecondaryButton_Click(eventSender, eventArgs)
                 End If
             Case MessBox.MessageButtons.CancelYesNo
                 If eventArgs.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Return) Then
                     TertiaryButton_Click(eventSender, eventArgs)
                 End If
-                If eventArgs.KeyChar = Microsoft.VisualBasic.ChrW(27) Then
+                If eventArgs.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Escape) Then
                     SecondaryButton_Click(eventSender, eventArgs)
                 End If
         End Select
     End Sub
     Private Sub DoInitialiseResourceText_Fr()
-        Me._Annuler = "Annuler"
+        Me.CancelText = "Annuler"
         Me.OkText = "OK"
         Me.YesText = "Oui"
         Me.NoText = "Non"
@@ -210,13 +210,13 @@ Friend Class MessageBoxForm
     ''' Called from the constructor. OK reads the same in both languages.
     ''' </summary>
     Private Sub DoInitialiseResourceText_En()
-        Me._Annuler = "Cancel"
+        Me.CancelText = "Cancel"
         Me.OkText = "OK"
         Me.YesText = "Yes"
         Me.NoText = "No"
     End Sub
 
-    Public _Annuler As String
+    Public CancelText As String
     Public OkText As String
     Public YesText As String
     Public NoText As String
