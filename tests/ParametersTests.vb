@@ -35,11 +35,11 @@ Public Class ParametersTests
                                        Press(d.NewCategButton)
                                        EditLabel(d.CategListView, "Dairy", "Milk products")
                                        SelectRow(d.CategListView, "Milk products")
-                                       Press(d.CategoryActionsPanel)
+                                       Press(d.DeleteCategButton)
                                        SelectRow(d.CategListView, "Household")
-                                       Press(d.CategoryActionsPanel)
+                                       Press(d.DeleteCategButton)
                                        SelectRow(d.CategListView, "Bakery")
-                                       Press(d.ButtonPanel)
+                                       Press(d.CategColorButton)
                                        Press(d.OkButton)
                                    End Sub),
               Upon("MessageBoxForm", Reply("Bakery")), Upon("DialogForm", PickColor(Color.FromArgb(250, 200, 100))),
@@ -66,12 +66,12 @@ Public Class ParametersTests
                                        Dim d = CType(f, ShoppingForm)
                                        Press(d.NewUnitButton)
                                        Press(d.NewUnitButton)
-                                       SelectRow(d.ProductList, "kg")
+                                       SelectRow(d.UnitListView, "kg")
                                        Press(d.DeleteUnitButton)
-                                       SelectRow(d.ProductList, "box")
+                                       SelectRow(d.UnitListView, "box")
                                        Press(d.DeleteUnitButton)
-                                       EditLabel(d.ProductList, "piece", "pc")
-                                       SelectRow(d.ProductList, "pc")
+                                       EditLabel(d.UnitListView, "piece", "pc")
+                                       SelectRow(d.UnitListView, "pc")
                                        Press(d.DeleteUnitButton)
                                        Press(d.OkButton)
                                    End Sub),
@@ -93,18 +93,18 @@ Public Class ParametersTests
         Dim placements As Integer
         Steps(Upon("ShoppingForm", Sub(f)
                                        Dim d = CType(f, ShoppingForm)
-                                       Press(d.CartPanel)
-                                       SelectRow(d.CartList, "Market")
-                                       order = String.Join(",", d.CategoryList.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
-                                       SelectRow(d.CategoryList, "Dairy")
+                                       Press(d.NewShopButton)
+                                       SelectRow(d.ShopListView, "Market")
+                                       order = String.Join(",", d.CategOrderListView.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+                                       SelectRow(d.CategOrderListView, "Dairy")
                                        Press(d.MoveDownButton)
                                        Press(d.ApplyButton)
-                                       SelectRow(d.CartList, "Market")
-                                       Press(d.CheckoutPanel)
+                                       SelectRow(d.ShopListView, "Market")
+                                       Press(d.DeleteShopButton)
                                        placements = Enumerable.Range(0, UBound(d.Slots, 2) + 1).Count(Function(i) d.Slots(0, i) = 1)
-                                       EditLabel(d.CartList, "Corner", "Corner shop")
-                                       SelectRow(d.CartList, "Market")
-                                       Press(d.CheckoutPanel)
+                                       EditLabel(d.ShopListView, "Corner", "Corner shop")
+                                       SelectRow(d.ShopListView, "Market")
+                                       Press(d.DeleteShopButton)
                                        Press(d.OkButton)
                                    End Sub),
               Upon("MessageBoxForm", Reply("Corner")), Upon("MessageBoxForm", Note(Messages, "bt3")), Upon("MessageBoxForm", Note(Messages)))
@@ -123,11 +123,11 @@ Public Class ParametersTests
         Dim main = Start()
         Steps(Upon("ShoppingForm", Sub(f)
                                        Dim d = CType(f, ShoppingForm)
-                                       SelectRow(d.CartList, "Market")
-                                       SelectRow(d.CategoryList, "Dairy")
+                                       SelectRow(d.ShopListView, "Market")
+                                       SelectRow(d.CategOrderListView, "Dairy")
                                        Press(d.MoveDownButton)
                                        Press(d.MoveDownButton)
-                                       SelectRow(d.CategoryList, "Household")
+                                       SelectRow(d.CategOrderListView, "Household")
                                        Press(d.MoveUpButton)
                                        Press(d.OkButton)
                                    End Sub))
@@ -142,11 +142,11 @@ Public Class ParametersTests
         Dim created As String = IO.Path.Combine(Folder, "new")
         Steps(Upon("ShoppingForm", Sub(f)
                                        Dim d = CType(f, ShoppingForm)
-                                       d.SearchBox.Text = " "
+                                       d.SaveFolderTextBox.Text = " "
                                        Press(d.OkButton)
-                                       d.SearchBox.Text = created
-                                       Press(d.TransferRadio)
-                                       Press(d.AgreeCheckBox)
+                                       d.SaveFolderTextBox.Text = created
+                                       Press(d.LastListRadio)
+                                       Press(d.CheckInternetBox)
                                        Press(d.OkButton)
                                    End Sub),
               Upon("MessageBoxForm", Note(Messages)), Upon("MessageBoxForm", Note(Messages)))
@@ -175,7 +175,7 @@ Public Class ParametersTests
         Assert.True(stillOpen)
         Assert.Equal(2, Messages.Count)
         Steps(Upon("ShoppingForm", Sub(f)
-                                       Press(CType(f, ShoppingForm).CartPanel)
+                                       Press(CType(f, ShoppingForm).NewShopButton)
                                        Press(CType(f, ShoppingForm).CancelButton)
                                    End Sub),
               Upon("MessageBoxForm", Reply("Corner")), Upon("MessageBoxForm", Note(Messages, "bt3")))
@@ -203,11 +203,11 @@ Public Class ParametersTests
             Steps(Upon("ShoppingForm", Sub(f)
                                            Dim d = CType(f, ShoppingForm)
                                            Press(d.CheckInternetButton)
-                                           status = d.TotalLabel.Text
+                                           status = d.AvailableVersionValueLabel.Text
                                            server.Kill()
                                            server.WaitForExit()
                                            Press(d.CheckInternetButton)
-                                           note = d.NoteLabel.Text
+                                           note = d.InternetLabel.Text
                                            Press(d.CancelButton)
                                        End Sub))
             App.Menu(main, "bOptions")

@@ -1089,7 +1089,7 @@ Public Class MainForm
         End If
 
         If x = "TabOptions" Then
-            d.OptionsTabs.SelectedTab = d.DetailsTab
+            d.OptionsTabs.SelectedTab = d.MiscTab
         End If
 
         d.ShowDialog()

@@ -6,35 +6,35 @@ Partial Public Class ShoppingForm
     Friend Shadows WithEvents CancelButton As DevComponents.DotNetBar.PanelEx
 
     ''' <summary>
-    ''' Setting SearchBox.Text below also raises OnFolderChanged, which sets the same flags again.
+    ''' Setting SaveFolderTextBox.Text below also raises OnFolderChanged, which sets the same flags again.
     ''' </summary>
-    Private Sub OnBrowseFolderClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilterPanel.Click
-        ExportFolderDialog.ShowNewFolderButton = True
-        ExportFolderDialog.SelectedPath = SearchBox.Text
+    Private Sub OnBrowseFolderClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFolderButton.Click
+        FolderBrowserDialog.ShowNewFolderButton = True
+        FolderBrowserDialog.SelectedPath = SaveFolderTextBox.Text
 
-        Dim monresultat As Windows.Forms.DialogResult = ExportFolderDialog.ShowDialog()
+        Dim monresultat As Windows.Forms.DialogResult = FolderBrowserDialog.ShowDialog()
         If monresultat = Windows.Forms.DialogResult.OK Then
-            SearchBox.Text = ExportFolderDialog.SelectedPath
+            SaveFolderTextBox.Text = FolderBrowserDialog.SelectedPath
             UtilityHelpers.SetPanelEnabled(ApplyButton, True)
             _hasChanges = True
         End If
     End Sub
 
-    Private Sub OnBrowsePathClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchPanel.Click
+    Private Sub OnBrowsePathClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SyncFolderButton.Click
         ' The new-folder button is hidden here, so this path can only be picked from folders that
         ' already exist.
-        ExportFolderDialog.ShowNewFolderButton = False
-        ExportFolderDialog.SelectedPath = FolderPathBox.Text
+        FolderBrowserDialog.ShowNewFolderButton = False
+        FolderBrowserDialog.SelectedPath = FolderPathBox.Text
 
-        Dim monresultat As Windows.Forms.DialogResult = ExportFolderDialog.ShowDialog()
+        Dim monresultat As Windows.Forms.DialogResult = FolderBrowserDialog.ShowDialog()
         If monresultat = Windows.Forms.DialogResult.OK Then
-            FolderPathBox.Text = ExportFolderDialog.SelectedPath
+            FolderPathBox.Text = FolderBrowserDialog.SelectedPath
             UtilityHelpers.SetPanelEnabled(ApplyButton, True)
             _hasChanges = True
         End If
     End Sub
 
-    Private Sub OnFolderChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchBox.TextChanged
+    Private Sub OnFolderChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFolderTextBox.TextChanged
         UtilityHelpers.SetPanelEnabled(ApplyButton, True)
         _hasChanges = True
     End Sub
@@ -132,24 +132,24 @@ Partial Public Class ShoppingForm
             CategEnCours = CategListView.Items(e.Item).Tag
             CategEnCours.Label = sLabel
 
-            CategoryList.Items.Clear()
-            ListViewHelper.ClearListSelection(CartList)
+            CategOrderListView.Items.Clear()
+            ListViewHelper.ClearListSelection(ShopListView)
             SetPanelsEnabled(True)
             _hasChanges = True
         End If
     End Sub
 
-    Private Sub OnColorClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPanel.Click
+    Private Sub OnColorClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CategColorButton.Click
         ChangeCategoryColor()
     End Sub
 
-    Private Sub OnCategoryBeginEdit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolbarPanel.Click
+    Private Sub OnCategoryBeginEdit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditCategButton.Click
         If CategListView.SelectedItems.Count = 1 Then
             CategListView.SelectedItems(0).BeginEdit()
         End If
     End Sub
 
-    Private Sub OnUnitLabelEdited(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles ProductList.AfterLabelEdit
+    Private Sub OnUnitLabelEdited(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles UnitListView.AfterLabelEdit
         Dim UnitEnCours As DefaultColorStyle
         Dim sLabel As String
         sLabel = Trim(e.Label)
@@ -157,7 +157,7 @@ Partial Public Class ShoppingForm
         If sLabel = "" Then
             e.CancelEdit = True
         Else
-            UnitEnCours = ProductList.Items(e.Item).Tag
+            UnitEnCours = UnitListView.Items(e.Item).Tag
             UnitEnCours.Label = sLabel
             SetPanelsEnabled(True)
             _hasChanges = True
@@ -165,12 +165,12 @@ Partial Public Class ShoppingForm
     End Sub
 
     Private Sub OnUnitBeginEdit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditUnitButton.Click
-        If ProductList.SelectedItems.Count = 1 Then
-            ProductList.SelectedItems(0).BeginEdit()
+        If UnitListView.SelectedItems.Count = 1 Then
+            UnitListView.SelectedItems(0).BeginEdit()
         End If
     End Sub
 
-    Private Sub OnProductLabelEdited(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles CartList.AfterLabelEdit
+    Private Sub OnProductLabelEdited(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles ShopListView.AfterLabelEdit
         Dim NoteEnCours As Note
         Dim sLabel As String
         sLabel = Trim(e.Label)
@@ -178,28 +178,28 @@ Partial Public Class ShoppingForm
         If sLabel = "" Then
             e.CancelEdit = True
         Else
-            NoteEnCours = CartList.Items(e.Item).Tag
+            NoteEnCours = ShopListView.Items(e.Item).Tag
             NoteEnCours.Text = sLabel
             SetPanelsEnabled(True)
             _hasChanges = True
         End If
     End Sub
 
-    Private Sub OnProductBeginEdit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaymentPanel.Click
-        If CartList.SelectedItems.Count = 1 Then
-            CartList.SelectedItems(0).BeginEdit()
+    Private Sub OnProductBeginEdit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditShopButton.Click
+        If ShopListView.SelectedItems.Count = 1 Then
+            ShopListView.SelectedItems(0).BeginEdit()
         End If
     End Sub
 
-    Private Sub OnUnitKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ProductList.KeyDown
-        If e.KeyCode = Keys.F2 And ProductList.SelectedItems.Count = 1 Then
-            ProductList.SelectedItems(0).BeginEdit()
+    Private Sub OnUnitKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles UnitListView.KeyDown
+        If e.KeyCode = Keys.F2 And UnitListView.SelectedItems.Count = 1 Then
+            UnitListView.SelectedItems(0).BeginEdit()
         End If
     End Sub
 
-    Private Sub OnProductKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CartList.KeyDown
-        If e.KeyCode = Keys.F2 And CartList.SelectedItems.Count = 1 Then
-            CartList.SelectedItems(0).BeginEdit()
+    Private Sub OnProductKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ShopListView.KeyDown
+        If e.KeyCode = Keys.F2 And ShopListView.SelectedItems.Count = 1 Then
+            ShopListView.SelectedItems(0).BeginEdit()
         End If
     End Sub
 
@@ -207,22 +207,22 @@ Partial Public Class ShoppingForm
     ''' Click is handled rather than CheckedChanged, and Checked is tested again. The value goes to
     ''' MainForm at once, before Apply.
     ''' </summary>
-    Private Sub OnModeOneChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CashRadio.Click
-        If CashRadio.Checked Then
+    Private Sub OnModeOneChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoListRadio.Click
+        If NoListRadio.Checked Then
             MainForm.StartupAction = "1"
         End If
         UtilityHelpers.SetPanelEnabled(ApplyButton, True)
     End Sub
 
-    Private Sub OnModeTwoChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CardRadio.Click
-        If CardRadio.Checked Then
+    Private Sub OnModeTwoChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewListRadio.Click
+        If NewListRadio.Checked Then
             MainForm.StartupAction = "2"
         End If
         UtilityHelpers.SetPanelEnabled(ApplyButton, True)
     End Sub
 
-    Private Sub OnModeThreeChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransferRadio.Click
-        If TransferRadio.Checked Then
+    Private Sub OnModeThreeChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LastListRadio.Click
+        If LastListRadio.Checked Then
             MainForm.StartupAction = "3"
         End If
         UtilityHelpers.SetPanelEnabled(ApplyButton, True)
@@ -231,8 +231,8 @@ Partial Public Class ShoppingForm
     ''' <summary>
     ''' The option is stored as the string "1" or "0".
     ''' </summary>
-    Private Sub OnOptionToggled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AgreeCheckBox.Click
-        If AgreeCheckBox.Checked Then
+    Private Sub OnOptionToggled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckInternetBox.Click
+        If CheckInternetBox.Checked Then
             MainForm.ServerSyncEnabled = "1"
         Else
             MainForm.ServerSyncEnabled = "0"
@@ -263,14 +263,14 @@ Partial Public Class ShoppingForm
             secfiltre = Split(premierfiltre(i), ";")
             If secfiltre(0) = RootForm.ShopCode Then
                 MainForm.LicenseServerStatus = secfiltre(1)
-                TotalLabel.Text = MainForm.LicenseServerStatus
+                AvailableVersionValueLabel.Text = MainForm.LicenseServerStatus
             End If
         Next
         ' The note follows the shared AutoSaveEnabled flag, not the reply above.
         If Not AutoSaveEnabled Then
-            NoteLabel.Text = GetLocalizedText("NoInternet")
+            InternetLabel.Text = GetLocalizedText("NoInternet")
         Else
-            NoteLabel.Text = ""
+            InternetLabel.Text = ""
         End If
     End Sub
 
@@ -301,15 +301,15 @@ Partial Public Class ShoppingForm
     Private Sub SyncUnitNames()
         Dim i As Integer
 
-        For i = 0 To ProductList.Items.Count - 1
-            If ProductList.Items(i).Text <> ProductList.Items(i).SubItems(2).Text Then
+        For i = 0 To UnitListView.Items.Count - 1
+            If UnitListView.Items(i).Text <> UnitListView.Items(i).SubItems(2).Text Then
                 For Each CurrentProduct In Products
-                    If CurrentProduct.Description = ProductList.Items(i).SubItems(2).Text Then
-                        CurrentProduct.Description = ProductList.Items(i).Text
+                    If CurrentProduct.Description = UnitListView.Items(i).SubItems(2).Text Then
+                        CurrentProduct.Description = UnitListView.Items(i).Text
                     End If
                 Next
             End If
-            ProductList.Items(i).SubItems(2).Text = ProductList.Items(i).Text
+            UnitListView.Items(i).SubItems(2).Text = UnitListView.Items(i).Text
         Next
     End Sub
 
@@ -344,12 +344,12 @@ Partial Public Class ShoppingForm
         If Not ConfirmAndRemoveItem(CategListView, sLabel, IntCat) Then Exit Sub
         ' The collection is rebuilt from what the list now holds.
         ReadCategoriesFromList()
-        CategoryList.Items.Clear()
-        If Not CartList.FocusedItem Is Nothing Then
-            CartList.FocusedItem.Selected = False
-            CartList.FocusedItem.Focused = False
+        CategOrderListView.Items.Clear()
+        If Not ShopListView.FocusedItem Is Nothing Then
+            ShopListView.FocusedItem.Selected = False
+            ShopListView.FocusedItem.Focused = False
         End If
-        UtilityHelpers.SetPanelEnabled(CategoryActionsPanel, False)
+        UtilityHelpers.SetPanelEnabled(DeleteCategButton, False)
         UtilityHelpers.SetPanelEnabled(ApplyButton, True)
         _hasChanges = True
 
@@ -369,8 +369,8 @@ Partial Public Class ShoppingForm
             CategEnCours.Blue = chosencolor.Color.B
             CategListView.FocusedItem.BackColor = chosencolor.Color
             ListViewHelper.ClearListSelection(CategListView)
-            CategoryList.Items.Clear()
-            ListViewHelper.ClearListSelection(CartList)
+            CategOrderListView.Items.Clear()
+            ListViewHelper.ClearListSelection(ShopListView)
             _hasChanges = True
             SetPanelsEnabled(True)
         End If
@@ -387,7 +387,7 @@ Partial Public Class ShoppingForm
 
         ' Units are keyed by label in a VBA Collection, and a duplicate key throws, so the name is
         ' checked against the list first.
-        If ListViewHelper.ContainsItemText(ProductList, sLabel) Then
+        If ListViewHelper.ContainsItemText(UnitListView, sLabel) Then
             UtilityHelpers.ShowMessage(GetLocalizedText("AutreUnitDejaNom"))
             Exit Sub
         End If
@@ -398,15 +398,15 @@ Partial Public Class ShoppingForm
         Unit.Label = sLabel
         Unit.Alpha = UnitCounter
         Units.Add(Unit, Unit.Label)
-        ProductList.BeginUpdate()
+        UnitListView.BeginUpdate()
         ' Column layout: text is the label, SubItems(1) the Alpha number, SubItems(2) the
         ' last-synced label that SyncUnitNames compares against.
         NewListViewItem = New ListViewItem(Unit.Label)
         NewListViewItem.SubItems.Add(CStr(Unit.Alpha))
         NewListViewItem.SubItems.Add(Unit.Label)
         NewListViewItem.Tag = Unit
-        ProductList.Items.Add(NewListViewItem)
-        ProductList.EndUpdate()
+        UnitListView.Items.Add(NewListViewItem)
+        UnitListView.EndUpdate()
         _hasChanges = True
 
     End Sub
@@ -449,7 +449,7 @@ Partial Public Class ShoppingForm
         CategListView.Items.Add(NewListViewItem)
         CategListView.EndUpdate()
         ' Clear removes the columns as well as the items, unlike Items.Clear used elsewhere.
-        CategoryList.Clear()
+        CategOrderListView.Clear()
         _hasChanges = True
         SetPanelsEnabled(True)
 
@@ -458,13 +458,13 @@ Partial Public Class ShoppingForm
     Private Sub DeleteUnit()
         Dim iIntCat As Integer
         Dim sLabel As String
-        If ProductList.SelectedItems.Count = 0 Then Exit Sub
+        If UnitListView.SelectedItems.Count = 0 Then Exit Sub
 
-        sLabel = ProductList.FocusedItem.Text
-        iIntCat = ProductList.FocusedItem.Index
+        sLabel = UnitListView.FocusedItem.Text
+        iIntCat = UnitListView.FocusedItem.Index
 
         For Each CurrentProduct In Products
-            If CurrentProduct.Description = ProductList.FocusedItem.SubItems(2).Text Then
+            If CurrentProduct.Description = UnitListView.FocusedItem.SubItems(2).Text Then
                 Dim mess As String
                 mess = GetLocalizedText("UnitUtilisee")
                 mess &= vbCrLf & GetLocalizedText("SuppPasPossible")
@@ -473,8 +473,8 @@ Partial Public Class ShoppingForm
             End If
         Next
 
-        ListViewHelper.ClearListSelection(ProductList)
-        If Not ConfirmAndRemoveItem(ProductList, sLabel, iIntCat) Then Exit Sub
+        ListViewHelper.ClearListSelection(UnitListView)
+        If Not ConfirmAndRemoveItem(UnitListView, sLabel, iIntCat) Then Exit Sub
         ReadUnitsFromList()
 
         UtilityHelpers.SetPanelEnabled(DeleteUnitButton, False)
@@ -487,31 +487,31 @@ Partial Public Class ShoppingForm
         DeleteCategory()
     End Sub
 
-    Private Sub OnCategoryEditClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddMenuItem.Click
+    Private Sub OnCategoryEditClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles EditCategMenuItem.Click
         If CategListView.SelectedItems.Count = 1 Then
             CategListView.SelectedItems(0).BeginEdit()
         End If
     End Sub
 
-    Private Sub OnChangeColorClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles EditMenuItem.Click
+    Private Sub OnChangeColorClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CategColorMenuItem.Click
         ChangeCategoryColor()
     End Sub
 
-    Private Sub OnAddCategoryClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveMenuItem.Click
+    Private Sub OnAddCategoryClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewCategMenuItem.Click
         AddCategory()
     End Sub
 
-    Private Sub OnDeleteUnitClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearMenuItem.Click
+    Private Sub OnDeleteUnitClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteUnitMenuItem.Click
         DeleteUnit()
     End Sub
 
-    Private Sub OnUnitEditClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintMenuItem.Click
-        If ProductList.SelectedItems.Count = 1 Then
-            ProductList.SelectedItems(0).BeginEdit()
+    Private Sub OnUnitEditClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles EditUnitMenuItem.Click
+        If UnitListView.SelectedItems.Count = 1 Then
+            UnitListView.SelectedItems(0).BeginEdit()
         End If
     End Sub
 
-    Private Sub OnAddUnitClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitMenuItem.Click
+    Private Sub OnAddUnitClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewUnitMenuItem.Click
         AddUnit()
     End Sub
 End Class

@@ -12,84 +12,84 @@ Partial Public Class ShoppingForm
         Me.OptionsTabs = New System.Windows.Forms.TabControl
         Me.CategTab = New System.Windows.Forms.TabPage
         Me.NewCategButton = New DevComponents.DotNetBar.PanelEx
-        Me.CategoryActionsPanel = New DevComponents.DotNetBar.PanelEx
+        Me.DeleteCategButton = New DevComponents.DotNetBar.PanelEx
         Me.CategListView = New System.Windows.Forms.ListView
         Me.CategNameHeader = New System.Windows.Forms.ColumnHeader
-        Me.ItemContextMenu = New System.Windows.Forms.ContextMenu
+        Me.CategContextMenu = New System.Windows.Forms.ContextMenu
         Me.DeleteCategMenuItem = New System.Windows.Forms.MenuItem
-        Me.AddMenuItem = New System.Windows.Forms.MenuItem
-        Me.EditMenuItem = New System.Windows.Forms.MenuItem
-        Me.SaveMenuItem = New System.Windows.Forms.MenuItem
-        Me.ToolbarPanel = New DevComponents.DotNetBar.PanelEx
-        Me.ButtonPanel = New DevComponents.DotNetBar.PanelEx
+        Me.EditCategMenuItem = New System.Windows.Forms.MenuItem
+        Me.CategColorMenuItem = New System.Windows.Forms.MenuItem
+        Me.NewCategMenuItem = New System.Windows.Forms.MenuItem
+        Me.EditCategButton = New DevComponents.DotNetBar.PanelEx
+        Me.CategColorButton = New DevComponents.DotNetBar.PanelEx
         Me.UnitTab = New System.Windows.Forms.TabPage
         Me.NewUnitButton = New DevComponents.DotNetBar.PanelEx
         Me.DeleteUnitButton = New DevComponents.DotNetBar.PanelEx
-        Me.ProductList = New System.Windows.Forms.ListView
+        Me.UnitListView = New System.Windows.Forms.ListView
         Me.UnitNameHeader = New System.Windows.Forms.ColumnHeader
-        Me.CartContextMenu = New System.Windows.Forms.ContextMenu
-        Me.ClearMenuItem = New System.Windows.Forms.MenuItem
-        Me.PrintMenuItem = New System.Windows.Forms.MenuItem
-        Me.ExitMenuItem = New System.Windows.Forms.MenuItem
+        Me.UnitContextMenu = New System.Windows.Forms.ContextMenu
+        Me.DeleteUnitMenuItem = New System.Windows.Forms.MenuItem
+        Me.EditUnitMenuItem = New System.Windows.Forms.MenuItem
+        Me.NewUnitMenuItem = New System.Windows.Forms.MenuItem
         Me.EditUnitButton = New DevComponents.DotNetBar.PanelEx
         Me.FilesTab = New System.Windows.Forms.TabPage
         Me.Panel23 = New DevComponents.DotNetBar.PanelEx
-        Me.SearchPanel = New DevComponents.DotNetBar.PanelEx
-        Me.FilterPanel = New DevComponents.DotNetBar.PanelEx
-        Me.TitleLabel = New System.Windows.Forms.Label
+        Me.SyncFolderButton = New DevComponents.DotNetBar.PanelEx
+        Me.SaveFolderButton = New DevComponents.DotNetBar.PanelEx
+        Me.SyncFolderLabel = New System.Windows.Forms.Label
         Me.FolderPathBox = New System.Windows.Forms.TextBox
         Me.SaveFolderLabel = New System.Windows.Forms.Label
         Me.ColorOkButton = New DevComponents.DotNetBar.PanelEx
         Me.ColorCancelButton = New DevComponents.DotNetBar.PanelEx
         Me.ColorPickerPanel = New DevComponents.DotNetBar.PanelEx
-        Me.SearchBox = New System.Windows.Forms.TextBox
+        Me.SaveFolderTextBox = New System.Windows.Forms.TextBox
         Me.ShopTab = New System.Windows.Forms.TabPage
         Me.MoveDownButton = New DevComponents.DotNetBar.PanelEx
         Me.MoveUpButton = New DevComponents.DotNetBar.PanelEx
-        Me.CategoryList = New System.Windows.Forms.ListView
+        Me.CategOrderListView = New System.Windows.Forms.ListView
         Me.CategOrderHeader = New System.Windows.Forms.ColumnHeader
-        Me.CartPanel = New DevComponents.DotNetBar.PanelEx
-        Me.CheckoutPanel = New DevComponents.DotNetBar.PanelEx
-        Me.CartList = New System.Windows.Forms.ListView
+        Me.NewShopButton = New DevComponents.DotNetBar.PanelEx
+        Me.DeleteShopButton = New DevComponents.DotNetBar.PanelEx
+        Me.ShopListView = New System.Windows.Forms.ListView
         Me.ShopNameHeader = New System.Windows.Forms.ColumnHeader
-        Me.PaymentPanel = New DevComponents.DotNetBar.PanelEx
-        Me.DetailsTab = New System.Windows.Forms.TabPage
-        Me.NotePanel = New DevComponents.DotNetBar.PanelEx
-        Me.NoteLabel = New System.Windows.Forms.Label
+        Me.EditShopButton = New DevComponents.DotNetBar.PanelEx
+        Me.MiscTab = New System.Windows.Forms.TabPage
+        Me.InternetPanel = New DevComponents.DotNetBar.PanelEx
+        Me.InternetLabel = New System.Windows.Forms.Label
         Me.CheckInternetButton = New DevComponents.DotNetBar.PanelEx
-        Me.PriceLabel = New System.Windows.Forms.Label
-        Me.AgreeCheckBox = New System.Windows.Forms.CheckBox
-        Me.GiftPanel = New DevComponents.DotNetBar.PanelEx
-        Me.CouponPanel = New DevComponents.DotNetBar.PanelEx
-        Me.RewardsPanel = New DevComponents.DotNetBar.PanelEx
-        Me.QuantityLabel = New System.Windows.Forms.Label
-        Me.TotalLabel = New System.Windows.Forms.Label
-        Me.DescriptionLabel = New System.Windows.Forms.Label
-        Me.StatusPanel = New DevComponents.DotNetBar.PanelEx
-        Me.SubtotalLabel = New System.Windows.Forms.Label
-        Me.CashRadio = New System.Windows.Forms.RadioButton
-        Me.CardRadio = New System.Windows.Forms.RadioButton
-        Me.TransferRadio = New System.Windows.Forms.RadioButton
-        Me.PricePanel = New DevComponents.DotNetBar.PanelEx
-        Me.DiscountPanel = New DevComponents.DotNetBar.PanelEx
-        Me.TaxPanel = New DevComponents.DotNetBar.PanelEx
+        Me.UsedVersionLabel = New System.Windows.Forms.Label
+        Me.CheckInternetBox = New System.Windows.Forms.CheckBox
+        Me.Panel4 = New DevComponents.DotNetBar.PanelEx
+        Me.Panel7 = New DevComponents.DotNetBar.PanelEx
+        Me.Panel8 = New DevComponents.DotNetBar.PanelEx
+        Me.AvailableVersionLabel = New System.Windows.Forms.Label
+        Me.AvailableVersionValueLabel = New System.Windows.Forms.Label
+        Me.UsedVersionValueLabel = New System.Windows.Forms.Label
+        Me.StartupPanel = New DevComponents.DotNetBar.PanelEx
+        Me.OpenLabel = New System.Windows.Forms.Label
+        Me.NoListRadio = New System.Windows.Forms.RadioButton
+        Me.NewListRadio = New System.Windows.Forms.RadioButton
+        Me.LastListRadio = New System.Windows.Forms.RadioButton
+        Me.Panel5 = New DevComponents.DotNetBar.PanelEx
+        Me.Panel6 = New DevComponents.DotNetBar.PanelEx
+        Me.Panel10 = New DevComponents.DotNetBar.PanelEx
         Me.FirstPanel = New DevComponents.DotNetBar.PanelEx
         Me.StatusBarPanel = New DevComponents.DotNetBar.PanelEx
         Me.OkButton = New DevComponents.DotNetBar.PanelEx
         Me.ArticleSplitter = New System.Windows.Forms.Splitter
         Me.CancelButton = New DevComponents.DotNetBar.PanelEx
         Me.ApplyButton = New DevComponents.DotNetBar.PanelEx
-        Me.ThemeColorDialog = New System.Windows.Forms.ColorDialog
-        Me.ExportFolderDialog = New System.Windows.Forms.FolderBrowserDialog
+        Me.ColorDialog = New System.Windows.Forms.ColorDialog
+        Me.FolderBrowserDialog = New System.Windows.Forms.FolderBrowserDialog
         Me.OptionsTabs.SuspendLayout()
         Me.CategTab.SuspendLayout()
         Me.UnitTab.SuspendLayout()
         Me.FilesTab.SuspendLayout()
         Me.Panel23.SuspendLayout()
         Me.ShopTab.SuspendLayout()
-        Me.DetailsTab.SuspendLayout()
-        Me.NotePanel.SuspendLayout()
-        Me.StatusPanel.SuspendLayout()
+        Me.MiscTab.SuspendLayout()
+        Me.InternetPanel.SuspendLayout()
+        Me.StartupPanel.SuspendLayout()
         Me.FirstPanel.SuspendLayout()
         Me.SuspendLayout()
         'OptionsTabs
@@ -98,7 +98,7 @@ Partial Public Class ShoppingForm
         Me.OptionsTabs.Controls.Add(Me.UnitTab)
         Me.OptionsTabs.Controls.Add(Me.FilesTab)
         Me.OptionsTabs.Controls.Add(Me.ShopTab)
-        Me.OptionsTabs.Controls.Add(Me.DetailsTab)
+        Me.OptionsTabs.Controls.Add(Me.MiscTab)
         Me.OptionsTabs.Dock = System.Windows.Forms.DockStyle.Top
         Me.OptionsTabs.ItemSize = New System.Drawing.Size(62, 21)
         Me.OptionsTabs.Location = New System.Drawing.Point(0, 0)
@@ -109,10 +109,10 @@ Partial Public Class ShoppingForm
         'CategTab
         Me.CategTab.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CategTab.Controls.Add(Me.NewCategButton)
-        Me.CategTab.Controls.Add(Me.CategoryActionsPanel)
+        Me.CategTab.Controls.Add(Me.DeleteCategButton)
         Me.CategTab.Controls.Add(Me.CategListView)
-        Me.CategTab.Controls.Add(Me.ToolbarPanel)
-        Me.CategTab.Controls.Add(Me.ButtonPanel)
+        Me.CategTab.Controls.Add(Me.EditCategButton)
+        Me.CategTab.Controls.Add(Me.CategColorButton)
         Me.CategTab.Location = New System.Drawing.Point(4, 25)
         Me.CategTab.Name = "TabCateg"
         Me.CategTab.Size = New System.Drawing.Size(394, 307)
@@ -139,34 +139,34 @@ Partial Public Class ShoppingForm
         Me.NewCategButton.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
         Me.NewCategButton.StyleMouseOver.GradientAngle = 90
         Me.NewCategButton.TabIndex = 8
-        'CategoryActionsPanel
-        Me.CategoryActionsPanel.Enabled = False
-        Me.CategoryActionsPanel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.CategoryActionsPanel.Location = New System.Drawing.Point(290, 14)
-        Me.CategoryActionsPanel.Name = "BtSuppCateg"
-        Me.CategoryActionsPanel.Size = New System.Drawing.Size(88, 24)
-        Me.CategoryActionsPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.CategoryActionsPanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
-        Me.CategoryActionsPanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.CategoryActionsPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.CategoryActionsPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
-        Me.CategoryActionsPanel.Style.ForeColor.Color = System.Drawing.Color.Gray
-        Me.CategoryActionsPanel.Style.GradientAngle = 90
-        Me.CategoryActionsPanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
-        Me.CategoryActionsPanel.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
-        Me.CategoryActionsPanel.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
-        Me.CategoryActionsPanel.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
-        Me.CategoryActionsPanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
-        Me.CategoryActionsPanel.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
-        Me.CategoryActionsPanel.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.CategoryActionsPanel.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
-        Me.CategoryActionsPanel.StyleMouseOver.GradientAngle = 90
-        Me.CategoryActionsPanel.TabIndex = 6
+        'DeleteCategButton
+        Me.DeleteCategButton.Enabled = False
+        Me.DeleteCategButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
+        Me.DeleteCategButton.Location = New System.Drawing.Point(290, 14)
+        Me.DeleteCategButton.Name = "BtSuppCateg"
+        Me.DeleteCategButton.Size = New System.Drawing.Size(88, 24)
+        Me.DeleteCategButton.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.DeleteCategButton.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
+        Me.DeleteCategButton.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.DeleteCategButton.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.DeleteCategButton.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.DeleteCategButton.Style.ForeColor.Color = System.Drawing.Color.Gray
+        Me.DeleteCategButton.Style.GradientAngle = 90
+        Me.DeleteCategButton.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
+        Me.DeleteCategButton.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
+        Me.DeleteCategButton.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
+        Me.DeleteCategButton.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
+        Me.DeleteCategButton.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
+        Me.DeleteCategButton.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
+        Me.DeleteCategButton.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.DeleteCategButton.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
+        Me.DeleteCategButton.StyleMouseOver.GradientAngle = 90
+        Me.DeleteCategButton.TabIndex = 6
         'CategListView
         Me.CategListView.BackColor = System.Drawing.SystemColors.Window
         Me.CategListView.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CategListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.CategNameHeader})
-        Me.CategListView.ContextMenu = Me.ItemContextMenu
+        Me.CategListView.ContextMenu = Me.CategContextMenu
         Me.CategListView.FullRowSelect = True
         Me.CategListView.GridLines = True
         Me.CategListView.HideSelection = False
@@ -180,73 +180,73 @@ Partial Public Class ShoppingForm
         Me.CategListView.View = System.Windows.Forms.View.Details
         'CategNameHeader
         Me.CategNameHeader.Width = 280
-        'ItemContextMenu
-        Me.ItemContextMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.DeleteCategMenuItem, Me.AddMenuItem, Me.EditMenuItem, Me.SaveMenuItem})
+        'CategContextMenu
+        Me.CategContextMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.DeleteCategMenuItem, Me.EditCategMenuItem, Me.CategColorMenuItem, Me.NewCategMenuItem})
         'DeleteCategMenuItem
         Me.DeleteCategMenuItem.Index = 0
         Me.DeleteCategMenuItem.Shortcut = System.Windows.Forms.Shortcut.Del
         Me.DeleteCategMenuItem.Text = "Supprimer"
-        'AddMenuItem
-        Me.AddMenuItem.Index = 1
-        Me.AddMenuItem.Shortcut = System.Windows.Forms.Shortcut.F2
-        Me.AddMenuItem.Text = "Modifier"
-        'EditMenuItem
-        Me.EditMenuItem.Index = 2
-        Me.EditMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlL
-        Me.EditMenuItem.Text = "Couleur"
-        'SaveMenuItem
-        Me.SaveMenuItem.Index = 3
-        Me.SaveMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlN
-        Me.SaveMenuItem.Text = "Nouveau"
-        'ToolbarPanel
-        Me.ToolbarPanel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.ToolbarPanel.Location = New System.Drawing.Point(290, 54)
-        Me.ToolbarPanel.Name = "BtEditCateg"
-        Me.ToolbarPanel.Size = New System.Drawing.Size(88, 24)
-        Me.ToolbarPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.ToolbarPanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
-        Me.ToolbarPanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.ToolbarPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.ToolbarPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
-        Me.ToolbarPanel.Style.ForeColor.Color = System.Drawing.Color.Gray
-        Me.ToolbarPanel.Style.GradientAngle = 90
-        Me.ToolbarPanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
-        Me.ToolbarPanel.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
-        Me.ToolbarPanel.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
-        Me.ToolbarPanel.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
-        Me.ToolbarPanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
-        Me.ToolbarPanel.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
-        Me.ToolbarPanel.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.ToolbarPanel.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
-        Me.ToolbarPanel.StyleMouseOver.GradientAngle = 90
-        Me.ToolbarPanel.TabIndex = 6
-        'ButtonPanel
-        Me.ButtonPanel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.ButtonPanel.Location = New System.Drawing.Point(290, 94)
-        Me.ButtonPanel.Name = "BtCouleurCateg"
-        Me.ButtonPanel.Size = New System.Drawing.Size(88, 24)
-        Me.ButtonPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.ButtonPanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
-        Me.ButtonPanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.ButtonPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.ButtonPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
-        Me.ButtonPanel.Style.ForeColor.Color = System.Drawing.Color.Gray
-        Me.ButtonPanel.Style.GradientAngle = 90
-        Me.ButtonPanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
-        Me.ButtonPanel.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
-        Me.ButtonPanel.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
-        Me.ButtonPanel.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
-        Me.ButtonPanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
-        Me.ButtonPanel.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
-        Me.ButtonPanel.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.ButtonPanel.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
-        Me.ButtonPanel.StyleMouseOver.GradientAngle = 90
-        Me.ButtonPanel.TabIndex = 6
+        'EditCategMenuItem
+        Me.EditCategMenuItem.Index = 1
+        Me.EditCategMenuItem.Shortcut = System.Windows.Forms.Shortcut.F2
+        Me.EditCategMenuItem.Text = "Modifier"
+        'CategColorMenuItem
+        Me.CategColorMenuItem.Index = 2
+        Me.CategColorMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlL
+        Me.CategColorMenuItem.Text = "Couleur"
+        'NewCategMenuItem
+        Me.NewCategMenuItem.Index = 3
+        Me.NewCategMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlN
+        Me.NewCategMenuItem.Text = "Nouveau"
+        'EditCategButton
+        Me.EditCategButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
+        Me.EditCategButton.Location = New System.Drawing.Point(290, 54)
+        Me.EditCategButton.Name = "BtEditCateg"
+        Me.EditCategButton.Size = New System.Drawing.Size(88, 24)
+        Me.EditCategButton.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.EditCategButton.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
+        Me.EditCategButton.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.EditCategButton.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.EditCategButton.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.EditCategButton.Style.ForeColor.Color = System.Drawing.Color.Gray
+        Me.EditCategButton.Style.GradientAngle = 90
+        Me.EditCategButton.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
+        Me.EditCategButton.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
+        Me.EditCategButton.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
+        Me.EditCategButton.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
+        Me.EditCategButton.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
+        Me.EditCategButton.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
+        Me.EditCategButton.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.EditCategButton.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
+        Me.EditCategButton.StyleMouseOver.GradientAngle = 90
+        Me.EditCategButton.TabIndex = 6
+        'CategColorButton
+        Me.CategColorButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
+        Me.CategColorButton.Location = New System.Drawing.Point(290, 94)
+        Me.CategColorButton.Name = "BtCouleurCateg"
+        Me.CategColorButton.Size = New System.Drawing.Size(88, 24)
+        Me.CategColorButton.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.CategColorButton.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
+        Me.CategColorButton.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.CategColorButton.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.CategColorButton.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.CategColorButton.Style.ForeColor.Color = System.Drawing.Color.Gray
+        Me.CategColorButton.Style.GradientAngle = 90
+        Me.CategColorButton.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
+        Me.CategColorButton.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
+        Me.CategColorButton.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
+        Me.CategColorButton.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
+        Me.CategColorButton.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
+        Me.CategColorButton.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
+        Me.CategColorButton.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.CategColorButton.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
+        Me.CategColorButton.StyleMouseOver.GradientAngle = 90
+        Me.CategColorButton.TabIndex = 6
         'UnitTab
         Me.UnitTab.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.UnitTab.Controls.Add(Me.NewUnitButton)
         Me.UnitTab.Controls.Add(Me.DeleteUnitButton)
-        Me.UnitTab.Controls.Add(Me.ProductList)
+        Me.UnitTab.Controls.Add(Me.UnitListView)
         Me.UnitTab.Controls.Add(Me.EditUnitButton)
         Me.UnitTab.Location = New System.Drawing.Point(4, 25)
         Me.UnitTab.Name = "TabUnite"
@@ -297,38 +297,38 @@ Partial Public Class ShoppingForm
         Me.DeleteUnitButton.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
         Me.DeleteUnitButton.StyleMouseOver.GradientAngle = 90
         Me.DeleteUnitButton.TabIndex = 9
-        'ProductList
-        Me.ProductList.BackColor = System.Drawing.SystemColors.Window
-        Me.ProductList.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ProductList.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.UnitNameHeader})
-        Me.ProductList.ContextMenu = Me.CartContextMenu
-        Me.ProductList.FullRowSelect = True
-        Me.ProductList.GridLines = True
-        Me.ProductList.HideSelection = False
-        Me.ProductList.LabelEdit = True
-        Me.ProductList.Location = New System.Drawing.Point(0, 0)
-        Me.ProductList.MultiSelect = False
-        Me.ProductList.Name = "LvEditUnite"
-        Me.ProductList.Size = New System.Drawing.Size(280, 305)
-        Me.ProductList.Sorting = System.Windows.Forms.SortOrder.Ascending
-        Me.ProductList.TabIndex = 2
-        Me.ProductList.View = System.Windows.Forms.View.Details
+        'UnitListView
+        Me.UnitListView.BackColor = System.Drawing.SystemColors.Window
+        Me.UnitListView.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.UnitListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.UnitNameHeader})
+        Me.UnitListView.ContextMenu = Me.UnitContextMenu
+        Me.UnitListView.FullRowSelect = True
+        Me.UnitListView.GridLines = True
+        Me.UnitListView.HideSelection = False
+        Me.UnitListView.LabelEdit = True
+        Me.UnitListView.Location = New System.Drawing.Point(0, 0)
+        Me.UnitListView.MultiSelect = False
+        Me.UnitListView.Name = "LvEditUnite"
+        Me.UnitListView.Size = New System.Drawing.Size(280, 305)
+        Me.UnitListView.Sorting = System.Windows.Forms.SortOrder.Ascending
+        Me.UnitListView.TabIndex = 2
+        Me.UnitListView.View = System.Windows.Forms.View.Details
         'UnitNameHeader
         Me.UnitNameHeader.Width = 280
-        'CartContextMenu
-        Me.CartContextMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.ClearMenuItem, Me.PrintMenuItem, Me.ExitMenuItem})
-        'ClearMenuItem
-        Me.ClearMenuItem.Index = 0
-        Me.ClearMenuItem.Shortcut = System.Windows.Forms.Shortcut.Del
-        Me.ClearMenuItem.Text = "Supprimer"
-        'PrintMenuItem
-        Me.PrintMenuItem.Index = 1
-        Me.PrintMenuItem.Shortcut = System.Windows.Forms.Shortcut.F2
-        Me.PrintMenuItem.Text = "Modifier"
-        'ExitMenuItem
-        Me.ExitMenuItem.Index = 2
-        Me.ExitMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlN
-        Me.ExitMenuItem.Text = "Nouveau"
+        'UnitContextMenu
+        Me.UnitContextMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.DeleteUnitMenuItem, Me.EditUnitMenuItem, Me.NewUnitMenuItem})
+        'DeleteUnitMenuItem
+        Me.DeleteUnitMenuItem.Index = 0
+        Me.DeleteUnitMenuItem.Shortcut = System.Windows.Forms.Shortcut.Del
+        Me.DeleteUnitMenuItem.Text = "Supprimer"
+        'EditUnitMenuItem
+        Me.EditUnitMenuItem.Index = 1
+        Me.EditUnitMenuItem.Shortcut = System.Windows.Forms.Shortcut.F2
+        Me.EditUnitMenuItem.Text = "Modifier"
+        'NewUnitMenuItem
+        Me.NewUnitMenuItem.Index = 2
+        Me.NewUnitMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlN
+        Me.NewUnitMenuItem.Text = "Nouveau"
         'EditUnitButton
         Me.EditUnitButton.Enabled = False
         Me.EditUnitButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
@@ -360,15 +360,15 @@ Partial Public Class ShoppingForm
         Me.FilesTab.Size = New System.Drawing.Size(394, 307)
         Me.FilesTab.TabIndex = 3
         'Panel23
-        Me.Panel23.Controls.Add(Me.SearchPanel)
-        Me.Panel23.Controls.Add(Me.FilterPanel)
-        Me.Panel23.Controls.Add(Me.TitleLabel)
+        Me.Panel23.Controls.Add(Me.SyncFolderButton)
+        Me.Panel23.Controls.Add(Me.SaveFolderButton)
+        Me.Panel23.Controls.Add(Me.SyncFolderLabel)
         Me.Panel23.Controls.Add(Me.FolderPathBox)
         Me.Panel23.Controls.Add(Me.SaveFolderLabel)
         Me.Panel23.Controls.Add(Me.ColorOkButton)
         Me.Panel23.Controls.Add(Me.ColorCancelButton)
         Me.Panel23.Controls.Add(Me.ColorPickerPanel)
-        Me.Panel23.Controls.Add(Me.SearchBox)
+        Me.Panel23.Controls.Add(Me.SaveFolderTextBox)
         Me.Panel23.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Panel23.Location = New System.Drawing.Point(0, 0)
         Me.Panel23.Name = "PanelEx23"
@@ -383,58 +383,58 @@ Partial Public Class ShoppingForm
         Me.Panel23.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
         Me.Panel23.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
         Me.Panel23.TabIndex = 22
-        'SearchPanel
-        Me.SearchPanel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SearchPanel.Location = New System.Drawing.Point(352, 176)
-        Me.SearchPanel.Name = "BtRepSync"
-        Me.SearchPanel.Size = New System.Drawing.Size(32, 20)
-        Me.SearchPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.SearchPanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
-        Me.SearchPanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.SearchPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.SearchPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
-        Me.SearchPanel.Style.ForeColor.Color = System.Drawing.Color.Black
-        Me.SearchPanel.Style.GradientAngle = 90
-        Me.SearchPanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
-        Me.SearchPanel.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
-        Me.SearchPanel.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
-        Me.SearchPanel.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
-        Me.SearchPanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
-        Me.SearchPanel.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
-        Me.SearchPanel.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.SearchPanel.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
-        Me.SearchPanel.StyleMouseOver.GradientAngle = 90
-        Me.SearchPanel.TabIndex = 30
-        Me.SearchPanel.Text = "..."
-        'FilterPanel
-        Me.FilterPanel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FilterPanel.Location = New System.Drawing.Point(352, 72)
-        Me.FilterPanel.Name = "BtRepFich"
-        Me.FilterPanel.Size = New System.Drawing.Size(32, 20)
-        Me.FilterPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.FilterPanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
-        Me.FilterPanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.FilterPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.FilterPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
-        Me.FilterPanel.Style.ForeColor.Color = System.Drawing.Color.Black
-        Me.FilterPanel.Style.GradientAngle = 90
-        Me.FilterPanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
-        Me.FilterPanel.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
-        Me.FilterPanel.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
-        Me.FilterPanel.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
-        Me.FilterPanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
-        Me.FilterPanel.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
-        Me.FilterPanel.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.FilterPanel.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
-        Me.FilterPanel.StyleMouseOver.GradientAngle = 90
-        Me.FilterPanel.TabIndex = 29
-        Me.FilterPanel.Text = "..."
-        'TitleLabel
-        Me.TitleLabel.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.TitleLabel.Location = New System.Drawing.Point(8, 152)
-        Me.TitleLabel.Name = "lRepSync"
-        Me.TitleLabel.Size = New System.Drawing.Size(320, 16)
-        Me.TitleLabel.TabIndex = 28
+        'SyncFolderButton
+        Me.SyncFolderButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SyncFolderButton.Location = New System.Drawing.Point(352, 176)
+        Me.SyncFolderButton.Name = "BtRepSync"
+        Me.SyncFolderButton.Size = New System.Drawing.Size(32, 20)
+        Me.SyncFolderButton.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.SyncFolderButton.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
+        Me.SyncFolderButton.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.SyncFolderButton.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.SyncFolderButton.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.SyncFolderButton.Style.ForeColor.Color = System.Drawing.Color.Black
+        Me.SyncFolderButton.Style.GradientAngle = 90
+        Me.SyncFolderButton.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
+        Me.SyncFolderButton.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
+        Me.SyncFolderButton.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
+        Me.SyncFolderButton.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
+        Me.SyncFolderButton.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
+        Me.SyncFolderButton.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
+        Me.SyncFolderButton.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.SyncFolderButton.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
+        Me.SyncFolderButton.StyleMouseOver.GradientAngle = 90
+        Me.SyncFolderButton.TabIndex = 30
+        Me.SyncFolderButton.Text = "..."
+        'SaveFolderButton
+        Me.SaveFolderButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SaveFolderButton.Location = New System.Drawing.Point(352, 72)
+        Me.SaveFolderButton.Name = "BtRepFich"
+        Me.SaveFolderButton.Size = New System.Drawing.Size(32, 20)
+        Me.SaveFolderButton.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.SaveFolderButton.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
+        Me.SaveFolderButton.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.SaveFolderButton.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.SaveFolderButton.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.SaveFolderButton.Style.ForeColor.Color = System.Drawing.Color.Black
+        Me.SaveFolderButton.Style.GradientAngle = 90
+        Me.SaveFolderButton.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
+        Me.SaveFolderButton.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
+        Me.SaveFolderButton.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
+        Me.SaveFolderButton.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
+        Me.SaveFolderButton.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
+        Me.SaveFolderButton.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
+        Me.SaveFolderButton.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.SaveFolderButton.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
+        Me.SaveFolderButton.StyleMouseOver.GradientAngle = 90
+        Me.SaveFolderButton.TabIndex = 29
+        Me.SaveFolderButton.Text = "..."
+        'SyncFolderLabel
+        Me.SyncFolderLabel.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.SyncFolderLabel.Location = New System.Drawing.Point(8, 152)
+        Me.SyncFolderLabel.Name = "lRepSync"
+        Me.SyncFolderLabel.Size = New System.Drawing.Size(320, 16)
+        Me.SyncFolderLabel.TabIndex = 28
         'FolderPathBox
         Me.FolderPathBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.FolderPathBox.Location = New System.Drawing.Point(8, 176)
@@ -520,22 +520,22 @@ Partial Public Class ShoppingForm
         Me.ColorPickerPanel.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
         Me.ColorPickerPanel.StyleMouseOver.GradientAngle = 90
         Me.ColorPickerPanel.TabIndex = 17
-        'SearchBox
-        Me.SearchBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SearchBox.Location = New System.Drawing.Point(8, 72)
-        Me.SearchBox.Name = "TxtRepertoireSauv"
-        Me.SearchBox.Size = New System.Drawing.Size(336, 20)
-        Me.SearchBox.TabIndex = 12
-        Me.SearchBox.Text = ""
+        'SaveFolderTextBox
+        Me.SaveFolderTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SaveFolderTextBox.Location = New System.Drawing.Point(8, 72)
+        Me.SaveFolderTextBox.Name = "TxtRepertoireSauv"
+        Me.SaveFolderTextBox.Size = New System.Drawing.Size(336, 20)
+        Me.SaveFolderTextBox.TabIndex = 12
+        Me.SaveFolderTextBox.Text = ""
         'ShopTab
         Me.ShopTab.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ShopTab.Controls.Add(Me.MoveDownButton)
         Me.ShopTab.Controls.Add(Me.MoveUpButton)
-        Me.ShopTab.Controls.Add(Me.CategoryList)
-        Me.ShopTab.Controls.Add(Me.CartPanel)
-        Me.ShopTab.Controls.Add(Me.CheckoutPanel)
-        Me.ShopTab.Controls.Add(Me.CartList)
-        Me.ShopTab.Controls.Add(Me.PaymentPanel)
+        Me.ShopTab.Controls.Add(Me.CategOrderListView)
+        Me.ShopTab.Controls.Add(Me.NewShopButton)
+        Me.ShopTab.Controls.Add(Me.DeleteShopButton)
+        Me.ShopTab.Controls.Add(Me.ShopListView)
+        Me.ShopTab.Controls.Add(Me.EditShopButton)
         Me.ShopTab.Location = New System.Drawing.Point(4, 25)
         Me.ShopTab.Name = "TabMagas"
         Me.ShopTab.Size = New System.Drawing.Size(394, 307)
@@ -586,146 +586,146 @@ Partial Public Class ShoppingForm
         Me.MoveUpButton.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
         Me.MoveUpButton.StyleMouseOver.GradientAngle = 90
         Me.MoveUpButton.TabIndex = 23
-        'CategoryList
-        Me.CategoryList.BackColor = System.Drawing.SystemColors.Window
-        Me.CategoryList.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CategoryList.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.CategOrderHeader})
-        Me.CategoryList.FullRowSelect = True
-        Me.CategoryList.GridLines = True
-        Me.CategoryList.HideSelection = False
-        Me.CategoryList.Location = New System.Drawing.Point(145, 0)
-        Me.CategoryList.MultiSelect = False
-        Me.CategoryList.Name = "LVOrdreCateg"
-        Me.CategoryList.Size = New System.Drawing.Size(135, 305)
-        Me.CategoryList.TabIndex = 22
-        Me.CategoryList.View = System.Windows.Forms.View.Details
+        'CategOrderListView
+        Me.CategOrderListView.BackColor = System.Drawing.SystemColors.Window
+        Me.CategOrderListView.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CategOrderListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.CategOrderHeader})
+        Me.CategOrderListView.FullRowSelect = True
+        Me.CategOrderListView.GridLines = True
+        Me.CategOrderListView.HideSelection = False
+        Me.CategOrderListView.Location = New System.Drawing.Point(145, 0)
+        Me.CategOrderListView.MultiSelect = False
+        Me.CategOrderListView.Name = "LVOrdreCateg"
+        Me.CategOrderListView.Size = New System.Drawing.Size(135, 305)
+        Me.CategOrderListView.TabIndex = 22
+        Me.CategOrderListView.View = System.Windows.Forms.View.Details
         'CategOrderHeader
         Me.CategOrderHeader.Width = 135
-        'CartPanel
-        Me.CartPanel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.CartPanel.Location = New System.Drawing.Point(290, 144)
-        Me.CartPanel.Name = "BtNouvMagas"
-        Me.CartPanel.Size = New System.Drawing.Size(88, 24)
-        Me.CartPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.CartPanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
-        Me.CartPanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.CartPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.CartPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
-        Me.CartPanel.Style.ForeColor.Color = System.Drawing.Color.Black
-        Me.CartPanel.Style.GradientAngle = 90
-        Me.CartPanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
-        Me.CartPanel.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
-        Me.CartPanel.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
-        Me.CartPanel.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
-        Me.CartPanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
-        Me.CartPanel.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
-        Me.CartPanel.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.CartPanel.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
-        Me.CartPanel.StyleMouseOver.GradientAngle = 90
-        Me.CartPanel.TabIndex = 20
-        'CheckoutPanel
-        Me.CheckoutPanel.Enabled = False
-        Me.CheckoutPanel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.CheckoutPanel.Location = New System.Drawing.Point(290, 14)
-        Me.CheckoutPanel.Name = "BtSuppMagas"
-        Me.CheckoutPanel.Size = New System.Drawing.Size(88, 24)
-        Me.CheckoutPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.CheckoutPanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
-        Me.CheckoutPanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.CheckoutPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.CheckoutPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
-        Me.CheckoutPanel.Style.ForeColor.Color = System.Drawing.Color.Gray
-        Me.CheckoutPanel.Style.GradientAngle = 90
-        Me.CheckoutPanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
-        Me.CheckoutPanel.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
-        Me.CheckoutPanel.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
-        Me.CheckoutPanel.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
-        Me.CheckoutPanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
-        Me.CheckoutPanel.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
-        Me.CheckoutPanel.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.CheckoutPanel.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
-        Me.CheckoutPanel.StyleMouseOver.GradientAngle = 90
-        Me.CheckoutPanel.TabIndex = 18
-        'CartList
-        Me.CartList.BackColor = System.Drawing.SystemColors.Window
-        Me.CartList.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CartList.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ShopNameHeader})
-        Me.CartList.FullRowSelect = True
-        Me.CartList.GridLines = True
-        Me.CartList.HideSelection = False
-        Me.CartList.LabelEdit = True
-        Me.CartList.Location = New System.Drawing.Point(0, 0)
-        Me.CartList.MultiSelect = False
-        Me.CartList.Name = "LVEditMagas"
-        Me.CartList.Size = New System.Drawing.Size(135, 305)
-        Me.CartList.Sorting = System.Windows.Forms.SortOrder.Ascending
-        Me.CartList.TabIndex = 17
-        Me.CartList.View = System.Windows.Forms.View.Details
+        'NewShopButton
+        Me.NewShopButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
+        Me.NewShopButton.Location = New System.Drawing.Point(290, 144)
+        Me.NewShopButton.Name = "BtNouvMagas"
+        Me.NewShopButton.Size = New System.Drawing.Size(88, 24)
+        Me.NewShopButton.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.NewShopButton.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
+        Me.NewShopButton.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.NewShopButton.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.NewShopButton.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.NewShopButton.Style.ForeColor.Color = System.Drawing.Color.Black
+        Me.NewShopButton.Style.GradientAngle = 90
+        Me.NewShopButton.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
+        Me.NewShopButton.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
+        Me.NewShopButton.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
+        Me.NewShopButton.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
+        Me.NewShopButton.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
+        Me.NewShopButton.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
+        Me.NewShopButton.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.NewShopButton.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
+        Me.NewShopButton.StyleMouseOver.GradientAngle = 90
+        Me.NewShopButton.TabIndex = 20
+        'DeleteShopButton
+        Me.DeleteShopButton.Enabled = False
+        Me.DeleteShopButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
+        Me.DeleteShopButton.Location = New System.Drawing.Point(290, 14)
+        Me.DeleteShopButton.Name = "BtSuppMagas"
+        Me.DeleteShopButton.Size = New System.Drawing.Size(88, 24)
+        Me.DeleteShopButton.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.DeleteShopButton.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
+        Me.DeleteShopButton.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.DeleteShopButton.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.DeleteShopButton.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.DeleteShopButton.Style.ForeColor.Color = System.Drawing.Color.Gray
+        Me.DeleteShopButton.Style.GradientAngle = 90
+        Me.DeleteShopButton.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
+        Me.DeleteShopButton.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
+        Me.DeleteShopButton.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
+        Me.DeleteShopButton.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
+        Me.DeleteShopButton.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
+        Me.DeleteShopButton.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
+        Me.DeleteShopButton.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.DeleteShopButton.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
+        Me.DeleteShopButton.StyleMouseOver.GradientAngle = 90
+        Me.DeleteShopButton.TabIndex = 18
+        'ShopListView
+        Me.ShopListView.BackColor = System.Drawing.SystemColors.Window
+        Me.ShopListView.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.ShopListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ShopNameHeader})
+        Me.ShopListView.FullRowSelect = True
+        Me.ShopListView.GridLines = True
+        Me.ShopListView.HideSelection = False
+        Me.ShopListView.LabelEdit = True
+        Me.ShopListView.Location = New System.Drawing.Point(0, 0)
+        Me.ShopListView.MultiSelect = False
+        Me.ShopListView.Name = "LVEditMagas"
+        Me.ShopListView.Size = New System.Drawing.Size(135, 305)
+        Me.ShopListView.Sorting = System.Windows.Forms.SortOrder.Ascending
+        Me.ShopListView.TabIndex = 17
+        Me.ShopListView.View = System.Windows.Forms.View.Details
         'ShopNameHeader
         Me.ShopNameHeader.Width = 135
-        'PaymentPanel
-        Me.PaymentPanel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.PaymentPanel.Location = New System.Drawing.Point(290, 54)
-        Me.PaymentPanel.Name = "BtEditMagas"
-        Me.PaymentPanel.Size = New System.Drawing.Size(88, 24)
-        Me.PaymentPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.PaymentPanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
-        Me.PaymentPanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.PaymentPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.PaymentPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
-        Me.PaymentPanel.Style.ForeColor.Color = System.Drawing.Color.Black
-        Me.PaymentPanel.Style.GradientAngle = 90
-        Me.PaymentPanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
-        Me.PaymentPanel.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
-        Me.PaymentPanel.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
-        Me.PaymentPanel.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
-        Me.PaymentPanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
-        Me.PaymentPanel.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
-        Me.PaymentPanel.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.PaymentPanel.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
-        Me.PaymentPanel.StyleMouseOver.GradientAngle = 90
-        Me.PaymentPanel.TabIndex = 20
-        'DetailsTab
-        Me.DetailsTab.Controls.Add(Me.NotePanel)
-        Me.DetailsTab.Controls.Add(Me.StatusPanel)
-        Me.DetailsTab.Location = New System.Drawing.Point(4, 25)
-        Me.DetailsTab.Name = "TabDivers"
-        Me.DetailsTab.Size = New System.Drawing.Size(394, 307)
-        Me.DetailsTab.TabIndex = 4
-        'NotePanel
-        Me.NotePanel.Controls.Add(Me.NoteLabel)
-        Me.NotePanel.Controls.Add(Me.CheckInternetButton)
-        Me.NotePanel.Controls.Add(Me.PriceLabel)
-        Me.NotePanel.Controls.Add(Me.AgreeCheckBox)
-        Me.NotePanel.Controls.Add(Me.GiftPanel)
-        Me.NotePanel.Controls.Add(Me.CouponPanel)
-        Me.NotePanel.Controls.Add(Me.RewardsPanel)
-        Me.NotePanel.Controls.Add(Me.QuantityLabel)
-        Me.NotePanel.Controls.Add(Me.TotalLabel)
-        Me.NotePanel.Controls.Add(Me.DescriptionLabel)
-        Me.NotePanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.NotePanel.Location = New System.Drawing.Point(0, 128)
-        Me.NotePanel.Name = "PanelEx3"
-        Me.NotePanel.Size = New System.Drawing.Size(394, 179)
-        Me.NotePanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.NotePanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
-        Me.NotePanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.NotePanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.NotePanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
-        Me.NotePanel.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedText
-        Me.NotePanel.Style.GradientAngle = 90
-        Me.NotePanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
-        Me.NotePanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
-        Me.NotePanel.TabIndex = 24
-        'NoteLabel
-        Me.NoteLabel.BackColor = System.Drawing.Color.Transparent
-        Me.NoteLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoteLabel.ForeColor = System.Drawing.Color.Red
-        Me.NoteLabel.Location = New System.Drawing.Point(16, 136)
-        Me.NoteLabel.Name = "lInternet"
-        Me.NoteLabel.Size = New System.Drawing.Size(160, 40)
-        Me.NoteLabel.TabIndex = 25
-        Me.NoteLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        'EditShopButton
+        Me.EditShopButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
+        Me.EditShopButton.Location = New System.Drawing.Point(290, 54)
+        Me.EditShopButton.Name = "BtEditMagas"
+        Me.EditShopButton.Size = New System.Drawing.Size(88, 24)
+        Me.EditShopButton.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.EditShopButton.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
+        Me.EditShopButton.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.EditShopButton.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.EditShopButton.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.EditShopButton.Style.ForeColor.Color = System.Drawing.Color.Black
+        Me.EditShopButton.Style.GradientAngle = 90
+        Me.EditShopButton.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
+        Me.EditShopButton.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
+        Me.EditShopButton.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
+        Me.EditShopButton.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
+        Me.EditShopButton.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
+        Me.EditShopButton.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
+        Me.EditShopButton.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.EditShopButton.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
+        Me.EditShopButton.StyleMouseOver.GradientAngle = 90
+        Me.EditShopButton.TabIndex = 20
+        'MiscTab
+        Me.MiscTab.Controls.Add(Me.InternetPanel)
+        Me.MiscTab.Controls.Add(Me.StartupPanel)
+        Me.MiscTab.Location = New System.Drawing.Point(4, 25)
+        Me.MiscTab.Name = "TabDivers"
+        Me.MiscTab.Size = New System.Drawing.Size(394, 307)
+        Me.MiscTab.TabIndex = 4
+        'InternetPanel
+        Me.InternetPanel.Controls.Add(Me.InternetLabel)
+        Me.InternetPanel.Controls.Add(Me.CheckInternetButton)
+        Me.InternetPanel.Controls.Add(Me.UsedVersionLabel)
+        Me.InternetPanel.Controls.Add(Me.CheckInternetBox)
+        Me.InternetPanel.Controls.Add(Me.Panel4)
+        Me.InternetPanel.Controls.Add(Me.Panel7)
+        Me.InternetPanel.Controls.Add(Me.Panel8)
+        Me.InternetPanel.Controls.Add(Me.AvailableVersionLabel)
+        Me.InternetPanel.Controls.Add(Me.AvailableVersionValueLabel)
+        Me.InternetPanel.Controls.Add(Me.UsedVersionValueLabel)
+        Me.InternetPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.InternetPanel.Location = New System.Drawing.Point(0, 128)
+        Me.InternetPanel.Name = "PanelEx3"
+        Me.InternetPanel.Size = New System.Drawing.Size(394, 179)
+        Me.InternetPanel.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.InternetPanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
+        Me.InternetPanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.InternetPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.InternetPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.InternetPanel.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedText
+        Me.InternetPanel.Style.GradientAngle = 90
+        Me.InternetPanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
+        Me.InternetPanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
+        Me.InternetPanel.TabIndex = 24
+        'InternetLabel
+        Me.InternetLabel.BackColor = System.Drawing.Color.Transparent
+        Me.InternetLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.InternetLabel.ForeColor = System.Drawing.Color.Red
+        Me.InternetLabel.Location = New System.Drawing.Point(16, 136)
+        Me.InternetLabel.Name = "lInternet"
+        Me.InternetLabel.Size = New System.Drawing.Size(160, 40)
+        Me.InternetLabel.TabIndex = 25
+        Me.InternetLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         'CheckInternetButton
         Me.CheckInternetButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.CheckInternetButton.Location = New System.Drawing.Point(184, 144)
@@ -748,241 +748,241 @@ Partial Public Class ShoppingForm
         Me.CheckInternetButton.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
         Me.CheckInternetButton.StyleMouseOver.GradientAngle = 90
         Me.CheckInternetButton.TabIndex = 24
-        'PriceLabel
-        Me.PriceLabel.BackColor = System.Drawing.Color.Transparent
-        Me.PriceLabel.Location = New System.Drawing.Point(16, 72)
-        Me.PriceLabel.Name = "lVersUtilisee"
-        Me.PriceLabel.Size = New System.Drawing.Size(160, 24)
-        Me.PriceLabel.TabIndex = 23
-        Me.PriceLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        'AgreeCheckBox
-        Me.AgreeCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.AgreeCheckBox.CheckAlign = System.Drawing.ContentAlignment.TopLeft
-        Me.AgreeCheckBox.Checked = True
-        Me.AgreeCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.AgreeCheckBox.Location = New System.Drawing.Point(8, 24)
-        Me.AgreeCheckBox.Name = "CheckInternet"
-        Me.AgreeCheckBox.Size = New System.Drawing.Size(376, 32)
-        Me.AgreeCheckBox.TabIndex = 20
-        Me.AgreeCheckBox.Text = "CheckBox1"
-        'GiftPanel
-        Me.GiftPanel.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
-        Me.GiftPanel.Enabled = False
-        Me.GiftPanel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.GiftPanel.Location = New System.Drawing.Point(314, 395)
-        Me.GiftPanel.Name = "PanelEx4"
-        Me.GiftPanel.Size = New System.Drawing.Size(80, 24)
-        Me.GiftPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.GiftPanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
-        Me.GiftPanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.GiftPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.GiftPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
-        Me.GiftPanel.Style.ForeColor.Color = System.Drawing.Color.Gray
-        Me.GiftPanel.Style.GradientAngle = 90
-        Me.GiftPanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
-        Me.GiftPanel.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
-        Me.GiftPanel.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
-        Me.GiftPanel.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
-        Me.GiftPanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
-        Me.GiftPanel.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
-        Me.GiftPanel.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.GiftPanel.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
-        Me.GiftPanel.StyleMouseOver.GradientAngle = 90
-        Me.GiftPanel.TabIndex = 19
-        'CouponPanel
-        Me.CouponPanel.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
-        Me.CouponPanel.Enabled = False
-        Me.CouponPanel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.CouponPanel.Location = New System.Drawing.Point(410, 395)
-        Me.CouponPanel.Name = "PanelEx7"
-        Me.CouponPanel.Size = New System.Drawing.Size(72, 24)
-        Me.CouponPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.CouponPanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
-        Me.CouponPanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.CouponPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.CouponPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
-        Me.CouponPanel.Style.ForeColor.Color = System.Drawing.Color.Gray
-        Me.CouponPanel.Style.GradientAngle = 90
-        Me.CouponPanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
-        Me.CouponPanel.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
-        Me.CouponPanel.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
-        Me.CouponPanel.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
-        Me.CouponPanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
-        Me.CouponPanel.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
-        Me.CouponPanel.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.CouponPanel.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
-        Me.CouponPanel.StyleMouseOver.GradientAngle = 90
-        Me.CouponPanel.TabIndex = 18
-        'RewardsPanel
-        Me.RewardsPanel.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
-        Me.RewardsPanel.Enabled = False
-        Me.RewardsPanel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.RewardsPanel.Location = New System.Drawing.Point(314, 235)
-        Me.RewardsPanel.Name = "PanelEx8"
-        Me.RewardsPanel.Size = New System.Drawing.Size(88, 24)
-        Me.RewardsPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.RewardsPanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
-        Me.RewardsPanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.RewardsPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.RewardsPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
-        Me.RewardsPanel.Style.ForeColor.Color = System.Drawing.Color.Gray
-        Me.RewardsPanel.Style.GradientAngle = 90
-        Me.RewardsPanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
-        Me.RewardsPanel.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
-        Me.RewardsPanel.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
-        Me.RewardsPanel.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
-        Me.RewardsPanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
-        Me.RewardsPanel.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
-        Me.RewardsPanel.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.RewardsPanel.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
-        Me.RewardsPanel.StyleMouseOver.GradientAngle = 90
-        Me.RewardsPanel.TabIndex = 17
-        'QuantityLabel
-        Me.QuantityLabel.BackColor = System.Drawing.Color.Transparent
-        Me.QuantityLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.QuantityLabel.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.QuantityLabel.Location = New System.Drawing.Point(16, 104)
-        Me.QuantityLabel.Name = "lVersDispo"
-        Me.QuantityLabel.Size = New System.Drawing.Size(160, 24)
-        Me.QuantityLabel.TabIndex = 23
-        Me.QuantityLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        'TotalLabel
-        Me.TotalLabel.BackColor = System.Drawing.Color.White
-        Me.TotalLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TotalLabel.Location = New System.Drawing.Point(184, 104)
-        Me.TotalLabel.Name = "tVersionDispo"
-        Me.TotalLabel.Size = New System.Drawing.Size(168, 24)
-        Me.TotalLabel.TabIndex = 23
-        Me.TotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        'DescriptionLabel
-        Me.DescriptionLabel.BackColor = System.Drawing.Color.White
-        Me.DescriptionLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.DescriptionLabel.Location = New System.Drawing.Point(184, 72)
-        Me.DescriptionLabel.Name = "tVersUtilisee"
-        Me.DescriptionLabel.Size = New System.Drawing.Size(168, 24)
-        Me.DescriptionLabel.TabIndex = 23
-        Me.DescriptionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        'StatusPanel
-        Me.StatusPanel.Controls.Add(Me.SubtotalLabel)
-        Me.StatusPanel.Controls.Add(Me.CashRadio)
-        Me.StatusPanel.Controls.Add(Me.CardRadio)
-        Me.StatusPanel.Controls.Add(Me.TransferRadio)
-        Me.StatusPanel.Controls.Add(Me.PricePanel)
-        Me.StatusPanel.Controls.Add(Me.DiscountPanel)
-        Me.StatusPanel.Controls.Add(Me.TaxPanel)
-        Me.StatusPanel.Dock = System.Windows.Forms.DockStyle.Top
-        Me.StatusPanel.Location = New System.Drawing.Point(0, 0)
-        Me.StatusPanel.Name = "PanelEx2"
-        Me.StatusPanel.Size = New System.Drawing.Size(394, 128)
-        Me.StatusPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.StatusPanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
-        Me.StatusPanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.StatusPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.StatusPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
-        Me.StatusPanel.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedText
-        Me.StatusPanel.Style.GradientAngle = 90
-        Me.StatusPanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
-        Me.StatusPanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
-        Me.StatusPanel.TabIndex = 23
-        'SubtotalLabel
-        Me.SubtotalLabel.BackColor = System.Drawing.Color.Transparent
-        Me.SubtotalLabel.Location = New System.Drawing.Point(8, 16)
-        Me.SubtotalLabel.Name = "lOuvrir"
-        Me.SubtotalLabel.Size = New System.Drawing.Size(144, 16)
-        Me.SubtotalLabel.TabIndex = 26
-        'CashRadio
-        Me.CashRadio.BackColor = System.Drawing.Color.Transparent
-        Me.CashRadio.Location = New System.Drawing.Point(8, 48)
-        Me.CashRadio.Name = "rbNoList"
-        Me.CashRadio.Size = New System.Drawing.Size(296, 16)
-        Me.CashRadio.TabIndex = 25
-        Me.CashRadio.Text = "RadioButton1"
-        'CardRadio
-        Me.CardRadio.BackColor = System.Drawing.Color.Transparent
-        Me.CardRadio.Location = New System.Drawing.Point(8, 72)
-        Me.CardRadio.Name = "rbNewList"
-        Me.CardRadio.Size = New System.Drawing.Size(296, 16)
-        Me.CardRadio.TabIndex = 24
-        Me.CardRadio.Text = "RadioButton1"
-        'TransferRadio
-        Me.TransferRadio.BackColor = System.Drawing.Color.Transparent
-        Me.TransferRadio.Location = New System.Drawing.Point(8, 96)
-        Me.TransferRadio.Name = "rbLastList"
-        Me.TransferRadio.Size = New System.Drawing.Size(296, 16)
-        Me.TransferRadio.TabIndex = 23
-        Me.TransferRadio.Text = "RadioButton1"
-        'PricePanel
-        Me.PricePanel.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
-        Me.PricePanel.Enabled = False
-        Me.PricePanel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.PricePanel.Location = New System.Drawing.Point(314, 344)
-        Me.PricePanel.Name = "PanelEx5"
-        Me.PricePanel.Size = New System.Drawing.Size(80, 24)
-        Me.PricePanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.PricePanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
-        Me.PricePanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.PricePanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.PricePanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
-        Me.PricePanel.Style.ForeColor.Color = System.Drawing.Color.Gray
-        Me.PricePanel.Style.GradientAngle = 90
-        Me.PricePanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
-        Me.PricePanel.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
-        Me.PricePanel.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
-        Me.PricePanel.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
-        Me.PricePanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
-        Me.PricePanel.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
-        Me.PricePanel.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.PricePanel.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
-        Me.PricePanel.StyleMouseOver.GradientAngle = 90
-        Me.PricePanel.TabIndex = 19
-        'DiscountPanel
-        Me.DiscountPanel.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
-        Me.DiscountPanel.Enabled = False
-        Me.DiscountPanel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.DiscountPanel.Location = New System.Drawing.Point(410, 344)
-        Me.DiscountPanel.Name = "PanelEx6"
-        Me.DiscountPanel.Size = New System.Drawing.Size(72, 24)
-        Me.DiscountPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.DiscountPanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
-        Me.DiscountPanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.DiscountPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.DiscountPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
-        Me.DiscountPanel.Style.ForeColor.Color = System.Drawing.Color.Gray
-        Me.DiscountPanel.Style.GradientAngle = 90
-        Me.DiscountPanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
-        Me.DiscountPanel.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
-        Me.DiscountPanel.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
-        Me.DiscountPanel.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
-        Me.DiscountPanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
-        Me.DiscountPanel.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
-        Me.DiscountPanel.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.DiscountPanel.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
-        Me.DiscountPanel.StyleMouseOver.GradientAngle = 90
-        Me.DiscountPanel.TabIndex = 18
-        'TaxPanel
-        Me.TaxPanel.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
-        Me.TaxPanel.Enabled = False
-        Me.TaxPanel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
-        Me.TaxPanel.Location = New System.Drawing.Point(314, 184)
-        Me.TaxPanel.Name = "PanelEx10"
-        Me.TaxPanel.Size = New System.Drawing.Size(88, 24)
-        Me.TaxPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.TaxPanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
-        Me.TaxPanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.TaxPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.TaxPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
-        Me.TaxPanel.Style.ForeColor.Color = System.Drawing.Color.Gray
-        Me.TaxPanel.Style.GradientAngle = 90
-        Me.TaxPanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
-        Me.TaxPanel.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
-        Me.TaxPanel.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
-        Me.TaxPanel.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
-        Me.TaxPanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
-        Me.TaxPanel.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
-        Me.TaxPanel.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
-        Me.TaxPanel.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
-        Me.TaxPanel.StyleMouseOver.GradientAngle = 90
-        Me.TaxPanel.TabIndex = 17
+        'UsedVersionLabel
+        Me.UsedVersionLabel.BackColor = System.Drawing.Color.Transparent
+        Me.UsedVersionLabel.Location = New System.Drawing.Point(16, 72)
+        Me.UsedVersionLabel.Name = "lVersUtilisee"
+        Me.UsedVersionLabel.Size = New System.Drawing.Size(160, 24)
+        Me.UsedVersionLabel.TabIndex = 23
+        Me.UsedVersionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        'CheckInternetBox
+        Me.CheckInternetBox.BackColor = System.Drawing.Color.Transparent
+        Me.CheckInternetBox.CheckAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.CheckInternetBox.Checked = True
+        Me.CheckInternetBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CheckInternetBox.Location = New System.Drawing.Point(8, 24)
+        Me.CheckInternetBox.Name = "CheckInternet"
+        Me.CheckInternetBox.Size = New System.Drawing.Size(376, 32)
+        Me.CheckInternetBox.TabIndex = 20
+        Me.CheckInternetBox.Text = "CheckBox1"
+        'Panel4
+        Me.Panel4.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
+        Me.Panel4.Enabled = False
+        Me.Panel4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
+        Me.Panel4.Location = New System.Drawing.Point(314, 395)
+        Me.Panel4.Name = "PanelEx4"
+        Me.Panel4.Size = New System.Drawing.Size(80, 24)
+        Me.Panel4.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel4.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
+        Me.Panel4.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.Panel4.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.Panel4.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.Panel4.Style.ForeColor.Color = System.Drawing.Color.Gray
+        Me.Panel4.Style.GradientAngle = 90
+        Me.Panel4.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel4.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
+        Me.Panel4.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
+        Me.Panel4.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
+        Me.Panel4.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel4.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
+        Me.Panel4.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.Panel4.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
+        Me.Panel4.StyleMouseOver.GradientAngle = 90
+        Me.Panel4.TabIndex = 19
+        'Panel7
+        Me.Panel7.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
+        Me.Panel7.Enabled = False
+        Me.Panel7.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
+        Me.Panel7.Location = New System.Drawing.Point(410, 395)
+        Me.Panel7.Name = "PanelEx7"
+        Me.Panel7.Size = New System.Drawing.Size(72, 24)
+        Me.Panel7.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel7.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
+        Me.Panel7.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.Panel7.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.Panel7.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.Panel7.Style.ForeColor.Color = System.Drawing.Color.Gray
+        Me.Panel7.Style.GradientAngle = 90
+        Me.Panel7.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel7.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
+        Me.Panel7.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
+        Me.Panel7.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
+        Me.Panel7.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel7.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
+        Me.Panel7.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.Panel7.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
+        Me.Panel7.StyleMouseOver.GradientAngle = 90
+        Me.Panel7.TabIndex = 18
+        'Panel8
+        Me.Panel8.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
+        Me.Panel8.Enabled = False
+        Me.Panel8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
+        Me.Panel8.Location = New System.Drawing.Point(314, 235)
+        Me.Panel8.Name = "PanelEx8"
+        Me.Panel8.Size = New System.Drawing.Size(88, 24)
+        Me.Panel8.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel8.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
+        Me.Panel8.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.Panel8.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.Panel8.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.Panel8.Style.ForeColor.Color = System.Drawing.Color.Gray
+        Me.Panel8.Style.GradientAngle = 90
+        Me.Panel8.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel8.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
+        Me.Panel8.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
+        Me.Panel8.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
+        Me.Panel8.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel8.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
+        Me.Panel8.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.Panel8.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
+        Me.Panel8.StyleMouseOver.GradientAngle = 90
+        Me.Panel8.TabIndex = 17
+        'AvailableVersionLabel
+        Me.AvailableVersionLabel.BackColor = System.Drawing.Color.Transparent
+        Me.AvailableVersionLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AvailableVersionLabel.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.AvailableVersionLabel.Location = New System.Drawing.Point(16, 104)
+        Me.AvailableVersionLabel.Name = "lVersDispo"
+        Me.AvailableVersionLabel.Size = New System.Drawing.Size(160, 24)
+        Me.AvailableVersionLabel.TabIndex = 23
+        Me.AvailableVersionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        'AvailableVersionValueLabel
+        Me.AvailableVersionValueLabel.BackColor = System.Drawing.Color.White
+        Me.AvailableVersionValueLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.AvailableVersionValueLabel.Location = New System.Drawing.Point(184, 104)
+        Me.AvailableVersionValueLabel.Name = "tVersionDispo"
+        Me.AvailableVersionValueLabel.Size = New System.Drawing.Size(168, 24)
+        Me.AvailableVersionValueLabel.TabIndex = 23
+        Me.AvailableVersionValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        'UsedVersionValueLabel
+        Me.UsedVersionValueLabel.BackColor = System.Drawing.Color.White
+        Me.UsedVersionValueLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.UsedVersionValueLabel.Location = New System.Drawing.Point(184, 72)
+        Me.UsedVersionValueLabel.Name = "tVersUtilisee"
+        Me.UsedVersionValueLabel.Size = New System.Drawing.Size(168, 24)
+        Me.UsedVersionValueLabel.TabIndex = 23
+        Me.UsedVersionValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        'StartupPanel
+        Me.StartupPanel.Controls.Add(Me.OpenLabel)
+        Me.StartupPanel.Controls.Add(Me.NoListRadio)
+        Me.StartupPanel.Controls.Add(Me.NewListRadio)
+        Me.StartupPanel.Controls.Add(Me.LastListRadio)
+        Me.StartupPanel.Controls.Add(Me.Panel5)
+        Me.StartupPanel.Controls.Add(Me.Panel6)
+        Me.StartupPanel.Controls.Add(Me.Panel10)
+        Me.StartupPanel.Dock = System.Windows.Forms.DockStyle.Top
+        Me.StartupPanel.Location = New System.Drawing.Point(0, 0)
+        Me.StartupPanel.Name = "PanelEx2"
+        Me.StartupPanel.Size = New System.Drawing.Size(394, 128)
+        Me.StartupPanel.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.StartupPanel.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
+        Me.StartupPanel.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.StartupPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.StartupPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.StartupPanel.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedText
+        Me.StartupPanel.Style.GradientAngle = 90
+        Me.StartupPanel.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
+        Me.StartupPanel.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
+        Me.StartupPanel.TabIndex = 23
+        'OpenLabel
+        Me.OpenLabel.BackColor = System.Drawing.Color.Transparent
+        Me.OpenLabel.Location = New System.Drawing.Point(8, 16)
+        Me.OpenLabel.Name = "lOuvrir"
+        Me.OpenLabel.Size = New System.Drawing.Size(144, 16)
+        Me.OpenLabel.TabIndex = 26
+        'NoListRadio
+        Me.NoListRadio.BackColor = System.Drawing.Color.Transparent
+        Me.NoListRadio.Location = New System.Drawing.Point(8, 48)
+        Me.NoListRadio.Name = "rbNoList"
+        Me.NoListRadio.Size = New System.Drawing.Size(296, 16)
+        Me.NoListRadio.TabIndex = 25
+        Me.NoListRadio.Text = "RadioButton1"
+        'NewListRadio
+        Me.NewListRadio.BackColor = System.Drawing.Color.Transparent
+        Me.NewListRadio.Location = New System.Drawing.Point(8, 72)
+        Me.NewListRadio.Name = "rbNewList"
+        Me.NewListRadio.Size = New System.Drawing.Size(296, 16)
+        Me.NewListRadio.TabIndex = 24
+        Me.NewListRadio.Text = "RadioButton1"
+        'LastListRadio
+        Me.LastListRadio.BackColor = System.Drawing.Color.Transparent
+        Me.LastListRadio.Location = New System.Drawing.Point(8, 96)
+        Me.LastListRadio.Name = "rbLastList"
+        Me.LastListRadio.Size = New System.Drawing.Size(296, 16)
+        Me.LastListRadio.TabIndex = 23
+        Me.LastListRadio.Text = "RadioButton1"
+        'Panel5
+        Me.Panel5.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
+        Me.Panel5.Enabled = False
+        Me.Panel5.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
+        Me.Panel5.Location = New System.Drawing.Point(314, 344)
+        Me.Panel5.Name = "PanelEx5"
+        Me.Panel5.Size = New System.Drawing.Size(80, 24)
+        Me.Panel5.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel5.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
+        Me.Panel5.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.Panel5.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.Panel5.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.Panel5.Style.ForeColor.Color = System.Drawing.Color.Gray
+        Me.Panel5.Style.GradientAngle = 90
+        Me.Panel5.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel5.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
+        Me.Panel5.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
+        Me.Panel5.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
+        Me.Panel5.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel5.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
+        Me.Panel5.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.Panel5.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
+        Me.Panel5.StyleMouseOver.GradientAngle = 90
+        Me.Panel5.TabIndex = 19
+        'Panel6
+        Me.Panel6.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
+        Me.Panel6.Enabled = False
+        Me.Panel6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
+        Me.Panel6.Location = New System.Drawing.Point(410, 344)
+        Me.Panel6.Name = "PanelEx6"
+        Me.Panel6.Size = New System.Drawing.Size(72, 24)
+        Me.Panel6.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel6.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
+        Me.Panel6.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.Panel6.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.Panel6.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.Panel6.Style.ForeColor.Color = System.Drawing.Color.Gray
+        Me.Panel6.Style.GradientAngle = 90
+        Me.Panel6.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel6.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
+        Me.Panel6.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
+        Me.Panel6.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
+        Me.Panel6.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel6.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
+        Me.Panel6.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.Panel6.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
+        Me.Panel6.StyleMouseOver.GradientAngle = 90
+        Me.Panel6.TabIndex = 18
+        'Panel10
+        Me.Panel10.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
+        Me.Panel10.Enabled = False
+        Me.Panel10.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
+        Me.Panel10.Location = New System.Drawing.Point(314, 184)
+        Me.Panel10.Name = "PanelEx10"
+        Me.Panel10.Size = New System.Drawing.Size(88, 24)
+        Me.Panel10.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel10.Style.BackColor1.Color = System.Drawing.Color.AliceBlue
+        Me.Panel10.Style.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.Panel10.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.Panel10.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.Panel10.Style.ForeColor.Color = System.Drawing.Color.Gray
+        Me.Panel10.Style.GradientAngle = 90
+        Me.Panel10.StyleMouseDown.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel10.StyleMouseDown.BackColor1.Color = System.Drawing.Color.Orange
+        Me.Panel10.StyleMouseDown.BackColor2.Color = System.Drawing.Color.Moccasin
+        Me.Panel10.StyleMouseDown.ForeColor.Color = System.Drawing.Color.White
+        Me.Panel10.StyleMouseOver.Alignment = System.Drawing.StringAlignment.Center
+        Me.Panel10.StyleMouseOver.BackColor1.Color = System.Drawing.Color.SteelBlue
+        Me.Panel10.StyleMouseOver.BackColor2.Color = System.Drawing.Color.LightSteelBlue
+        Me.Panel10.StyleMouseOver.ForeColor.Color = System.Drawing.Color.White
+        Me.Panel10.StyleMouseOver.GradientAngle = 90
+        Me.Panel10.TabIndex = 17
         'FirstPanel
         Me.FirstPanel.Controls.Add(Me.StatusBarPanel)
         Me.FirstPanel.Controls.Add(Me.OkButton)
@@ -1114,9 +1114,9 @@ Partial Public Class ShoppingForm
         Me.FilesTab.ResumeLayout(False)
         Me.Panel23.ResumeLayout(False)
         Me.ShopTab.ResumeLayout(False)
-        Me.DetailsTab.ResumeLayout(False)
-        Me.NotePanel.ResumeLayout(False)
-        Me.StatusPanel.ResumeLayout(False)
+        Me.MiscTab.ResumeLayout(False)
+        Me.InternetPanel.ResumeLayout(False)
+        Me.StartupPanel.ResumeLayout(False)
         Me.FirstPanel.ResumeLayout(False)
         Me.ResumeLayout(False)
 

@@ -21,34 +21,34 @@ Partial Public Class ShoppingForm
         ' Any other value leaves the three radios as designed.
         Select Case MainForm.StartupAction
             Case "1"
-                CashRadio.Checked = True
+                NoListRadio.Checked = True
             Case "2"
-                CardRadio.Checked = True
+                NewListRadio.Checked = True
             Case "3"
-                TransferRadio.Checked = True
+                LastListRadio.Checked = True
         End Select
         If MainForm.ServerSyncEnabled = "0" Then
-            AgreeCheckBox.Checked = False
+            CheckInternetBox.Checked = False
         Else
-            AgreeCheckBox.Checked = True
+            CheckInternetBox.Checked = True
         End If
-        DescriptionLabel.Text = MainForm.AppTitle
-        TotalLabel.Text = MainForm.LicenseServerStatus
+        UsedVersionValueLabel.Text = MainForm.AppTitle
+        AvailableVersionValueLabel.Text = MainForm.LicenseServerStatus
         ' The shop list is filled only when ShopCode is "S".
         If RootForm.ShopCode = "S" Then
             FillShopList()
         End If
-        SearchBox.Text = MainForm.DefaultDirectory
+        SaveFolderTextBox.Text = MainForm.DefaultDirectory
         FolderPathBox.Text = MainForm.ImportDirectory
         ' Action buttons start disabled until a matching selection enables them.
         UtilityHelpers.SetPanelEnabled(ApplyButton, False)
-        UtilityHelpers.SetPanelEnabled(ToolbarPanel, False)
-        UtilityHelpers.SetPanelEnabled(CategoryActionsPanel, False)
-        UtilityHelpers.SetPanelEnabled(ButtonPanel, False)
+        UtilityHelpers.SetPanelEnabled(EditCategButton, False)
+        UtilityHelpers.SetPanelEnabled(DeleteCategButton, False)
+        UtilityHelpers.SetPanelEnabled(CategColorButton, False)
         UtilityHelpers.SetPanelEnabled(EditUnitButton, False)
         UtilityHelpers.SetPanelEnabled(DeleteUnitButton, False)
-        UtilityHelpers.SetPanelEnabled(PaymentPanel, False)
-        UtilityHelpers.SetPanelEnabled(CheckoutPanel, False)
+        UtilityHelpers.SetPanelEnabled(EditShopButton, False)
+        UtilityHelpers.SetPanelEnabled(DeleteShopButton, False)
         UtilityHelpers.SetPanelEnabled(MoveDownButton, False)
         UtilityHelpers.SetPanelEnabled(MoveUpButton, False)
         ' Cleared last so the form opens as unmodified after every field is filled.
@@ -197,9 +197,9 @@ Partial Public Class ShoppingForm
     End Sub
 
     Private Sub SaveAndClose(ByVal sender As Object, ByVal e As System.EventArgs) Handles OkButton.Click
-        If EnsureFolderExists(SearchBox.Text, GetLocalizedText("ChoisissezRepEnr"), _
+        If EnsureFolderExists(SaveFolderTextBox.Text, GetLocalizedText("ChoisissezRepEnr"), _
         GetLocalizedText("RepEnregChoisi")) = True Then
-            MainForm.DefaultDirectory = SearchBox.Text
+            MainForm.DefaultDirectory = SaveFolderTextBox.Text
             ' If the save folder passes but this one fails, DefaultDirectory has already been
             ' updated while nothing is written.
             If EnsureFolderExists(FolderPathBox.Text, _
@@ -235,9 +235,9 @@ Partial Public Class ShoppingForm
     End Sub
 
     Private Sub SaveChanges(ByVal sender As Object, ByVal e As System.EventArgs) Handles ApplyButton.Click
-        If EnsureFolderExists(SearchBox.Text, GetLocalizedText("ChoisissezRepEnr"), _
+        If EnsureFolderExists(SaveFolderTextBox.Text, GetLocalizedText("ChoisissezRepEnr"), _
         GetLocalizedText("RepEnregChoisi")) = True Then
-            MainForm.DefaultDirectory = SearchBox.Text
+            MainForm.DefaultDirectory = SaveFolderTextBox.Text
             If EnsureFolderExists(FolderPathBox.Text, _
             GetLocalizedText("ChoisissezRepSync"), GetLocalizedText("RepSyncChoisi")) = _
             True Then
@@ -278,13 +278,13 @@ Partial Public Class ShoppingForm
     Private Sub CategorySelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CategListView.SelectedIndexChanged
         ' The edit panels act on exactly one category. No selection, or several, disables them.
         If CategListView.SelectedItems.Count = 1 Then
-            UtilityHelpers.SetPanelEnabled(ToolbarPanel, True)
-            UtilityHelpers.SetPanelEnabled(CategoryActionsPanel, True)
-            UtilityHelpers.SetPanelEnabled(ButtonPanel, True)
+            UtilityHelpers.SetPanelEnabled(EditCategButton, True)
+            UtilityHelpers.SetPanelEnabled(DeleteCategButton, True)
+            UtilityHelpers.SetPanelEnabled(CategColorButton, True)
         Else
-            UtilityHelpers.SetPanelEnabled(ToolbarPanel, False)
-            UtilityHelpers.SetPanelEnabled(CategoryActionsPanel, False)
-            UtilityHelpers.SetPanelEnabled(ButtonPanel, False)
+            UtilityHelpers.SetPanelEnabled(EditCategButton, False)
+            UtilityHelpers.SetPanelEnabled(DeleteCategButton, False)
+            UtilityHelpers.SetPanelEnabled(CategColorButton, False)
         End If
     End Sub
 
@@ -316,12 +316,12 @@ Partial Public Class ShoppingForm
         UtilityHelpers.ClearCartLines(Units)
         Dim ind As Integer
         Dim uneUnite As DefaultColorStyle
-        For ind = 0 To ProductList.Items.Count - 1
+        For ind = 0 To UnitListView.Items.Count - 1
             uneUnite = New DefaultColorStyle
             uneUnite.Code = "U"
-            uneUnite.Label = ProductList.Items(ind).Text
+            uneUnite.Label = UnitListView.Items(ind).Text
             Units.Add(uneUnite, uneUnite.Label)
-            ProductList.Items(ind).Tag = uneUnite
+            UnitListView.Items(ind).Tag = uneUnite
         Next
     End Sub
 
@@ -329,35 +329,35 @@ Partial Public Class ShoppingForm
         UtilityHelpers.ClearOrders(_colorItems)
         Dim ind As Integer
         Dim unMagas As Note
-        For ind = 0 To CartList.Items.Count - 1
+        For ind = 0 To ShopListView.Items.Count - 1
             unMagas = New Note
             ' CInt raises an error on a non-numeric number, where Val elsewhere yields 0.
-            unMagas.Priority = CInt(CartList.Items(ind).SubItems(1).Text)
-            unMagas.Text = CartList.Items(ind).Text
+            unMagas.Priority = CInt(ShopListView.Items(ind).SubItems(1).Text)
+            unMagas.Text = ShopListView.Items(ind).Text
             _colorItems.Add(unMagas, unMagas.Text)
-            CartList.Items(ind).Tag = unMagas
+            ShopListView.Items(ind).Tag = unMagas
         Next
     End Sub
 
-    Private Sub HandleShopCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles CategoryActionsPanel.Click
+    Private Sub HandleShopCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteCategButton.Click
         DeleteCategory()
     End Sub
 
     Private Sub FillUnitList()
-        ProductList.Items.Clear()
-        ProductList.BeginUpdate()
+        UnitListView.Items.Clear()
+        UnitListView.BeginUpdate()
         For Each _currentUnit In Units
             Dim unItemUnite As New ListViewItem(_currentUnit.Label)
             unItemUnite.SubItems.Add(CStr(_currentUnit.Alpha))
             unItemUnite.SubItems.Add(_currentUnit.Label)
             unItemUnite.Tag = _currentUnit
-            ProductList.Items.Add(unItemUnite)
+            UnitListView.Items.Add(unItemUnite)
         Next
-        ProductList.EndUpdate()
+        UnitListView.EndUpdate()
     End Sub
 
-    Private Sub UnitSelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProductList.SelectedIndexChanged
-        If ProductList.SelectedItems.Count = 1 Then
+    Private Sub UnitSelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles UnitListView.SelectedIndexChanged
+        If UnitListView.SelectedItems.Count = 1 Then
             UtilityHelpers.SetPanelEnabled(EditUnitButton, True)
             UtilityHelpers.SetPanelEnabled(DeleteUnitButton, True)
         Else
@@ -380,57 +380,57 @@ Partial Public Class ShoppingForm
     End Sub
 
     Public Sub FillShopList()
-        CartList.Items.Clear()
-        CartList.BeginUpdate()
+        ShopListView.Items.Clear()
+        ShopListView.BeginUpdate()
         For Each _colorRepo In _colorItems
             Dim unItemLocal As New ListViewItem(_colorRepo.Text)
             unItemLocal.SubItems.Add(CStr(_colorRepo.Priority))
             unItemLocal.Tag = _colorRepo
-            CartList.Items.Add(unItemLocal)
+            ShopListView.Items.Add(unItemLocal)
         Next
-        CartList.EndUpdate()
+        ShopListView.EndUpdate()
     End Sub
 
-    Private Sub OpenShopOrder(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckoutPanel.Click
-        If CartList.SelectedItems.Count = 0 Then
+    Private Sub OpenShopOrder(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteShopButton.Click
+        If ShopListView.SelectedItems.Count = 0 Then
             Exit Sub
         End If
         Dim selIndex As Integer
-        Dim selNom As String = CartList.FocusedItem.Text
+        Dim selNom As String = ShopListView.FocusedItem.Text
         ' Name, number and index are read before the selection is cleared. selNum is still needed
         ' afterwards to drop that shop's placements.
-        Dim selNum As Integer = Val(CartList.FocusedItem.SubItems(1).Text)
-        selIndex = CartList.FocusedItem.Index
-        ListViewHelper.ClearListSelection(CartList)
-        If Not ConfirmAndRemoveItem(CartList, selNom, selIndex) Then Exit Sub
+        Dim selNum As Integer = Val(ShopListView.FocusedItem.SubItems(1).Text)
+        selIndex = ShopListView.FocusedItem.Index
+        ListViewHelper.ClearListSelection(ShopListView)
+        If Not ConfirmAndRemoveItem(ShopListView, selNom, selIndex) Then Exit Sub
         ReadShopsFromList()
         ClearSlotsFor(selNum)
-        CategoryList.Items.Clear()
-        CategoryList.Columns.Item(0).Text = GetLocalizedText("OrdreCateg")
-        UtilityHelpers.SetPanelEnabled(CheckoutPanel, False)
+        CategOrderListView.Items.Clear()
+        CategOrderListView.Columns.Item(0).Text = GetLocalizedText("OrdreCateg")
+        UtilityHelpers.SetPanelEnabled(DeleteShopButton, False)
         SetOrderControlsEnabled(False)
         UtilityHelpers.SetPanelEnabled(ApplyButton, True)
         _hasChanges = True
     End Sub
 
-    Private Sub OrderSelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CartList.SelectedIndexChanged
+    Private Sub OrderSelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ShopListView.SelectedIndexChanged
         SetOrderControlsEnabled(False)
-        If CartList.SelectedItems.Count = 1 Then
-            CategoryList.Columns.Item(0).Text = CartList.FocusedItem.Text
+        If ShopListView.SelectedItems.Count = 1 Then
+            CategOrderListView.Columns.Item(0).Text = ShopListView.FocusedItem.Text
             ' _categoryCount holds the selected shop's number. AppendOrderToPlacements writes
             ' placements under it, so a shop must be selected before categories are moved.
-            _categoryCount = Val(CartList.FocusedItem.SubItems(1).Text)
+            _categoryCount = Val(ShopListView.FocusedItem.SubItems(1).Text)
             FillOrderList(_categoryCount)
             SetPanelsEnabled(True)
-            UtilityHelpers.SetPanelEnabled(PaymentPanel, True)
-            UtilityHelpers.SetPanelEnabled(CheckoutPanel, True)
+            UtilityHelpers.SetPanelEnabled(EditShopButton, True)
+            UtilityHelpers.SetPanelEnabled(DeleteShopButton, True)
         Else
-            UtilityHelpers.SetPanelEnabled(PaymentPanel, False)
-            UtilityHelpers.SetPanelEnabled(CheckoutPanel, False)
+            UtilityHelpers.SetPanelEnabled(EditShopButton, False)
+            UtilityHelpers.SetPanelEnabled(DeleteShopButton, False)
         End If
     End Sub
 
-    Private Sub AddShop(ByVal sender As Object, ByVal e As System.EventArgs) Handles CartPanel.Click
+    Private Sub AddShop(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewShopButton.Click
         Dim ChoixNomMagas As New MessBox.MessageDialog
         Dim TexteChoix As String
         Dim resultNomMagas As MessBox.MessageResult
@@ -445,7 +445,7 @@ Partial Public Class ShoppingForm
         Else
             ' Rejecting a duplicate name here avoids a duplicate-key error in _colorItems.Add,
             ' which is keyed by shop name.
-            If ListViewHelper.ContainsItemText(CartList, nNomMagas) Then
+            If ListViewHelper.ContainsItemText(ShopListView, nNomMagas) Then
                 Dim MsgErreur As String = GetLocalizedText("AutreMagasDejaNom")
                 UtilityHelpers.ShowMessage(MsgErreur)
                 Exit Sub
@@ -457,19 +457,19 @@ Partial Public Class ShoppingForm
             unNouvelMagas.Text = nNomMagas
             unNouvelMagas.Priority = _colorIndex
             _colorItems.Add(unNouvelMagas, unNouvelMagas.Text)
-            CartList.BeginUpdate()
+            ShopListView.BeginUpdate()
             unItemMagas = New ListViewItem(unNouvelMagas.Text)
             unItemMagas.SubItems.Add(CStr(unNouvelMagas.Priority))
             unItemMagas.Tag = unNouvelMagas
-            CartList.Items.Add(unItemMagas)
-            CartList.EndUpdate()
+            ShopListView.Items.Add(unItemMagas)
+            ShopListView.EndUpdate()
             _hasChanges = True
         End If
     End Sub
 
     Private Sub FillOrderList(ByVal selNumSuivant As Integer)
-        CategoryList.Items.Clear()
-        CategoryList.BeginUpdate()
+        CategOrderListView.Items.Clear()
+        CategOrderListView.BeginUpdate()
         Dim ind As Integer
         ' Positions are scanned from 1 to CategoryCounter, so the selected shop's categories
         ' appear in stored order. A placement whose position exceeds CategoryCounter is never
@@ -490,7 +490,7 @@ Partial Public Class ShoppingForm
                                 unItemTypesec.BackColor = _
                                 System.Drawing.Color.FromArgb(Val(_currentCategory.Red), _
                                 Val(_currentCategory.Green), Val(_currentCategory.Blue))
-                                CategoryList.Items.Add(unItemTypesec)
+                                CategOrderListView.Items.Add(unItemTypesec)
                                 ' Marks categories already placed so the second pass appends only
                                 ' the unplaced ones.
                                 _currentCategory.IsHidden = True
@@ -510,15 +510,15 @@ Partial Public Class ShoppingForm
                 Val(_currentCategory.Green), Val(_currentCategory.Blue))
                 unItemTypesec.SubItems.Add(CStr(_currentCategory.Alpha))
                 unItemTypesec.SubItems.Add(CStr(selNumSuivant))
-                CategoryList.Items.Add(unItemTypesec)
+                CategOrderListView.Items.Add(unItemTypesec)
             Else
                 _currentCategory.IsHidden = False
             End If
         Next
-        CategoryList.EndUpdate()
+        CategOrderListView.EndUpdate()
     End Sub
 
-    Private Sub ShowOrderPanels(ByVal sender As Object, ByVal e As System.EventArgs) Handles CategoryList.SelectedIndexChanged
+    Private Sub ShowOrderPanels(ByVal sender As Object, ByVal e As System.EventArgs) Handles CategOrderListView.SelectedIndexChanged
         ' Enabled on any selection change, including deselection. MoveListItem itself ignores
         ' anything but exactly one selected item.
         UtilityHelpers.SetPanelEnabled(MoveUpButton, True)
@@ -568,7 +568,7 @@ Partial Public Class ShoppingForm
     End Sub
 
     Private Sub MoveItemUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles MoveUpButton.Click
-        MoveListItem(CategoryList, -1)
+        MoveListItem(CategOrderListView, -1)
         ' Runs even when the move was refused at an edge, so the form is still marked changed.
         AppendOrderToPlacements()
         UtilityHelpers.SetPanelEnabled(ApplyButton, True)
@@ -576,7 +576,7 @@ Partial Public Class ShoppingForm
     End Sub
 
     Private Sub MoveItemDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MoveDownButton.Click
-        MoveListItem(CategoryList, 1)
+        MoveListItem(CategOrderListView, 1)
         AppendOrderToPlacements()
         UtilityHelpers.SetPanelEnabled(ApplyButton, True)
         _hasChanges = True
@@ -586,7 +586,7 @@ Partial Public Class ShoppingForm
         UtilityHelpers.SetPanelEnabled(MoveUpButton, enabled)
         UtilityHelpers.SetPanelEnabled(MoveDownButton, enabled)
         If Not enabled Then
-            ListViewHelper.ClearListSelection(CategoryList)
+            ListViewHelper.ClearListSelection(CategOrderListView)
         End If
     End Sub
 
@@ -596,17 +596,17 @@ Partial Public Class ShoppingForm
         ' append (2,5,1) and (2,3,2).
         ClearSlotsFor(_categoryCount)
         Dim ind, indNouveau As Integer
-        For ind = 0 To CategoryList.Items.Count - 1
+        For ind = 0 To CategOrderListView.Items.Count - 1
             indNouveau = UBound(Slots, 2) + 1
             ' Each appended column resizes the array once, one ReDim Preserve per list row.
             ReDim Preserve Slots(2, indNouveau)
             Slots(0, indNouveau) = _categoryCount
-            Slots(1, indNouveau) = Val(CategoryList.Items(ind).SubItems(1).Text)
+            Slots(1, indNouveau) = Val(CategOrderListView.Items(ind).SubItems(1).Text)
             Slots(2, indNouveau) = ind + 1
         Next
     End Sub
 
     Private Sub RefreshOrderList(ByVal sender As Object, ByVal e As System.EventArgs)
-        FillOrderList(CInt(Val(CartList.FocusedItem.SubItems(1).Text)))
+        FillOrderList(CInt(Val(ShopListView.FocusedItem.SubItems(1).Text)))
     End Sub
 End Class

@@ -7,16 +7,25 @@ Partial Public Class ShoppingForm
 
 #Region " Windows Form Designer generated code "
 
+    ''' <summary>
+    ''' WithEvents lets methods bind to these controls' events through Handles clauses. Assigning
+    ''' another instance to a field moves those bindings to the new control and detaches them from
+    ''' the old one.
+    ''' </summary>
     Friend WithEvents CategColorMenuItem As System.Windows.Forms.MenuItem
-    Friend WithEvents UnitEditListView As System.Windows.Forms.ListView
+    Friend WithEvents UnitListView As System.Windows.Forms.ListView
     Friend WithEvents CategOrderListView As System.Windows.Forms.ListView
     Friend WithEvents NewUnitButton As DevComponents.DotNetBar.PanelEx
+    ''' <summary>
+    ''' These menus use the older ContextMenu and MenuItem classes rather than ContextMenuStrip.
+    ''' They attach through a control's ContextMenu property.
+    ''' </summary>
     Friend WithEvents UnitContextMenu As System.Windows.Forms.ContextMenu
     Friend WithEvents NewCategMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents DeleteUnitMenuItem As System.Windows.Forms.MenuItem
-    Friend WithEvents CategoryActionsPanel As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents DeleteCategButton As DevComponents.DotNetBar.PanelEx
     Friend WithEvents EditUnitMenuItem As System.Windows.Forms.MenuItem
-    Friend WithEvents AddMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents EditCategMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents DeleteCategMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents CategContextMenu As System.Windows.Forms.ContextMenu
     Friend WithEvents InternetLabel As System.Windows.Forms.Label
@@ -41,19 +50,22 @@ Partial Public Class ShoppingForm
     Friend WithEvents CheckInternetBox As System.Windows.Forms.CheckBox
     Friend WithEvents LastListRadio As System.Windows.Forms.RadioButton
     Friend WithEvents NewListRadio As System.Windows.Forms.RadioButton
+    ''' <summary>
+    ''' SelectedPath reflects the user's choice only after ShowDialog returns OK.
+    ''' </summary>
     Friend WithEvents FolderBrowserDialog As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents NoListRadio As System.Windows.Forms.RadioButton
     Friend WithEvents OpenLabel As System.Windows.Forms.Label
     Friend WithEvents Panel8 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents Panel4 As DevComponents.DotNetBar.PanelEx
-    Friend WithEvents Panel3 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents InternetPanel As DevComponents.DotNetBar.PanelEx
     Friend WithEvents EditShopButton As DevComponents.DotNetBar.PanelEx
     Friend WithEvents EditUnitButton As DevComponents.DotNetBar.PanelEx
     Friend WithEvents CategListView As System.Windows.Forms.ListView
     Friend WithEvents Panel10 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents Panel6 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents Panel5 As DevComponents.DotNetBar.PanelEx
-    Friend WithEvents Panel2 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents StartupPanel As DevComponents.DotNetBar.PanelEx
     Friend WithEvents Panel7 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents MiscTab As System.Windows.Forms.TabPage
     Friend WithEvents FilesTab As System.Windows.Forms.TabPage
@@ -66,11 +78,15 @@ Partial Public Class ShoppingForm
     Friend WithEvents MoveUpButton As DevComponents.DotNetBar.PanelEx
     Friend WithEvents MoveDownButton As DevComponents.DotNetBar.PanelEx
     Friend WithEvents ShopTab As System.Windows.Forms.TabPage
+    ''' <summary>
+    ''' ColorDialog.Color holds the user's pick only when ShowDialog returns OK. On Cancel it keeps
+    ''' its previous value.
+    ''' </summary>
     Friend WithEvents ColorDialog As System.Windows.Forms.ColorDialog
-    Friend WithEvents EditShopListView As System.Windows.Forms.ListView
+    Friend WithEvents ShopListView As System.Windows.Forms.ListView
     Friend WithEvents UnitTab As System.Windows.Forms.TabPage
     Friend WithEvents StatusBarPanel As DevComponents.DotNetBar.PanelEx
-    Friend WithEvents ReportFilesButton As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents SaveFolderButton As DevComponents.DotNetBar.PanelEx
     Friend WithEvents CategTab As System.Windows.Forms.TabPage
     Friend WithEvents ApplyButton As DevComponents.DotNetBar.PanelEx
     Friend WithEvents ArticleSplitter As System.Windows.Forms.Splitter
@@ -107,10 +123,10 @@ Partial Public Class ShoppingForm
         ' Captions are set after InitializeComponent because the controls only exist from then on.
         ' Each caption replaces the designer text. Every key must exist in the translated texts.
         Me.CategTab.Text = GetLocalizedText("Categ")
-        Me.ButtonPanel.Text = GetLocalizedText("Couleur")
-        Me.ToolbarPanel.Text = GetLocalizedText("Modifier")
+        Me.CategColorButton.Text = GetLocalizedText("Couleur")
+        Me.EditCategButton.Text = GetLocalizedText("Modifier")
         Me.NewCategButton.Text = GetLocalizedText("Nouveau")
-        Me.CategoryActionsPanel.Text = GetLocalizedText("Supprimer")
+        Me.DeleteCategButton.Text = GetLocalizedText("Supprimer")
 
         Me.CategNameHeader.Text = GetLocalizedText("Categ")
         Me.UnitTab.Text = GetLocalizedText("Unit")
@@ -122,14 +138,14 @@ Partial Public Class ShoppingForm
         Me.MoveDownButton.Text = GetLocalizedText("Descendre")
         Me.MoveUpButton.Text = GetLocalizedText("Monter")
         Me.CategOrderHeader.Text = GetLocalizedText("OrdreCateg")
-        Me.CartPanel.Text = GetLocalizedText("Nouveau")
-        Me.CheckoutPanel.Text = GetLocalizedText("Supprimer")
-        Me.PaymentPanel.Text = GetLocalizedText("Modifier")
+        Me.NewShopButton.Text = GetLocalizedText("Nouveau")
+        Me.DeleteShopButton.Text = GetLocalizedText("Supprimer")
+        Me.EditShopButton.Text = GetLocalizedText("Modifier")
         Me.ShopNameHeader.Text = GetLocalizedText("Magas")
 
 
         Me.FilesTab.Text = GetLocalizedText("Fichiers")
-        Me.TitleLabel.Text = GetLocalizedText("RepertSynchro:")
+        Me.SyncFolderLabel.Text = GetLocalizedText("RepertSynchro:")
         Me.SaveFolderLabel.Text = GetLocalizedText("RepertEnreg:")
 
 
@@ -140,14 +156,14 @@ Partial Public Class ShoppingForm
         Me.CancelButton.Text = GetLocalizedText("Annuler")
         Me.ApplyButton.Text = GetLocalizedText("Appliquer")
 
-        Me.DetailsTab.Text = GetLocalizedText("Options")
-        Me.SubtotalLabel.Text = GetLocalizedText("CommencerAvec")
-        Me.TransferRadio.Text = GetLocalizedText("LastList")
-        Me.CardRadio.Text = GetLocalizedText("NewList")
-        Me.CashRadio.Text = GetLocalizedText("NoList")
-        Me.AgreeCheckBox.Text = GetLocalizedText("CheckInternet")
-        Me.PriceLabel.Text = GetLocalizedText("VotreVersion")
-        Me.QuantityLabel.Text = GetLocalizedText("VersionDispo")
+        Me.MiscTab.Text = GetLocalizedText("Options")
+        Me.OpenLabel.Text = GetLocalizedText("CommencerAvec")
+        Me.LastListRadio.Text = GetLocalizedText("LastList")
+        Me.NewListRadio.Text = GetLocalizedText("NewList")
+        Me.NoListRadio.Text = GetLocalizedText("NoList")
+        Me.CheckInternetBox.Text = GetLocalizedText("CheckInternet")
+        Me.UsedVersionLabel.Text = GetLocalizedText("VotreVersion")
+        Me.AvailableVersionLabel.Text = GetLocalizedText("VersionDispo")
         Me.CheckInternetButton.Text = GetLocalizedText("Verifier")
 
 
@@ -155,17 +171,17 @@ Partial Public Class ShoppingForm
 
         ' The same keys as the category buttons are reused here, so the menu items and the buttons
         ' always show matching captions.
-        Me.EditMenuItem.Text = GetLocalizedText("Couleur")
-        Me.AddMenuItem.Text = GetLocalizedText("Modifier")
+        Me.CategColorMenuItem.Text = GetLocalizedText("Couleur")
+        Me.EditCategMenuItem.Text = GetLocalizedText("Modifier")
         Me.DeleteCategMenuItem.Text = GetLocalizedText("Supprimer")
-        Me.SaveMenuItem.Text = GetLocalizedText("Nouveau")
+        Me.NewCategMenuItem.Text = GetLocalizedText("Nouveau")
 
-        ' When ShopCode is "C", the sync folder label, its path box and SearchPanel are hidden.
+        ' When ShopCode is "C", the sync folder label, its path box and SyncFolderButton are hidden.
         ' The save folder row stays visible.
         If ShopCode = "C" Then
-            Me.TitleLabel.Visible = False
+            Me.SyncFolderLabel.Visible = False
             Me.FolderPathBox.Visible = False
-            Me.SearchPanel.Visible = False
+            Me.SyncFolderButton.Visible = False
         End If
         ' Clearing first drops the pages the designer placed, so the Add calls below alone decide
         ' which tabs show and in what order. The fields still hold the removed pages, so each one
@@ -174,13 +190,13 @@ Partial Public Class ShoppingForm
         OptionsTabs.TabPages.Add(Me.CategTab)
         OptionsTabs.TabPages.Add(Me.UnitTab)
         ' ShopTab is added only when ShopCode is "S", so tab indices are not fixed. Without it
-        ' FilesTab sits at index 2 and DetailsTab at 3; with it they move to 3 and 4. Select tabs
+        ' FilesTab sits at index 2 and MiscTab at 3; with it they move to 3 and 4. Select tabs
         ' by reference, not by index.
         If ShopCode = "S" Then
             OptionsTabs.TabPages.Add(Me.ShopTab)
         End If
         OptionsTabs.TabPages.Add(Me.FilesTab)
-        OptionsTabs.TabPages.Add(Me.DetailsTab)
+        OptionsTabs.TabPages.Add(Me.MiscTab)
     End Sub
 
     ''' <summary>
