@@ -101,7 +101,7 @@ Public Class ParametersTests
                                        Press(d.ApplyButton)
                                        SelectRow(d.ShopListView, "Market")
                                        Press(d.DeleteShopButton)
-                                       placements = Enumerable.Range(0, UBound(d.Slots, 2) + 1).Count(Function(i) d.Slots(0, i) = 1)
+                                       placements = Enumerable.Range(0, UBound(d.Placements, 2) + 1).Count(Function(i) d.Placements(0, i) = 1)
                                        EditLabel(d.ShopListView, "Corner", "Corner shop")
                                        SelectRow(d.ShopListView, "Market")
                                        Press(d.DeleteShopButton)
@@ -196,7 +196,7 @@ Public Class ParametersTests
         Dim status, note As String
         Try
             App.Reset("1", "<cfg Key=""Internet"" Value=""1"" />")
-            ShoppingForm.AutoSaveEnabled = True
+            ShoppingForm.InternetAvailable = True
             Dim main = App.StartMain()
             Assert.Equal("3.1", MainForm.LicenseServerStatus)
             IO.File.WriteAllText(info, "S;3.2" & vbLf)

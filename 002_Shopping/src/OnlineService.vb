@@ -7,7 +7,7 @@ Module OnlineService
     ''' <summary>
     ''' x is appended to the URL as it is, so it must start with the query separator and already be
     ''' escaped. Any failure, including the 5-second timeout, turns off
-    ''' ShoppingForm.AutoSaveEnabled.
+    ''' ShoppingForm.InternetAvailable.
     ''' </summary>
     Public Sub ReportUsage(ByVal x As String)
         Try
@@ -18,7 +18,7 @@ Module OnlineService
             WResp = WReq.GetResponse()
             WResp.Close()
         Catch ex As Exception
-            ShoppingForm.AutoSaveEnabled = False
+            ShoppingForm.InternetAvailable = False
         End Try
     End Sub
     ''' <summary>

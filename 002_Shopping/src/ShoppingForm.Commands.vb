@@ -6,9 +6,9 @@ Partial Public Class ShoppingForm
     Friend Shadows WithEvents CancelButton As DevComponents.DotNetBar.PanelEx
 
     ''' <summary>
-    ''' Setting SaveFolderTextBox.Text below also raises OnFolderChanged, which sets the same flags again.
+    ''' Setting SaveFolderTextBox.Text below also raises OnSaveFolderChanged, which sets the same flags again.
     ''' </summary>
-    Private Sub OnBrowseFolderClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFolderButton.Click
+    Private Sub OnBrowseSaveFolderClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFolderButton.Click
         FolderBrowserDialog.ShowNewFolderButton = True
         FolderBrowserDialog.SelectedPath = SaveFolderTextBox.Text
 
@@ -20,7 +20,7 @@ Partial Public Class ShoppingForm
         End If
     End Sub
 
-    Private Sub OnBrowsePathClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SyncFolderButton.Click
+    Private Sub OnBrowseSyncFolderClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SyncFolderButton.Click
         ' The new-folder button is hidden here, so this path can only be picked from folders that
         ' already exist.
         FolderBrowserDialog.ShowNewFolderButton = False
@@ -34,11 +34,11 @@ Partial Public Class ShoppingForm
         End If
     End Sub
 
-    Private Sub OnFolderChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFolderTextBox.TextChanged
+    Private Sub OnSaveFolderChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFolderTextBox.TextChanged
         UtilityHelpers.SetPanelEnabled(ApplyButton, True)
         _hasChanges = True
     End Sub
-    Private Sub OnPathTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FolderPathBox.TextChanged
+    Private Sub OnSyncFolderChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FolderPathBox.TextChanged
         UtilityHelpers.SetPanelEnabled(ApplyButton, True)
         _hasChanges = True
     End Sub
@@ -94,15 +94,15 @@ Partial Public Class ShoppingForm
 
     ''' <summary>
     ''' Column 0 is never examined. Each column whose row 0 equals the category number has all three
-    ''' rows set to 0, so Slots needs at least three rows.
+    ''' rows set to 0, so Placements needs at least three rows.
     ''' </summary>
-    Public Sub ClearSlotsFor(ByVal iNumCateg As Integer)
+    Public Sub ClearPlacementsFor(ByVal iShopNumber As Integer)
         Dim i As Integer
-        For i = 1 To UBound(Slots, 2)
-            If Slots(0, i) = iNumCateg Then
-                Slots(0, i) = 0
-                Slots(1, i) = 0
-                Slots(2, i) = 0
+        For i = 1 To UBound(Placements, 2)
+            If Placements(0, i) = iShopNumber Then
+                Placements(0, i) = 0
+                Placements(1, i) = 0
+                Placements(2, i) = 0
             End If
         Next
     End Sub
@@ -170,7 +170,7 @@ Partial Public Class ShoppingForm
         End If
     End Sub
 
-    Private Sub OnProductLabelEdited(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles ShopListView.AfterLabelEdit
+    Private Sub OnShopLabelEdited(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles ShopListView.AfterLabelEdit
         Dim NoteEnCours As Note
         Dim sLabel As String
         sLabel = Trim(e.Label)
@@ -185,7 +185,7 @@ Partial Public Class ShoppingForm
         End If
     End Sub
 
-    Private Sub OnProductBeginEdit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditShopButton.Click
+    Private Sub OnShopBeginEdit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditShopButton.Click
         If ShopListView.SelectedItems.Count = 1 Then
             ShopListView.SelectedItems(0).BeginEdit()
         End If
@@ -197,7 +197,7 @@ Partial Public Class ShoppingForm
         End If
     End Sub
 
-    Private Sub OnProductKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ShopListView.KeyDown
+    Private Sub OnShopKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ShopListView.KeyDown
         If e.KeyCode = Keys.F2 And ShopListView.SelectedItems.Count = 1 Then
             ShopListView.SelectedItems(0).BeginEdit()
         End If
@@ -207,21 +207,21 @@ Partial Public Class ShoppingForm
     ''' Click is handled rather than CheckedChanged, and Checked is tested again. The value goes to
     ''' MainForm at once, before Apply.
     ''' </summary>
-    Private Sub OnModeOneChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoListRadio.Click
+    Private Sub OnNoListChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoListRadio.Click
         If NoListRadio.Checked Then
             MainForm.StartupAction = "1"
         End If
         UtilityHelpers.SetPanelEnabled(ApplyButton, True)
     End Sub
 
-    Private Sub OnModeTwoChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewListRadio.Click
+    Private Sub OnNewListChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewListRadio.Click
         If NewListRadio.Checked Then
             MainForm.StartupAction = "2"
         End If
         UtilityHelpers.SetPanelEnabled(ApplyButton, True)
     End Sub
 
-    Private Sub OnModeThreeChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LastListRadio.Click
+    Private Sub OnLastListChecked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LastListRadio.Click
         If LastListRadio.Checked Then
             MainForm.StartupAction = "3"
         End If
@@ -231,7 +231,7 @@ Partial Public Class ShoppingForm
     ''' <summary>
     ''' The option is stored as the string "1" or "0".
     ''' </summary>
-    Private Sub OnOptionToggled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckInternetBox.Click
+    Private Sub OnCheckInternetToggled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckInternetBox.Click
         If CheckInternetBox.Checked Then
             MainForm.ServerSyncEnabled = "1"
         Else
@@ -266,8 +266,8 @@ Partial Public Class ShoppingForm
                 AvailableVersionValueLabel.Text = MainForm.LicenseServerStatus
             End If
         Next
-        ' The note follows the shared AutoSaveEnabled flag, not the reply above.
-        If Not AutoSaveEnabled Then
+        ' The note follows the shared InternetAvailable flag, not the reply above.
+        If Not InternetAvailable Then
             InternetLabel.Text = GetLocalizedText("NoInternet")
         Else
             InternetLabel.Text = ""

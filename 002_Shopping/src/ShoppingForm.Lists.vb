@@ -59,10 +59,10 @@ Partial Public Class ShoppingForm
         UtilityHelpers.ClearProducts(Products)
         UtilityHelpers.ClearCartEntries(Categories)
         UtilityHelpers.ClearCartLines(Units)
-        UtilityHelpers.ClearOrders(_colorItems)
+        UtilityHelpers.ClearOrders(_shops)
         ' Leaves one all-zero column at index 0. SaveData skips columns whose shop number is 0, so
         ' this column is never written back.
-        ReDim Slots(2, 0)
+        ReDim Placements(2, 0)
         Dim ligneFichier As String
         Dim fichierLecture As StreamReader
         Dim mots() As String
@@ -80,23 +80,23 @@ Partial Public Class ShoppingForm
                     mots = Split(ligneFichier, ";")
                     Select Case mots(0)
                         Case "T"
-                            troNouveau = UBound(Slots, 2) + 1
+                            troNouveau = UBound(Placements, 2) + 1
                             ' Each "T;shop;category;position" line adds one column. Val turns a
                             ' non-numeric field into 0.
-                            ReDim Preserve Slots(2, troNouveau)
-                            Slots(0, troNouveau) = Val(mots(1))
-                            Slots(1, troNouveau) = Val(mots(2))
-                            Slots(2, troNouveau) = Val(mots(3))
+                            ReDim Preserve Placements(2, troNouveau)
+                            Placements(0, troNouveau) = Val(mots(1))
+                            Placements(1, troNouveau) = Val(mots(2))
+                            Placements(2, troNouveau) = Val(mots(3))
                         Case "M"
                             unNewLocalisation = New Note
                             unNewLocalisation.Text = mots(1)
                             unNewLocalisation.Priority = mots(2)
-                            ' _colorIndex ends as the highest shop number read. AddShop hands out
+                            ' _shopCounter ends as the highest shop number read. AddShop hands out
                             ' the next one.
-                            If unNewLocalisation.Priority > _colorIndex Then
-                                _colorIndex = unNewLocalisation.Priority
+                            If unNewLocalisation.Priority > _shopCounter Then
+                                _shopCounter = unNewLocalisation.Priority
                             End If
-                            _colorItems.Add(unNewLocalisation, unNewLocalisation.Text)
+                            _shops.Add(unNewLocalisation, unNewLocalisation.Text)
                         Case "A"
                             prChNouveau = New Product
                             prChNouveau.Name = mots(1)
@@ -154,18 +154,18 @@ Partial Public Class ShoppingForm
         ' must not occur or it splits into extra fields on the next load.
         Dim fichierEcriture As New StreamWriter(NomFichier, False)
         Dim ind As Integer
-        For ind = 0 To UBound(Slots, 2)
+        For ind = 0 To UBound(Placements, 2)
             ' Shop number 0 marks the placeholder column left by LoadData.
-            If Slots(0, ind) <> 0 Then
-                LignePourEcrire = "T;" & Slots(0, ind)
-                LignePourEcrire = LignePourEcrire & ";" & Slots(1, ind)
-                LignePourEcrire = LignePourEcrire & ";" & Slots(2, ind)
+            If Placements(0, ind) <> 0 Then
+                LignePourEcrire = "T;" & Placements(0, ind)
+                LignePourEcrire = LignePourEcrire & ";" & Placements(1, ind)
+                LignePourEcrire = LignePourEcrire & ";" & Placements(2, ind)
                 fichierEcriture.WriteLine(LignePourEcrire)
             End If
         Next
-        For Each _colorRepo In _colorItems
-            LignePourEcrire = "M;" & _colorRepo.Text
-            LignePourEcrire = LignePourEcrire & ";" & _colorRepo.Priority
+        For Each _currentShop In _shops
+            LignePourEcrire = "M;" & _currentShop.Text
+            LignePourEcrire = LignePourEcrire & ";" & _currentShop.Priority
             fichierEcriture.WriteLine(LignePourEcrire)
         Next
         For Each _currentUnit In Units
@@ -262,13 +262,13 @@ Partial Public Class ShoppingForm
             Dim unItemTypesec As New ListViewItem(_currentCategory.Label)
             ' These shared fields serve as temporaries, and every instance of the form shares
             ' them.
-            DefaultRed = Val(_currentCategory.Red)
+            Red = Val(_currentCategory.Red)
             Green = Val(_currentCategory.Green)
             Blue = Val(_currentCategory.Blue)
             unItemTypesec.SubItems.Add(CStr(_currentCategory.Alpha))
             unItemTypesec.SubItems.Add(_currentCategory.Label)
             unItemTypesec.BackColor = _
-            System.Drawing.Color.FromArgb(DefaultRed, Green, Blue)
+            System.Drawing.Color.FromArgb(Red, Green, Blue)
             unItemTypesec.Tag = _currentCategory
             CategListView.Items.Add(unItemTypesec)
         Next
@@ -288,7 +288,7 @@ Partial Public Class ShoppingForm
         End If
     End Sub
 
-    Private Sub HandleCategoryCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewCategButton.Click
+    Private Sub OnNewCategoryClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewCategButton.Click
         AddCategory()
     End Sub
 
@@ -326,7 +326,7 @@ Partial Public Class ShoppingForm
     End Sub
 
     Public Sub ReadShopsFromList()
-        UtilityHelpers.ClearOrders(_colorItems)
+        UtilityHelpers.ClearOrders(_shops)
         Dim ind As Integer
         Dim unMagas As Note
         For ind = 0 To ShopListView.Items.Count - 1
@@ -334,12 +334,12 @@ Partial Public Class ShoppingForm
             ' CInt raises an error on a non-numeric number, where Val elsewhere yields 0.
             unMagas.Priority = CInt(ShopListView.Items(ind).SubItems(1).Text)
             unMagas.Text = ShopListView.Items(ind).Text
-            _colorItems.Add(unMagas, unMagas.Text)
+            _shops.Add(unMagas, unMagas.Text)
             ShopListView.Items(ind).Tag = unMagas
         Next
     End Sub
 
-    Private Sub HandleShopCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteCategButton.Click
+    Private Sub OnDeleteCategoryButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteCategButton.Click
         DeleteCategory()
     End Sub
 
@@ -371,27 +371,27 @@ Partial Public Class ShoppingForm
         UtilityHelpers.SetPanelEnabled(DeleteUnitButton, enabled)
     End Sub
 
-    Private Sub HandleUnitCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteUnitButton.Click
+    Private Sub OnDeleteUnitButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteUnitButton.Click
         DeleteUnit()
     End Sub
 
-    Private Sub HandleOrderCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewUnitButton.Click
+    Private Sub OnNewUnitButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewUnitButton.Click
         AddUnit()
     End Sub
 
     Public Sub FillShopList()
         ShopListView.Items.Clear()
         ShopListView.BeginUpdate()
-        For Each _colorRepo In _colorItems
-            Dim unItemLocal As New ListViewItem(_colorRepo.Text)
-            unItemLocal.SubItems.Add(CStr(_colorRepo.Priority))
-            unItemLocal.Tag = _colorRepo
+        For Each _currentShop In _shops
+            Dim unItemLocal As New ListViewItem(_currentShop.Text)
+            unItemLocal.SubItems.Add(CStr(_currentShop.Priority))
+            unItemLocal.Tag = _currentShop
             ShopListView.Items.Add(unItemLocal)
         Next
         ShopListView.EndUpdate()
     End Sub
 
-    Private Sub OpenShopOrder(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteShopButton.Click
+    Private Sub DeleteShop(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteShopButton.Click
         If ShopListView.SelectedItems.Count = 0 Then
             Exit Sub
         End If
@@ -404,7 +404,7 @@ Partial Public Class ShoppingForm
         ListViewHelper.ClearListSelection(ShopListView)
         If Not ConfirmAndRemoveItem(ShopListView, selNom, selIndex) Then Exit Sub
         ReadShopsFromList()
-        ClearSlotsFor(selNum)
+        ClearPlacementsFor(selNum)
         CategOrderListView.Items.Clear()
         CategOrderListView.Columns.Item(0).Text = GetLocalizedText("OrdreCateg")
         UtilityHelpers.SetPanelEnabled(DeleteShopButton, False)
@@ -413,14 +413,14 @@ Partial Public Class ShoppingForm
         _hasChanges = True
     End Sub
 
-    Private Sub OrderSelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ShopListView.SelectedIndexChanged
+    Private Sub ShopSelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ShopListView.SelectedIndexChanged
         SetOrderControlsEnabled(False)
         If ShopListView.SelectedItems.Count = 1 Then
             CategOrderListView.Columns.Item(0).Text = ShopListView.FocusedItem.Text
-            ' _categoryCount holds the selected shop's number. AppendOrderToPlacements writes
+            ' _selectedShopNumber holds the selected shop's number. AppendOrderToPlacements writes
             ' placements under it, so a shop must be selected before categories are moved.
-            _categoryCount = Val(ShopListView.FocusedItem.SubItems(1).Text)
-            FillOrderList(_categoryCount)
+            _selectedShopNumber = Val(ShopListView.FocusedItem.SubItems(1).Text)
+            FillOrderList(_selectedShopNumber)
             SetPanelsEnabled(True)
             UtilityHelpers.SetPanelEnabled(EditShopButton, True)
             UtilityHelpers.SetPanelEnabled(DeleteShopButton, True)
@@ -443,20 +443,20 @@ Partial Public Class ShoppingForm
         If resultNomMagas = MessBox.MessageResult.Cancel Then
             Exit Sub
         Else
-            ' Rejecting a duplicate name here avoids a duplicate-key error in _colorItems.Add,
+            ' Rejecting a duplicate name here avoids a duplicate-key error in _shops.Add,
             ' which is keyed by shop name.
             If ListViewHelper.ContainsItemText(ShopListView, nNomMagas) Then
                 Dim MsgErreur As String = GetLocalizedText("AutreMagasDejaNom")
                 UtilityHelpers.ShowMessage(MsgErreur)
                 Exit Sub
             End If
-            ' _colorIndex is never lowered here, so a removed shop's number is not handed out
+            ' _shopCounter is never lowered here, so a removed shop's number is not handed out
             ' again.
-            _colorIndex = _colorIndex + 1
+            _shopCounter = _shopCounter + 1
             unNouvelMagas = New Note
             unNouvelMagas.Text = nNomMagas
-            unNouvelMagas.Priority = _colorIndex
-            _colorItems.Add(unNouvelMagas, unNouvelMagas.Text)
+            unNouvelMagas.Priority = _shopCounter
+            _shops.Add(unNouvelMagas, unNouvelMagas.Text)
             ShopListView.BeginUpdate()
             unItemMagas = New ListViewItem(unNouvelMagas.Text)
             unItemMagas.SubItems.Add(CStr(unNouvelMagas.Priority))
@@ -476,11 +476,11 @@ Partial Public Class ShoppingForm
         ' listed. Example: columns (2,5,1) and (2,3,2) with shop 2 list category 5, then category
         ' 3.
         For indNumTypeSec As Integer = 1 To CategoryCounter
-            For ind = 0 To UBound(Slots, 2)
-                If Slots(2, ind) = indNumTypeSec Then
-                    If Slots(0, ind) = selNumSuivant Then
+            For ind = 0 To UBound(Placements, 2)
+                If Placements(2, ind) = indNumTypeSec Then
+                    If Placements(0, ind) = selNumSuivant Then
                         For Each _currentCategory In Categories
-                            If _currentCategory.Alpha = Slots(1, ind) Then
+                            If _currentCategory.Alpha = Placements(1, ind) Then
                                 Dim unItemTypesec As New ListViewItem(_currentCategory.Label)
                                 unItemTypesec.SubItems.Add(CStr(_currentCategory.Alpha))
                                 ' Subitem 1 carries the category number that
@@ -594,15 +594,15 @@ Partial Public Class ShoppingForm
         ' Rebuilds this shop's placements from the visible order. Positions are ind + 1 to match
         ' the 1-based loop in FillOrderList. Example: rows for categories 5 and 3 under shop 2
         ' append (2,5,1) and (2,3,2).
-        ClearSlotsFor(_categoryCount)
+        ClearPlacementsFor(_selectedShopNumber)
         Dim ind, indNouveau As Integer
         For ind = 0 To CategOrderListView.Items.Count - 1
-            indNouveau = UBound(Slots, 2) + 1
+            indNouveau = UBound(Placements, 2) + 1
             ' Each appended column resizes the array once, one ReDim Preserve per list row.
-            ReDim Preserve Slots(2, indNouveau)
-            Slots(0, indNouveau) = _categoryCount
-            Slots(1, indNouveau) = Val(CategOrderListView.Items(ind).SubItems(1).Text)
-            Slots(2, indNouveau) = ind + 1
+            ReDim Preserve Placements(2, indNouveau)
+            Placements(0, indNouveau) = _selectedShopNumber
+            Placements(1, indNouveau) = Val(CategOrderListView.Items(ind).SubItems(1).Text)
+            Placements(2, indNouveau) = ind + 1
         Next
     End Sub
 

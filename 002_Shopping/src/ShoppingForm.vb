@@ -110,8 +110,8 @@ Partial Public Class ShoppingForm
     Public _currentCategory As NamedColorStyle
     Public Units As Collection = New Collection
     Public _currentUnit As DefaultColorStyle
-    Public _colorItems As Collection = New Collection
-    Public _colorRepo As Note
+    Public _shops As Collection = New Collection
+    Public _currentShop As Note
 
 #End Region
 
@@ -223,23 +223,23 @@ Partial Public Class ShoppingForm
     ''' values. Each starts at 255, the top of the 0 to 255 range, which makes the default colour
     ''' white.
     ''' </summary>
-    Public Shared DefaultRed As Integer = 255
+    Public Shared Red As Integer = 255
     Public Shared Green As Integer = 255
     Public Shared Blue As Integer = 255
-    Public _categoryCount As Integer
+    Public _selectedShopNumber As Integer
     Public CategoryCounter As Integer = 0
     Public UnitCounter As Integer = 0
-    Public _colorIndex As Integer = 0
+    Public _shopCounter As Integer = 0
     ''' <summary>
     ''' Being Shared, this setting survives between openings of the dialog.
     ''' </summary>
-    Public Shared AutoSaveEnabled As Boolean = True
+    Public Shared InternetAvailable As Boolean = True
     Public _lastFolder As String
     ''' <summary>
     ''' Visual Basic array bounds are upper indices, so this is 3 rows by 1 column: 3 integers,
-    ''' Slots(0..2, 0).
+    ''' Placements(0..2, 0).
     ''' </summary>
-    Public Slots(2, 0) As Integer
+    Public Placements(2, 0) As Integer
     Public _selectedItemKey As String = ""
     Private _hasChanges As Boolean
     Private _components As System.ComponentModel.IContainer
