@@ -1,9 +1,8 @@
 Imports System.IO
 
 ''' <summary>
-''' The articles bar: the current database's articles (lvArt1) and categories (CategoryList). An
-''' article's unit is its Description and its category its Sku. A double-click puts an article on
-''' the active list.
+''' The articles bar: the current database's articles (lvArt1) and categories (CategoryList). A
+''' double-click puts an article on the active list.
 ''' </summary>
 Public Class ArticlePanel
     Inherits MainPanel
@@ -84,7 +83,7 @@ Public Class ArticlePanel
                     Case "M"
                         DetailData = New Note
                         DetailData.Text = fields(1)
-                        DetailData.Priority = CInt(fields(2))
+                        DetailData.Number = CInt(fields(2))
                         HistoryList.Add(DetailData, DetailData.Text)
                     Case "U"
                         OptionsData = New DefaultColorStyle
@@ -96,7 +95,7 @@ Public Class ArticlePanel
                         SecondaryData = New NamedColorStyle
                         SecondaryData.Code = fields(0)
                         SecondaryData.Label = fields(1)
-                        SecondaryData.Alpha = CInt(fields(2))
+                        SecondaryData.Number = CInt(fields(2))
                         SecondaryData.Red = Val(fields(3))
                         SecondaryData.Green = Val(fields(4))
                         SecondaryData.Blue = Val(fields(5))
@@ -106,9 +105,9 @@ Public Class ArticlePanel
                     Case "A"
                         PrimaryData = New Product
                         PrimaryData.Name = fields(1)
-                        PrimaryData.Description = fields(2)
+                        PrimaryData.Unit = fields(2)
                         PrimaryData.Price = CSng(UtilityHelpers.ParseDecimal(fields(3)))
-                        PrimaryData.Sku = fields(4)
+                        PrimaryData.Category = fields(4)
                         PrimaryData.Discount = CSng(UtilityHelpers.ParseDecimal(fields(5)))
                         ProductList.Add(PrimaryData, PrimaryData.Name)
                 End Select
@@ -120,10 +119,10 @@ Public Class ArticlePanel
         End Try
         For Each PrimaryData In ProductList
             Dim row As New ListViewItem(PrimaryData.Name)
-            row.SubItems.Add(PrimaryData.Sku)
-            row.SubItems.Add(PrimaryData.Description)
+            row.SubItems.Add(PrimaryData.Category)
+            row.SubItems.Add(PrimaryData.Unit)
             row.SubItems.Add(PrimaryData.Price.ToString("C"))
-            SelectCategory(PrimaryData.Sku)
+            SelectCategory(PrimaryData.Category)
             row.BackColor = Color.FromArgb(Red, Green, Blue)
             lvArt1.Items.Add(row)
         Next
@@ -152,17 +151,17 @@ Public Class ArticlePanel
             If Counters(0, column) <> 0 Then writer.WriteLine("T;" & Counters(0, column) & ";" & Counters(1, column) & ";" & Counters(2, column))
         Next
         For Each DetailData In HistoryList
-            writer.WriteLine("M;" & DetailData.Text & ";" & DetailData.Priority)
+            writer.WriteLine("M;" & DetailData.Text & ";" & DetailData.Number)
         Next
         For Each OptionsData In OrderList
             writer.WriteLine("U;" & OptionsData.Label)
         Next
         For Each SecondaryData In CartList
-            writer.WriteLine("C;" & SecondaryData.Label & ";" & SecondaryData.Alpha & ";" & SecondaryData.Red & ";" & SecondaryData.Green & ";" & SecondaryData.Blue)
+            writer.WriteLine("C;" & SecondaryData.Label & ";" & SecondaryData.Number & ";" & SecondaryData.Red & ";" & SecondaryData.Green & ";" & SecondaryData.Blue)
         Next
         For Each PrimaryData In ProductList
-            writer.WriteLine("A;" & PrimaryData.Name & ";" & PrimaryData.Description & ";" & _
-                UtilityHelpers.NormalizeDecimalSeparator(CStr(PrimaryData.Price)) & ";" & PrimaryData.Sku & ";" & _
+            writer.WriteLine("A;" & PrimaryData.Name & ";" & PrimaryData.Unit & ";" & _
+                UtilityHelpers.NormalizeDecimalSeparator(CStr(PrimaryData.Price)) & ";" & PrimaryData.Category & ";" & _
                 UtilityHelpers.NormalizeDecimalSeparator(CStr(PrimaryData.Discount)))
         Next
         writer.Close()
@@ -173,8 +172,8 @@ Public Class ArticlePanel
     Private Sub lvArt1_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles lvArt1.DoubleClick
         If MainForm.ActiveListWindow Is Nothing OrElse lvArt1.SelectedItems.Count = 0 Then Exit Sub
         PrimaryData = ProductList(lvArt1.SelectedItems(0).Text)
-        SelectCategory(PrimaryData.Sku)
-        MainForm.ActiveListWindow.AddArticle(PrimaryData.Name, PrimaryData.Sku, PrimaryData.Description, PrimaryData.Price, Color.FromArgb(Red, Green, Blue))
+        SelectCategory(PrimaryData.Category)
+        MainForm.ActiveListWindow.AddArticle(PrimaryData.Name, PrimaryData.Category, PrimaryData.Unit, PrimaryData.Price, Color.FromArgb(Red, Green, Blue))
     End Sub
 
     ''' <summary>Adds the article typed in the tools to the current database; a blank or used name and a bad price are refused.</summary>
@@ -197,8 +196,8 @@ Public Class ArticlePanel
         End Try
         PrimaryData = New Product
         PrimaryData.Name = name
-        PrimaryData.Description = UnitBox.Text
-        PrimaryData.Sku = CategoryBox.Text
+        PrimaryData.Unit = UnitBox.Text
+        PrimaryData.Category = CategoryBox.Text
         PrimaryData.Price = CSng(price)
         ProductList.Add(PrimaryData, name)
         SaveAndShow()

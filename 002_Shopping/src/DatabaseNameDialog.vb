@@ -184,7 +184,7 @@ Public Class DatabaseNameDialog
                                 MagasinT.Text = tValues(1)
                                 ' Unlike the Val calls, a non-numeric value here throws, which
                                 ' goes to the Catch below.
-                                MagasinT.Priority = CInt(tValues(2))
+                                MagasinT.Number = CInt(tValues(2))
                                 ' Items are keyed by their text, so a duplicate name in the source
                                 ' file throws here.
                                 MeasureItems.Add(MagasinT, MagasinT.Text)
@@ -196,16 +196,16 @@ Public Class DatabaseNameDialog
                                 If ShopCode = "S" Then
                                     ArticleT = New Product
                                     ArticleT.Name = tValues(1)
-                                    ArticleT.Description = tValues(2)
+                                    ArticleT.Unit = tValues(2)
                                     ArticleT.Price = CSng(UtilityHelpers.ParseDecimal(tValues(3)))
-                                    ArticleT.Sku = tValues(4)
+                                    ArticleT.Category = tValues(4)
                                     ArticleT.Discount = CSng(UtilityHelpers.ParseDecimal(tValues(5)))
                                     ArticleItems.Add(ArticleT, ArticleT.Name)
                                 Else
                                     ArticleNT = New Product
                                     ArticleNT.Name = tValues(1)
-                                    ArticleNT.Description = tValues(2)
-                                    ArticleNT.Sku = tValues(3)
+                                    ArticleNT.Unit = tValues(2)
+                                    ArticleNT.Category = tValues(3)
                                     ArticleNT.Discount = CSng(UtilityHelpers.ParseDecimal(tValues(4)))
                                     ArticleItems.Add(ArticleNT, ArticleNT.Name)
                                 End If
@@ -215,7 +215,7 @@ Public Class DatabaseNameDialog
                                 CatT = New NamedColorStyle
                                 CatT.Code = tValues(0)
                                 CatT.Label = tValues(1)
-                                CatT.Alpha = CInt(tValues(2))
+                                CatT.Number = CInt(tValues(2))
                                 CatT.Red = CInt(Val(tValues(3)))
                                 CatT.Green = CInt(Val(tValues(4)))
                                 CatT.Blue = CInt(Val(tValues(5)))
@@ -266,7 +266,7 @@ Public Class DatabaseNameDialog
         ' The Current* fields are reused as the loop variables.
         For Each CurrentMeasure In MeasureItems
             MaLigne = "M;" & CurrentMeasure.Text
-            MaLigne = MaLigne & ";" & CurrentMeasure.Priority
+            MaLigne = MaLigne & ";" & CurrentMeasure.Number
             MonTexte.WriteLine(MaLigne)
         Next
         For Each CurrentUser In UserItems
@@ -276,7 +276,7 @@ Public Class DatabaseNameDialog
 
         For Each CurrentCategory In CategoryItems
             MaLigne = "C;" & CurrentCategory.Label
-            MaLigne = MaLigne & ";" & CurrentCategory.Alpha
+            MaLigne = MaLigne & ";" & CurrentCategory.Number
             MaLigne = MaLigne & ";" & CurrentCategory.Red
             MaLigne = MaLigne & ";" & CurrentCategory.Green
             MaLigne = MaLigne & ";" & CurrentCategory.Blue
@@ -286,14 +286,14 @@ Public Class DatabaseNameDialog
         For Each CurrentArticle In ArticleItems
             If ShopCode = "S" Then
                 MaLigne = "A;" & CurrentArticle.Name
-                MaLigne = MaLigne & ";" & CurrentArticle.Description
+                MaLigne = MaLigne & ";" & CurrentArticle.Unit
                 MaLigne = MaLigne & ";" & UtilityHelpers.NormalizeDecimalSeparator(CStr(CurrentArticle.Price))
-                MaLigne = MaLigne & ";" & CurrentArticle.Sku
+                MaLigne = MaLigne & ";" & CurrentArticle.Category
                 MaLigne = MaLigne & ";" & UtilityHelpers.NormalizeDecimalSeparator(CStr(CurrentArticle.Discount))
             Else
                 MaLigne = "A;" & CurrentArticle.Name
-                MaLigne = MaLigne & ";" & CurrentArticle.Description
-                MaLigne = MaLigne & ";" & CurrentArticle.Sku
+                MaLigne = MaLigne & ";" & CurrentArticle.Unit
+                MaLigne = MaLigne & ";" & CurrentArticle.Category
                 MaLigne = MaLigne & ";" & UtilityHelpers.NormalizeDecimalSeparator(CStr(CurrentArticle.Discount))
             End If
             MonTexte.WriteLine(MaLigne)

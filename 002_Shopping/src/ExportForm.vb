@@ -78,7 +78,7 @@ Public Class ExportForm
             Case "M"
               store = New Note
               store.Text = tablo(1)
-              store.Priority = CInt(tablo(2))
+              store.Number = CInt(tablo(2))
               ' Collection keys must be unique. A second store, category, article or group with
               ' the same key throws, and the whole load fails.
               Stores.Add(store, store.Text, Nothing, Nothing)
@@ -87,7 +87,7 @@ Public Class ExportForm
               category = New NamedColorStyle
               category.Code = tablo(0)
               category.Label = tablo(1)
-              category.Alpha = CInt(tablo(2))
+              category.Number = CInt(tablo(2))
               category.Red = Val(tablo(3))
               category.Green = Val(tablo(4))
               category.Blue = Val(tablo(5))
@@ -95,15 +95,15 @@ Public Class ExportForm
             Case "A"
               article = New Product
               article.Name = tablo(1) 'Code Article
-              article.Description = tablo(2)   'Désignation
+              article.Unit = tablo(2)   'Unité
               ' Without the "S" shop code there is no price field, so the later fields shift left
               ' by one and Price keeps its default. The export still writes a price column.
               If RootForm.ShopCode = "S" Then
                 article.Price = UtilityHelpers.ParseDecimal(tablo(3))
-                article.Sku = tablo(4)
+                article.Category = tablo(4)
                 article.Discount = UtilityHelpers.ParseDecimal(tablo(5))
               Else
-                article.Sku = tablo(3)
+                article.Category = tablo(3)
                 article.Discount = UtilityHelpers.ParseDecimal(tablo(4))
               End If
               Articles.Add(article, article.Name, Nothing, Nothing)
@@ -172,9 +172,9 @@ Public Class ExportForm
       ' Export Article
       For Each article In Articles
         out = "A;" & article.Name
-        out &= ";" & article.Description
+        out &= ";" & article.Unit
         out &= ";" & UtilityHelpers.NormalizeDecimalSeparator(article.Price)
-        out &= ";" & article.Sku
+        out &= ";" & article.Category
         out &= ";" & UtilityHelpers.NormalizeDecimalSeparator(article.Discount)
         fic.WriteLine(out)
       Next
@@ -184,14 +184,14 @@ Public Class ExportForm
         ' Connaître le N°Magasin
         For Each store In Stores
           ' NA stays 0 if no store name matches the selection.
-          If store.Text = StoreList.SelectedItem Then NA = store.Priority
+          If store.Text = StoreList.SelectedItem Then NA = store.Number
         Next
         ' Recherche le planogramme à exporter sur le magasin sélectionné
         For i = 1 To UBound(Table, 2)
           If Val(Table(0, i)) = NA Then
             ' Exporte le planogramme
             For Each category In Categories
-              If category.Alpha = Table(1, i) Then
+              If category.Number = Table(1, i) Then
                 out = "C;" & category.Label
                 ' In store mode, the position comes from the layout row. In alphabetical mode, it
                 ' is the 1-based list index, so the third list item gives "C;Label;3;r;g;b".

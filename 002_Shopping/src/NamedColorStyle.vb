@@ -1,13 +1,13 @@
 Public Class NamedColorStyle
     Inherits Shopping.ColorStyle
 
-    Public IsHidden As Boolean
+    Public IsPlaced As Boolean
 
     Public Sub New()
         Red = 255
         Green = 255
         Blue = 255
-        IsHidden = False
+        IsPlaced = False
     End Sub
 
     ''' <summary>

@@ -1,9 +1,9 @@
 ''' <summary>
-''' A plain note text with an integer priority, whose range is unchecked.
+''' A shop: its name (Text) and its number, whose range is unchecked.
 ''' </summary>
 Public Class Note
 
     Public Text As String
-    Public Priority As Integer
+    Public Number As Integer
 
 End Class

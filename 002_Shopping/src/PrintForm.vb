@@ -139,7 +139,7 @@ Partial Public Class PrintForm
                         Case "M"
                             Dim listemagasins As New Note
                             listemagasins.Text = MyTab(1)
-                            listemagasins.Priority = MyTab(2)
+                            listemagasins.Number = MyTab(2)
                             'Ajouter la ligne au membre _storeItems
                             _storeItems.Add(listemagasins, listemagasins.Text)
                             StoreList.Items.Add(MyTab(1))
@@ -150,7 +150,7 @@ Partial Public Class PrintForm
                             listecategorie.Label = MyTab(1)
 
 
-                            listecategorie.Alpha = MyTab(2)
+                            listecategorie.Number = MyTab(2)
                             listecategorie.Red = Val(MyTab(3))
                             listecategorie.Green = Val(MyTab(4))
                             listecategorie.Blue = Val(MyTab(5))
@@ -196,7 +196,7 @@ Partial Public Class PrintForm
                 ReDim Preserve _articleRows(6, s + 1)
                 z = .ItemsListView.Items(s)
                 ' Column 0 holds the category and column 1 the item name; ligneMagasin later fills
-                ' column 5 with the category Alpha and column 6 with the store rank.
+                ' column 5 with the category Number and column 6 with the store rank.
                 _articleRows(0, s) = z.SubItems(1).Text
                 _articleRows(1, s) = z.Text
                 _articleRows(2, s) = z.SubItems(2).Text
@@ -224,7 +224,7 @@ Partial Public Class PrintForm
         For Each Listcat In _storeItems
             If (Listcat.Text) = (StoreList.SelectedItem) Then
                 ' The store is found by its displayed name; if none matches, IndexMag stays 0.
-                IndexMag = Listcat.Priority
+                IndexMag = Listcat.Number
             End If
         Next
 
@@ -233,13 +233,13 @@ Partial Public Class PrintForm
         For NArtMag = 0 To (UBound(_articleRows, 2) - 1)
             For Each listtabarr In _categoryItems
                 If (listtabarr.Label) = (_articleRows(0, NArtMag)) Then
-                    _articleRows(5, NArtMag) = CStr(listtabarr.Alpha)
+                    _articleRows(5, NArtMag) = CStr(listtabarr.Number)
                 End If
             Next
             '´pour connaitre le rang de la categorie dans le magasin
             For NCatArtCompt = 0 To UBound(_tariffGrid, 2)
-                ' A "T" line holds store priority, category Alpha and rank; "T;2;5;3" puts the
-                ' category whose Alpha is 5 in third place for the store whose Priority is 2.
+                ' A "T" line holds store number, category Number and rank; "T;2;5;3" puts the
+                ' category whose Number is 5 in third place for the store whose Number is 2.
                 If _tariffGrid(0, NCatArtCompt) = IndexMag And _tariffGrid(1, NCatArtCompt) = CDbl(_articleRows(5, NArtMag)) Then
                     _articleRows(6, NArtMag) = _tariffGrid(2, NCatArtCompt)
 

@@ -1,9 +1,9 @@
 Public Class Product
 
     Public Name As String
-    Public Description As String
+    Public Unit As String
     Public Price As Single = 0.0
-    Public Sku As String
+    Public Category As String
     Public Discount As Single = 0.0
     Public Quantity As Integer
     Public MinStock As Integer

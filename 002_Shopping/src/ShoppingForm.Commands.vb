@@ -276,8 +276,8 @@ Partial Public Class ShoppingForm
 
     ''' <summary>
     ''' SubItems(2) holds the name as of the last sync. When the visible text differs, every product
-    ''' whose Sku still carries the old name is moved to the new one. For example, "Fruit" renamed
-    ''' to "Fresh" rewrites Sku "Fruit" to "Fresh", then SubItems(2) becomes "Fresh" so the next
+    ''' whose Category still carries the old name is moved to the new one. For example, "Fruit" renamed
+    ''' to "Fresh" rewrites Category "Fruit" to "Fresh", then SubItems(2) becomes "Fresh" so the next
     ''' pass sees no change.
     ''' </summary>
     Private Sub SyncCategoryNames()
@@ -286,8 +286,8 @@ Partial Public Class ShoppingForm
         For i = 0 To CategListView.Items.Count - 1
             If CategListView.Items(i).Text <> CategListView.Items(i).SubItems(2).Text Then
                 For Each CurrentProduct In Products
-                    If CurrentProduct.Sku = CategListView.Items(i).SubItems(2).Text Then
-                        CurrentProduct.Sku = CategListView.Items(i).Text
+                    If CurrentProduct.Category = CategListView.Items(i).SubItems(2).Text Then
+                        CurrentProduct.Category = CategListView.Items(i).Text
                     End If
                 Next
             End If
@@ -296,7 +296,7 @@ Partial Public Class ShoppingForm
     End Sub
 
     ''' <summary>
-    ''' Same as SyncCategoryNames, but units are matched through Product.Description.
+    ''' Same as SyncCategoryNames, but units are matched through Product.Unit.
     ''' </summary>
     Private Sub SyncUnitNames()
         Dim i As Integer
@@ -304,8 +304,8 @@ Partial Public Class ShoppingForm
         For i = 0 To UnitListView.Items.Count - 1
             If UnitListView.Items(i).Text <> UnitListView.Items(i).SubItems(2).Text Then
                 For Each CurrentProduct In Products
-                    If CurrentProduct.Description = UnitListView.Items(i).SubItems(2).Text Then
-                        CurrentProduct.Description = UnitListView.Items(i).Text
+                    If CurrentProduct.Unit = UnitListView.Items(i).SubItems(2).Text Then
+                        CurrentProduct.Unit = UnitListView.Items(i).Text
                     End If
                 Next
             End If
@@ -314,7 +314,7 @@ Partial Public Class ShoppingForm
     End Sub
 
     ''' <summary>
-    ''' Products point to a category by its label in Sku, so a category still named there under
+    ''' Products point to a category by its label in Category, so a category still named there under
     ''' its last-synced name (SubItems(2)) is refused. The check reads FocusedItem, while the guard
     ''' only counts the selection.
     ''' </summary>
@@ -331,7 +331,7 @@ Partial Public Class ShoppingForm
         ' The loop variable is the public field CurrentProduct, so after any of these loops it
         ' holds a product from the scan, not what it held before.
         For Each CurrentProduct In Products
-            If CurrentProduct.Sku = CategListView.FocusedItem.SubItems(2).Text Then
+            If CurrentProduct.Category = CategListView.FocusedItem.SubItems(2).Text Then
                 Dim mess As String
                 mess = GetLocalizedText("CategUtilisee")
                 mess &= vbCrLf & GetLocalizedText("SuppPasPossible")
@@ -391,18 +391,18 @@ Partial Public Class ShoppingForm
             UtilityHelpers.ShowMessage(GetLocalizedText("AutreUnitDejaNom"))
             Exit Sub
         End If
-        ' The counter is raised before use: with UnitCounter at 4, the new unit gets Alpha 5.
+        ' The counter is raised before use: with UnitCounter at 4, the new unit gets Number 5.
         UnitCounter = UnitCounter + 1
         Unit = New DefaultColorStyle
         Unit.Code = "U"
         Unit.Label = sLabel
-        Unit.Alpha = UnitCounter
+        Unit.Number = UnitCounter
         Units.Add(Unit, Unit.Label)
         UnitListView.BeginUpdate()
-        ' Column layout: text is the label, SubItems(1) the Alpha number, SubItems(2) the
+        ' Column layout: text is the label, SubItems(1) the Number, SubItems(2) the
         ' last-synced label that SyncUnitNames compares against.
         NewListViewItem = New ListViewItem(Unit.Label)
-        NewListViewItem.SubItems.Add(CStr(Unit.Alpha))
+        NewListViewItem.SubItems.Add(CStr(Unit.Number))
         NewListViewItem.SubItems.Add(Unit.Label)
         NewListViewItem.Tag = Unit
         UnitListView.Items.Add(NewListViewItem)
@@ -434,7 +434,7 @@ Partial Public Class ShoppingForm
         CategNew = New NamedColorStyle
         CategNew.Code = "C"
         CategNew.Label = sLabel
-        CategNew.Alpha = CategoryCounter
+        CategNew.Number = CategoryCounter
         CategNew.Red = choosecol.Color.R
         CategNew.Green = choosecol.Color.G
         CategNew.Blue = choosecol.Color.B
@@ -442,7 +442,7 @@ Partial Public Class ShoppingForm
         Categories.Add(CategNew, CategNew.Label)
         CategListView.BeginUpdate()
         NewListViewItem = New ListViewItem(CategNew.Label)
-        NewListViewItem.SubItems.Add(CStr(CategNew.Alpha))
+        NewListViewItem.SubItems.Add(CStr(CategNew.Number))
         NewListViewItem.SubItems.Add(CategNew.Label)
         NewListViewItem.BackColor = choosecol.Color
         NewListViewItem.Tag = CategNew
@@ -464,7 +464,7 @@ Partial Public Class ShoppingForm
         iIntCat = UnitListView.FocusedItem.Index
 
         For Each CurrentProduct In Products
-            If CurrentProduct.Description = UnitListView.FocusedItem.SubItems(2).Text Then
+            If CurrentProduct.Unit = UnitListView.FocusedItem.SubItems(2).Text Then
                 Dim mess As String
                 mess = GetLocalizedText("UnitUtilisee")
                 mess &= vbCrLf & GetLocalizedText("SuppPasPossible")

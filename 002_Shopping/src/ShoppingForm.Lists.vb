@@ -90,26 +90,26 @@ Partial Public Class ShoppingForm
                         Case "M"
                             unNewLocalisation = New Note
                             unNewLocalisation.Text = mots(1)
-                            unNewLocalisation.Priority = mots(2)
+                            unNewLocalisation.Number = mots(2)
                             ' _shopCounter ends as the highest shop number read. AddShop hands out
                             ' the next one.
-                            If unNewLocalisation.Priority > _shopCounter Then
-                                _shopCounter = unNewLocalisation.Priority
+                            If unNewLocalisation.Number > _shopCounter Then
+                                _shopCounter = unNewLocalisation.Number
                             End If
                             _shops.Add(unNewLocalisation, unNewLocalisation.Text)
                         Case "A"
                             prChNouveau = New Product
                             prChNouveau.Name = mots(1)
-                            prChNouveau.Description = mots(2)
+                            prChNouveau.Unit = mots(2)
                             ' The "A" layout depends on ShopCode. With "S" the price sits at field
                             ' 3 and every later field moves one place, so SaveData must use the
                             ' same layout under the same setting.
                             If RootForm.ShopCode = "S" Then
                                 prChNouveau.Price = CSng(UtilityHelpers.ParseDecimal(mots(3)))
-                                prChNouveau.Sku = mots(4)
+                                prChNouveau.Category = mots(4)
                                 prChNouveau.Discount = CSng(UtilityHelpers.ParseDecimal(mots(5)))
                             Else
-                                prChNouveau.Sku = mots(3)
+                                prChNouveau.Category = mots(3)
                                 prChNouveau.Discount = CSng(UtilityHelpers.ParseDecimal(mots(4)))
                             End If
                             Products.Add(prChNouveau, prChNouveau.Name)
@@ -118,11 +118,11 @@ Partial Public Class ShoppingForm
                             ' Code takes the record type, so it is always "C" here.
                             unNewCateg.Code = mots(0)
                             unNewCateg.Label = mots(1)
-                            unNewCateg.Alpha = mots(2)
+                            unNewCateg.Number = mots(2)
                             ' CategoryCounter ends as the highest category number and bounds the
                             ' position loop in FillOrderList.
-                            If unNewCateg.Alpha > CategoryCounter Then
-                                CategoryCounter = unNewCateg.Alpha
+                            If unNewCateg.Number > CategoryCounter Then
+                                CategoryCounter = unNewCateg.Number
                             End If
                             unNewCateg.Red = Val(mots(3))
                             unNewCateg.Green = Val(mots(4))
@@ -132,8 +132,8 @@ Partial Public Class ShoppingForm
                             unNewUnite = New DefaultColorStyle
                             unNewUnite.Code = mots(0)
                             unNewUnite.Label = mots(1)
-                            If unNewUnite.Alpha > UnitCounter Then
-                                UnitCounter = unNewUnite.Alpha
+                            If unNewUnite.Number > UnitCounter Then
+                                UnitCounter = unNewUnite.Number
                             End If
                             Units.Add(unNewUnite, unNewUnite.Label)
                     End Select
@@ -165,7 +165,7 @@ Partial Public Class ShoppingForm
         Next
         For Each _currentShop In _shops
             LignePourEcrire = "M;" & _currentShop.Text
-            LignePourEcrire = LignePourEcrire & ";" & _currentShop.Priority
+            LignePourEcrire = LignePourEcrire & ";" & _currentShop.Number
             fichierEcriture.WriteLine(LignePourEcrire)
         Next
         For Each _currentUnit In Units
@@ -175,7 +175,7 @@ Partial Public Class ShoppingForm
         Next
         For Each _currentCategory In Categories
             LignePourEcrire = "C;" & _currentCategory.Label
-            LignePourEcrire = LignePourEcrire & ";" & _currentCategory.Alpha
+            LignePourEcrire = LignePourEcrire & ";" & _currentCategory.Number
             LignePourEcrire = LignePourEcrire & ";" & _currentCategory.Red
             LignePourEcrire = LignePourEcrire & ";" & _currentCategory.Green
             LignePourEcrire = LignePourEcrire & ";" & _currentCategory.Blue
@@ -183,13 +183,13 @@ Partial Public Class ShoppingForm
         Next
         For Each CurrentProduct In Products
             LignePourEcrire = "A;" & CurrentProduct.Name
-            LignePourEcrire = LignePourEcrire & ";" & CurrentProduct.Description
+            LignePourEcrire = LignePourEcrire & ";" & CurrentProduct.Unit
             ' Price is written only when ShopCode is "S", matching the field layout LoadData
             ' expects.
             If RootForm.ShopCode = "S" Then
                 LignePourEcrire = LignePourEcrire & ";" & UtilityHelpers.NormalizeDecimalSeparator(CStr(CurrentProduct.Price))
             End If
-            LignePourEcrire = LignePourEcrire & ";" & CurrentProduct.Sku
+            LignePourEcrire = LignePourEcrire & ";" & CurrentProduct.Category
             LignePourEcrire = LignePourEcrire & ";" & UtilityHelpers.NormalizeDecimalSeparator(CStr(CurrentProduct.Discount))
             fichierEcriture.WriteLine(LignePourEcrire)
         Next
@@ -265,7 +265,7 @@ Partial Public Class ShoppingForm
             Red = Val(_currentCategory.Red)
             Green = Val(_currentCategory.Green)
             Blue = Val(_currentCategory.Blue)
-            unItemTypesec.SubItems.Add(CStr(_currentCategory.Alpha))
+            unItemTypesec.SubItems.Add(CStr(_currentCategory.Number))
             unItemTypesec.SubItems.Add(_currentCategory.Label)
             unItemTypesec.BackColor = _
             System.Drawing.Color.FromArgb(Red, Green, Blue)
@@ -300,7 +300,7 @@ Partial Public Class ShoppingForm
             uneCateg = New NamedColorStyle
             uneCateg.Code = "C"
             uneCateg.Label = CategListView.Items(ind).Text
-            uneCateg.Alpha = Val(CategListView.Items(ind).SubItems(1).Text)
+            uneCateg.Number = Val(CategListView.Items(ind).SubItems(1).Text)
             ' Colour is kept only in BackColor, so it is read back from there. Subitem 1 supplies
             ' the category number, and the list order becomes the saved order.
             uneCateg.Red = Val(CategListView.Items(ind).BackColor.R.ToString)
@@ -332,7 +332,7 @@ Partial Public Class ShoppingForm
         For ind = 0 To ShopListView.Items.Count - 1
             unMagas = New Note
             ' CInt raises an error on a non-numeric number, where Val elsewhere yields 0.
-            unMagas.Priority = CInt(ShopListView.Items(ind).SubItems(1).Text)
+            unMagas.Number = CInt(ShopListView.Items(ind).SubItems(1).Text)
             unMagas.Text = ShopListView.Items(ind).Text
             _shops.Add(unMagas, unMagas.Text)
             ShopListView.Items(ind).Tag = unMagas
@@ -348,7 +348,7 @@ Partial Public Class ShoppingForm
         UnitListView.BeginUpdate()
         For Each _currentUnit In Units
             Dim unItemUnite As New ListViewItem(_currentUnit.Label)
-            unItemUnite.SubItems.Add(CStr(_currentUnit.Alpha))
+            unItemUnite.SubItems.Add(CStr(_currentUnit.Number))
             unItemUnite.SubItems.Add(_currentUnit.Label)
             unItemUnite.Tag = _currentUnit
             UnitListView.Items.Add(unItemUnite)
@@ -384,7 +384,7 @@ Partial Public Class ShoppingForm
         ShopListView.BeginUpdate()
         For Each _currentShop In _shops
             Dim unItemLocal As New ListViewItem(_currentShop.Text)
-            unItemLocal.SubItems.Add(CStr(_currentShop.Priority))
+            unItemLocal.SubItems.Add(CStr(_currentShop.Number))
             unItemLocal.Tag = _currentShop
             ShopListView.Items.Add(unItemLocal)
         Next
@@ -455,11 +455,11 @@ Partial Public Class ShoppingForm
             _shopCounter = _shopCounter + 1
             unNouvelMagas = New Note
             unNouvelMagas.Text = nNomMagas
-            unNouvelMagas.Priority = _shopCounter
+            unNouvelMagas.Number = _shopCounter
             _shops.Add(unNouvelMagas, unNouvelMagas.Text)
             ShopListView.BeginUpdate()
             unItemMagas = New ListViewItem(unNouvelMagas.Text)
-            unItemMagas.SubItems.Add(CStr(unNouvelMagas.Priority))
+            unItemMagas.SubItems.Add(CStr(unNouvelMagas.Number))
             unItemMagas.Tag = unNouvelMagas
             ShopListView.Items.Add(unItemMagas)
             ShopListView.EndUpdate()
@@ -480,9 +480,9 @@ Partial Public Class ShoppingForm
                 If Placements(2, ind) = indNumTypeSec Then
                     If Placements(0, ind) = selNumSuivant Then
                         For Each _currentCategory In Categories
-                            If _currentCategory.Alpha = Placements(1, ind) Then
+                            If _currentCategory.Number = Placements(1, ind) Then
                                 Dim unItemTypesec As New ListViewItem(_currentCategory.Label)
-                                unItemTypesec.SubItems.Add(CStr(_currentCategory.Alpha))
+                                unItemTypesec.SubItems.Add(CStr(_currentCategory.Number))
                                 ' Subitem 1 carries the category number that
                                 ' AppendOrderToPlacements writes back. Subitem 2 holds the shop
                                 ' number.
@@ -493,7 +493,7 @@ Partial Public Class ShoppingForm
                                 CategOrderListView.Items.Add(unItemTypesec)
                                 ' Marks categories already placed so the second pass appends only
                                 ' the unplaced ones.
-                                _currentCategory.IsHidden = True
+                                _currentCategory.IsPlaced = True
                             End If
                         Next
                     End If
@@ -503,16 +503,16 @@ Partial Public Class ShoppingForm
         ' Unplaced categories follow the ordered ones in collection order. The flag is cleared on
         ' placed ones so the next call starts with every category unmarked.
         For Each _currentCategory In Categories
-            If Not _currentCategory.IsHidden Then
+            If Not _currentCategory.IsPlaced Then
                 Dim unItemTypesec As New ListViewItem(_currentCategory.Label)
                 unItemTypesec.BackColor = _
                 System.Drawing.Color.FromArgb(Val(_currentCategory.Red), _
                 Val(_currentCategory.Green), Val(_currentCategory.Blue))
-                unItemTypesec.SubItems.Add(CStr(_currentCategory.Alpha))
+                unItemTypesec.SubItems.Add(CStr(_currentCategory.Number))
                 unItemTypesec.SubItems.Add(CStr(selNumSuivant))
                 CategOrderListView.Items.Add(unItemTypesec)
             Else
-                _currentCategory.IsHidden = False
+                _currentCategory.IsPlaced = False
             End If
         Next
         CategOrderListView.EndUpdate()
