@@ -57,11 +57,11 @@ Public Class ArticlePanel
 
     ''' <summary>Reads the database MainForm.CurrentListFullPath names (T, M, U, C and A lines) and shows it.</summary>
     Public Sub LoadArticles()
-        UtilityHelpers.ClearProducts(ProductList)
-        UtilityHelpers.ClearCartEntries(CartList)
-        UtilityHelpers.ClearOrders(OrderList)
-        UtilityHelpers.ClearCartLines(HistoryList)
-        ReDim Counters(2, 0)
+        UtilityHelpers.ClearProducts(Products)
+        UtilityHelpers.ClearCartEntries(Categories)
+        UtilityHelpers.ClearOrders(Units)
+        UtilityHelpers.ClearCartLines(Shops)
+        ReDim Placements(2, 0)
         lvArt1.Items.Clear()
         CategoryList.Items.Clear()
         CategoryBox.Items.Clear()
@@ -75,41 +75,41 @@ Public Class ArticlePanel
                 fields = Split(line, ";")
                 Select Case fields(0)
                     Case "T"
-                        column = UBound(Counters, 2) + 1
-                        ReDim Preserve Counters(2, column)
-                        Counters(0, column) = Val(fields(1))
-                        Counters(1, column) = Val(fields(2))
-                        Counters(2, column) = Val(fields(3))
+                        column = UBound(Placements, 2) + 1
+                        ReDim Preserve Placements(2, column)
+                        Placements(0, column) = Val(fields(1))
+                        Placements(1, column) = Val(fields(2))
+                        Placements(2, column) = Val(fields(3))
                     Case "M"
-                        DetailData = New Note
-                        DetailData.Text = fields(1)
-                        DetailData.Number = CInt(fields(2))
-                        HistoryList.Add(DetailData, DetailData.Text)
+                        CurrentShop = New Note
+                        CurrentShop.Text = fields(1)
+                        CurrentShop.Number = CInt(fields(2))
+                        Shops.Add(CurrentShop, CurrentShop.Text)
                     Case "U"
-                        OptionsData = New DefaultColorStyle
-                        OptionsData.Code = fields(0)
-                        OptionsData.Label = fields(1)
-                        OrderList.Add(OptionsData, OptionsData.Label)
-                        UnitBox.Items.Add(OptionsData.Label)
+                        CurrentUnit = New DefaultColorStyle
+                        CurrentUnit.Code = fields(0)
+                        CurrentUnit.Label = fields(1)
+                        Units.Add(CurrentUnit, CurrentUnit.Label)
+                        UnitBox.Items.Add(CurrentUnit.Label)
                     Case "C"
-                        SecondaryData = New NamedColorStyle
-                        SecondaryData.Code = fields(0)
-                        SecondaryData.Label = fields(1)
-                        SecondaryData.Number = CInt(fields(2))
-                        SecondaryData.Red = Val(fields(3))
-                        SecondaryData.Green = Val(fields(4))
-                        SecondaryData.Blue = Val(fields(5))
-                        CartList.Add(SecondaryData, SecondaryData.Label)
-                        CategoryList.Items.Add(SecondaryData.Label)
-                        CategoryBox.Items.Add(SecondaryData.Label)
+                        CurrentCategory = New NamedColorStyle
+                        CurrentCategory.Code = fields(0)
+                        CurrentCategory.Label = fields(1)
+                        CurrentCategory.Number = CInt(fields(2))
+                        CurrentCategory.Red = Val(fields(3))
+                        CurrentCategory.Green = Val(fields(4))
+                        CurrentCategory.Blue = Val(fields(5))
+                        Categories.Add(CurrentCategory, CurrentCategory.Label)
+                        CategoryList.Items.Add(CurrentCategory.Label)
+                        CategoryBox.Items.Add(CurrentCategory.Label)
                     Case "A"
-                        PrimaryData = New Product
-                        PrimaryData.Name = fields(1)
-                        PrimaryData.Unit = fields(2)
-                        PrimaryData.Price = CSng(UtilityHelpers.ParseDecimal(fields(3)))
-                        PrimaryData.Category = fields(4)
-                        PrimaryData.Discount = CSng(UtilityHelpers.ParseDecimal(fields(5)))
-                        ProductList.Add(PrimaryData, PrimaryData.Name)
+                        CurrentProduct = New Product
+                        CurrentProduct.Name = fields(1)
+                        CurrentProduct.Unit = fields(2)
+                        CurrentProduct.Price = CSng(UtilityHelpers.ParseDecimal(fields(3)))
+                        CurrentProduct.Category = fields(4)
+                        CurrentProduct.Discount = CSng(UtilityHelpers.ParseDecimal(fields(5)))
+                        Products.Add(CurrentProduct, CurrentProduct.Name)
                 End Select
                 line = reader.ReadLine
             Loop
@@ -117,12 +117,12 @@ Public Class ArticlePanel
         Catch
             UtilityHelpers.ShowMessage(GetResourceText("ErreurFichData"))
         End Try
-        For Each PrimaryData In ProductList
-            Dim row As New ListViewItem(PrimaryData.Name)
-            row.SubItems.Add(PrimaryData.Category)
-            row.SubItems.Add(PrimaryData.Unit)
-            row.SubItems.Add(PrimaryData.Price.ToString("C"))
-            SelectCategory(PrimaryData.Category)
+        For Each CurrentProduct In Products
+            Dim row As New ListViewItem(CurrentProduct.Name)
+            row.SubItems.Add(CurrentProduct.Category)
+            row.SubItems.Add(CurrentProduct.Unit)
+            row.SubItems.Add(CurrentProduct.Price.ToString("C"))
+            SelectCategory(CurrentProduct.Category)
             row.BackColor = Color.FromArgb(Red, Green, Blue)
             lvArt1.Items.Add(row)
         Next
@@ -137,9 +137,9 @@ Public Class ArticlePanel
     ''' <summary>Sets Red, Green and Blue to the category's colour, white for an unknown one.</summary>
     Public Sub SelectCategory(ByVal label As String)
         Red = 255 : Green = 255 : Blue = 255
-        For Each SecondaryData In CartList
-            If SecondaryData.Label = label Then
-                Red = SecondaryData.Red : Green = SecondaryData.Green : Blue = SecondaryData.Blue
+        For Each CurrentCategory In Categories
+            If CurrentCategory.Label = label Then
+                Red = CurrentCategory.Red : Green = CurrentCategory.Green : Blue = CurrentCategory.Blue
             End If
         Next
     End Sub
@@ -147,22 +147,22 @@ Public Class ArticlePanel
     ''' <summary>Writes the loaded database to fileName in the layout LoadArticles reads, then reloads the bar when asked.</summary>
     Public Sub Save(ByVal fileName As String, ByVal reload As Boolean)
         Dim writer As New StreamWriter(fileName, False, System.Text.Encoding.UTF8)
-        For column As Integer = 0 To UBound(Counters, 2)
-            If Counters(0, column) <> 0 Then writer.WriteLine("T;" & Counters(0, column) & ";" & Counters(1, column) & ";" & Counters(2, column))
+        For column As Integer = 0 To UBound(Placements, 2)
+            If Placements(0, column) <> 0 Then writer.WriteLine("T;" & Placements(0, column) & ";" & Placements(1, column) & ";" & Placements(2, column))
         Next
-        For Each DetailData In HistoryList
-            writer.WriteLine("M;" & DetailData.Text & ";" & DetailData.Number)
+        For Each CurrentShop In Shops
+            writer.WriteLine("M;" & CurrentShop.Text & ";" & CurrentShop.Number)
         Next
-        For Each OptionsData In OrderList
-            writer.WriteLine("U;" & OptionsData.Label)
+        For Each CurrentUnit In Units
+            writer.WriteLine("U;" & CurrentUnit.Label)
         Next
-        For Each SecondaryData In CartList
-            writer.WriteLine("C;" & SecondaryData.Label & ";" & SecondaryData.Number & ";" & SecondaryData.Red & ";" & SecondaryData.Green & ";" & SecondaryData.Blue)
+        For Each CurrentCategory In Categories
+            writer.WriteLine("C;" & CurrentCategory.Label & ";" & CurrentCategory.Number & ";" & CurrentCategory.Red & ";" & CurrentCategory.Green & ";" & CurrentCategory.Blue)
         Next
-        For Each PrimaryData In ProductList
-            writer.WriteLine("A;" & PrimaryData.Name & ";" & PrimaryData.Unit & ";" & _
-                UtilityHelpers.NormalizeDecimalSeparator(CStr(PrimaryData.Price)) & ";" & PrimaryData.Category & ";" & _
-                UtilityHelpers.NormalizeDecimalSeparator(CStr(PrimaryData.Discount)))
+        For Each CurrentProduct In Products
+            writer.WriteLine("A;" & CurrentProduct.Name & ";" & CurrentProduct.Unit & ";" & _
+                UtilityHelpers.NormalizeDecimalSeparator(CStr(CurrentProduct.Price)) & ";" & CurrentProduct.Category & ";" & _
+                UtilityHelpers.NormalizeDecimalSeparator(CStr(CurrentProduct.Discount)))
         Next
         writer.Close()
         If reload Then LoadArticles()
@@ -171,9 +171,9 @@ Public Class ArticlePanel
     ''' <summary>Puts the double-clicked article on the active list, in its category's colour.</summary>
     Private Sub lvArt1_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles lvArt1.DoubleClick
         If MainForm.ActiveListWindow Is Nothing OrElse lvArt1.SelectedItems.Count = 0 Then Exit Sub
-        PrimaryData = ProductList(lvArt1.SelectedItems(0).Text)
-        SelectCategory(PrimaryData.Category)
-        MainForm.ActiveListWindow.AddArticle(PrimaryData.Name, PrimaryData.Category, PrimaryData.Unit, PrimaryData.Price, Color.FromArgb(Red, Green, Blue))
+        CurrentProduct = Products(lvArt1.SelectedItems(0).Text)
+        SelectCategory(CurrentProduct.Category)
+        MainForm.ActiveListWindow.AddArticle(CurrentProduct.Name, CurrentProduct.Category, CurrentProduct.Unit, CurrentProduct.Price, Color.FromArgb(Red, Green, Blue))
     End Sub
 
     ''' <summary>Adds the article typed in the tools to the current database; a blank or used name and a bad price are refused.</summary>
@@ -194,12 +194,12 @@ Public Class ArticlePanel
             UtilityHelpers.ShowMessage(GetResourceText("PrixInvalide"))
             Exit Sub
         End Try
-        PrimaryData = New Product
-        PrimaryData.Name = name
-        PrimaryData.Unit = UnitBox.Text
-        PrimaryData.Category = CategoryBox.Text
-        PrimaryData.Price = CSng(price)
-        ProductList.Add(PrimaryData, name)
+        CurrentProduct = New Product
+        CurrentProduct.Name = name
+        CurrentProduct.Unit = UnitBox.Text
+        CurrentProduct.Category = CategoryBox.Text
+        CurrentProduct.Price = CSng(price)
+        Products.Add(CurrentProduct, name)
         SaveAndShow()
         NameBox.Clear()
         PriceBox.Clear()
@@ -207,7 +207,7 @@ Public Class ArticlePanel
 
     Private Sub DeleteButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteButton.Click
         If lvArt1.SelectedItems.Count = 0 Then Exit Sub
-        ProductList.Remove(lvArt1.SelectedItems(0).Text)
+        Products.Remove(lvArt1.SelectedItems(0).Text)
         SaveAndShow()
     End Sub
 

@@ -2,24 +2,24 @@ Imports DevComponents.DotNetBar
 Imports System.IO
 
 ''' <summary>
-''' Dialog that names a new list file, can fill it from an existing list file, then writes it; it
+''' Dialog that names a new database file, can fill it from an existing database, then writes it; it
 ''' leaves the new file name in MainForm.NewListName.
 ''' </summary>
 Public Class DatabaseNameDialog
     Inherits RootForm
     Public ArticleItems As New Collection
     Public CategoryItems As New Collection
-    Public UserItems As New Collection
-    Public MeasureItems As New Collection
+    Public UnitItems As New Collection
+    Public ShopItems As New Collection
     Public CurrentArticle As Product
     Public CurrentCategory As NamedColorStyle
-    Public CurrentUser As DefaultColorStyle
-    Public CurrentMeasure As Note
+    Public CurrentUnit As DefaultColorStyle
+    Public CurrentShop As Note
     ''' <summary>
     ''' Column 0 is an empty slot and triples are added from column 1 on. The writer skips any
     ''' column whose first value is 0, so this slot never reaches the file.
     ''' </summary>
-    Public TripleValues(2, 0) As Integer
+    Public Placements(2, 0) As Integer
 
     Public Sub New()
         MyBase.New()
@@ -39,7 +39,7 @@ Public Class DatabaseNameDialog
         Me.Text = GetLocalizedText("NouvBdD")
     End Sub
 
-    Private Sub fNewBdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+    Private Sub CancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
         ' Cancel leaves NewListName empty.
         MainForm.NewListName = ""
         Close()
@@ -106,7 +106,7 @@ Public Class DatabaseNameDialog
 
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UseExistingCheck.CheckedChanged
+    Private Sub UseExistingCheck_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UseExistingCheck.CheckedChanged
         If UseExistingCheck.Checked Then
             DatabaseListBox.Enabled = True
             AllDataRadio.Enabled = True
@@ -139,11 +139,11 @@ Public Class DatabaseNameDialog
 
         ' Start each read from one empty column and empty collections, so a second read doesn't
         ' add to the first.
-        ReDim TripleValues(2, 0)
+        ReDim Placements(2, 0)
         UtilityHelpers.ClearProducts(ArticleItems)
         UtilityHelpers.ClearCartEntries(CategoryItems)
-        UtilityHelpers.ClearCartLines(UserItems)
-        UtilityHelpers.ClearOrders(MeasureItems)
+        UtilityHelpers.ClearCartLines(UnitItems)
+        UtilityHelpers.ClearOrders(ShopItems)
 
         Dim MaLigne As String
         Dim MonTexte As StreamReader = Nothing
@@ -169,14 +169,14 @@ Public Class DatabaseNameDialog
                                 ' ReDim Preserve can only grow the last dimension, which is why
                                 ' each triple is a column of (2, n). For example, two T lines give
                                 ' UBound 2, with data in columns 1 and 2.
-                                UpTab = UBound(TripleValues, 2) + 1
-                                ReDim Preserve TripleValues(2, UpTab)
+                                UpTab = UBound(Placements, 2) + 1
+                                ReDim Preserve Placements(2, UpTab)
                                 ' Val reads only the leading number, so "12abc" gives 12 and text
                                 ' gives 0. A first value of 0 is read but then dropped by the
                                 ' writer.
-                                TripleValues(0, UpTab) = CInt(Val(tValues(1)))
-                                TripleValues(1, UpTab) = CInt(Val(tValues(2)))
-                                TripleValues(2, UpTab) = CInt(Val(tValues(3)))
+                                Placements(0, UpTab) = CInt(Val(tValues(1)))
+                                Placements(1, UpTab) = CInt(Val(tValues(2)))
+                                Placements(2, UpTab) = CInt(Val(tValues(3)))
                             End If
                         Case "M"
                             If fMagasins = True Then
@@ -187,7 +187,7 @@ Public Class DatabaseNameDialog
                                 MagasinT.Number = CInt(tValues(2))
                                 ' Items are keyed by their text, so a duplicate name in the source
                                 ' file throws here.
-                                MeasureItems.Add(MagasinT, MagasinT.Text)
+                                ShopItems.Add(MagasinT, MagasinT.Text)
                             End If
                         Case "A"
                             If fTout = True Then
@@ -227,7 +227,7 @@ Public Class DatabaseNameDialog
                                 UT = New DefaultColorStyle
                                 UT.Code = tValues(0)
                                 UT.Label = tValues(1)
-                                UserItems.Add(UT, UT.Label)
+                                UnitItems.Add(UT, UT.Label)
                             End If
 
                         Case Else
@@ -254,23 +254,23 @@ Public Class DatabaseNameDialog
         Dim UpTab As Integer
 
         ' On ecrit les données dans le fichier
-        For UpTab = 0 To UBound(TripleValues, 2)
+        For UpTab = 0 To UBound(Placements, 2)
             ' A first value of 0 marks an unused column, such as column 0.
-            If TripleValues(0, UpTab) <> 0 Then
-                MaLigne = "T;" & TripleValues(0, UpTab)
-                MaLigne = MaLigne & ";" & TripleValues(1, UpTab)
-                MaLigne = MaLigne & ";" & TripleValues(2, UpTab)
+            If Placements(0, UpTab) <> 0 Then
+                MaLigne = "T;" & Placements(0, UpTab)
+                MaLigne = MaLigne & ";" & Placements(1, UpTab)
+                MaLigne = MaLigne & ";" & Placements(2, UpTab)
                 MonTexte.WriteLine(MaLigne)
             End If
         Next
         ' The Current* fields are reused as the loop variables.
-        For Each CurrentMeasure In MeasureItems
-            MaLigne = "M;" & CurrentMeasure.Text
-            MaLigne = MaLigne & ";" & CurrentMeasure.Number
+        For Each CurrentShop In ShopItems
+            MaLigne = "M;" & CurrentShop.Text
+            MaLigne = MaLigne & ";" & CurrentShop.Number
             MonTexte.WriteLine(MaLigne)
         Next
-        For Each CurrentUser In UserItems
-            MaLigne = "U;" & CurrentUser.Label
+        For Each CurrentUnit In UnitItems
+            MaLigne = "U;" & CurrentUnit.Label
             MonTexte.WriteLine(MaLigne)
         Next
 

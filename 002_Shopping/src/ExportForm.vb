@@ -3,7 +3,7 @@ Public Class ExportForm
   Public Stores As New Collection
   Public Categories As New Collection
   Public Articles As New Collection
-  Public Groups As New Collection
+  Public Units As New Collection
 
   ''' <summary>
   ''' Column 0 is never filled; "T" records start at column 1, and ExportData reads from 1 to match.
@@ -54,7 +54,7 @@ Public Class ExportForm
     Dim NT As Integer
 
     Dim store As Note, category As NamedColorStyle
-    Dim article As Product, userGroup As DefaultColorStyle
+    Dim article As Product, unit As DefaultColorStyle
     StoreList.Items.Clear()
 
     'Récup des données sauvegardées de la conception
@@ -108,10 +108,10 @@ Public Class ExportForm
               End If
               Articles.Add(article, article.Name, Nothing, Nothing)
             Case "U"
-              userGroup = New DefaultColorStyle
-              userGroup.Code = tablo(0)
-              userGroup.Label = tablo(1)
-              Groups.Add(userGroup, userGroup.Label, Nothing, Nothing)
+              unit = New DefaultColorStyle
+              unit.Code = tablo(0)
+              unit.Label = tablo(1)
+              Units.Add(unit, unit.Label, Nothing, Nothing)
           End Select
         End If
       Loop Until gcc Is Nothing = True
@@ -149,7 +149,7 @@ Public Class ExportForm
 
   Private Sub ExportData()
     Dim NA As Integer, store As Note, category As NamedColorStyle
-    Dim article As Product, userGroup As DefaultColorStyle = New DefaultColorStyle
+    Dim article As Product, unit As DefaultColorStyle = New DefaultColorStyle
     article = New Product
     store = New Note
     category = New NamedColorStyle
@@ -163,9 +163,9 @@ Public Class ExportForm
     Try
       fic = New IO.StreamWriter(NF, False)
 
-      ' Export Utilisateur
-      For Each userGroup In Groups
-        out = "U;" & userGroup.Label
+      ' Export Unités
+      For Each unit In Units
+        out = "U;" & unit.Label
         fic.WriteLine(out)
       Next
 

@@ -1,19 +1,19 @@
 Imports System.Windows.Forms
 Public Class MainPanel
-    Public ProductList As Microsoft.VisualBasic.Collection = New Microsoft.VisualBasic.Collection
-    Public CartList As Microsoft.VisualBasic.Collection = New Microsoft.VisualBasic.Collection
-    Public OrderList As Microsoft.VisualBasic.Collection = New Microsoft.VisualBasic.Collection
-    Public HistoryList As Microsoft.VisualBasic.Collection = New Microsoft.VisualBasic.Collection
+    Public Products As Microsoft.VisualBasic.Collection = New Microsoft.VisualBasic.Collection
+    Public Categories As Microsoft.VisualBasic.Collection = New Microsoft.VisualBasic.Collection
+    Public Units As Microsoft.VisualBasic.Collection = New Microsoft.VisualBasic.Collection
+    Public Shops As Microsoft.VisualBasic.Collection = New Microsoft.VisualBasic.Collection
     Public ItemList As Microsoft.VisualBasic.Collection = New Microsoft.VisualBasic.Collection
-    Public PrimaryData As Product
-    Public SecondaryData As NamedColorStyle
-    Public OptionsData As DefaultColorStyle
+    Public CurrentProduct As Product
+    Public CurrentCategory As NamedColorStyle
+    Public CurrentUnit As DefaultColorStyle
     Public ReportData As ProductOffer
-    Public DetailData As Note
+    Public CurrentShop As Note
     ''' <summary>
     ''' Three rows by one column, with indices 0 to 2 and 0 to 0.
     ''' </summary>
-    Public Counters(,) As Integer = New Integer(2, 0) {}
+    Public Placements(,) As Integer = New Integer(2, 0) {}
     Protected Shared Resources As System.Resources.ResourceManager
     ''' <summary>
     ''' These are Shared, so each new panel resets them for every instance.

@@ -21,7 +21,7 @@ Partial Public Class PrintForm
     'Ajouter le membre qui contiendra la liste des catégories
     Public _categoryItems As New Collection
     'Ce tableau sert à stocker la config des catégories pour chaque magasin
-    Public _tariffGrid(,) As Integer = New Integer(2, 0) {}
+    Public _placementGrid(,) As Integer = New Integer(2, 0) {}
     Public _articleRows(,) As String = New String(6, 0) {}
     Public _sortedRows(,) As String = New String(6, 0) {}
 
@@ -124,16 +124,16 @@ Partial Public Class PrintForm
                     'Charger le tableau des config
                     Select Case MyTab(0)
                         Case "T"
-                            ' Row 0 of _tariffGrid stays all zeros, so the first "T" line lands at
+                            ' Row 0 of _placementGrid stays all zeros, so the first "T" line lands at
                             ' index 1.
-                            Dim x As Integer = UBound(_tariffGrid, 2) + 1
+                            Dim x As Integer = UBound(_placementGrid, 2) + 1
 
-                            ReDim Preserve _tariffGrid(2, x)
+                            ReDim Preserve _placementGrid(2, x)
                             ' Val gives 0 for text that is not a number, so a malformed field
                             ' becomes 0 instead of failing.
-                            _tariffGrid(0, x) = Val(MyTab(1))
-                            _tariffGrid(1, x) = Val(MyTab(2))
-                            _tariffGrid(2, x) = Val(MyTab(3))
+                            _placementGrid(0, x) = Val(MyTab(1))
+                            _placementGrid(1, x) = Val(MyTab(2))
+                            _placementGrid(2, x) = Val(MyTab(3))
 
 
                         Case "M"
@@ -237,11 +237,11 @@ Partial Public Class PrintForm
                 End If
             Next
             '´pour connaitre le rang de la categorie dans le magasin
-            For NCatArtCompt = 0 To UBound(_tariffGrid, 2)
+            For NCatArtCompt = 0 To UBound(_placementGrid, 2)
                 ' A "T" line holds store number, category Number and rank; "T;2;5;3" puts the
                 ' category whose Number is 5 in third place for the store whose Number is 2.
-                If _tariffGrid(0, NCatArtCompt) = IndexMag And _tariffGrid(1, NCatArtCompt) = CDbl(_articleRows(5, NArtMag)) Then
-                    _articleRows(6, NArtMag) = _tariffGrid(2, NCatArtCompt)
+                If _placementGrid(0, NCatArtCompt) = IndexMag And _placementGrid(1, NCatArtCompt) = CDbl(_articleRows(5, NArtMag)) Then
+                    _articleRows(6, NArtMag) = _placementGrid(2, NCatArtCompt)
 
                 End If
             Next
@@ -251,9 +251,9 @@ Partial Public Class PrintForm
         Dim c As Integer
         Dim MaxConfigCatByMag As Integer
         'Rechercher le nbre Max de categories
-        For c = 0 To UBound(_tariffGrid, 2)
-            If _tariffGrid(0, c) = IndexMag Then
-                If _tariffGrid(2, c) > MaxConfigCatByMag Then MaxConfigCatByMag = _tariffGrid(2, c)
+        For c = 0 To UBound(_placementGrid, 2)
+            If _placementGrid(0, c) = IndexMag Then
+                If _placementGrid(2, c) > MaxConfigCatByMag Then MaxConfigCatByMag = _placementGrid(2, c)
             End If
         Next
 
