@@ -198,7 +198,7 @@ Public Class ParametersTests
             App.Reset("1", "<cfg Key=""Internet"" Value=""1"" />")
             ShoppingForm.InternetAvailable = True
             Dim main = App.StartMain()
-            Assert.Equal("3.1", MainForm.LicenseServerStatus)
+            Assert.Equal("3.1", MainForm.AvailableVersion)
             IO.File.WriteAllText(info, "S;3.2" & vbLf)
             Steps(Upon("ShoppingForm", Sub(f)
                                            Dim d = CType(f, ShoppingForm)

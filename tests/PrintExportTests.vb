@@ -182,7 +182,7 @@ Public Class PrintExportTests
                                      Press(d.OkButton)
                                  End Sub))
         App.Menu(main, "bImport")
-        Assert.Equal("\Pocket.bsh", MainForm.ListFolder)
+        Assert.Equal("\Pocket.bsh", MainForm.DatabaseFileName)
         Dim database = IO.File.ReadAllLines(IO.Path.Combine(App.Folder, "Pocket.bsh"))
         Assert.Contains("C;Household;1;200;220;255", database)
         Assert.Contains("A;Soap;piece;1.5;Household;0", database)
@@ -218,7 +218,7 @@ Public Class PrintExportTests
               Upon("MessageBoxForm", Note(Messages)), Upon("MessageBoxForm", Note(Messages)), Upon("MessageBoxForm", Note(Messages)))
         App.Menu(main, "bImport")
         Assert.Equal({"Give a name for the new database.", "A file with this name already exists.", "Give a name for the new list."}, Messages)
-        Assert.Equal("\Maison.bsh", MainForm.ListFolder)
+        Assert.Equal("\Maison.bsh", MainForm.DatabaseFileName)
         App.CloseMain(main)
     End Sub
 End Class

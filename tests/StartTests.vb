@@ -87,17 +87,17 @@ Public Class StartTests
         Dim file As String = IO.Path.GetTempFileName()
         MainForm.AppDirectory = "/app"
         MainForm.ImportDirectory = "/sync" : MainForm.DefaultDirectory = "/lists" : MainForm.StartupAction = "3"
-        MainForm.ServerSyncEnabled = "0" : MainForm.CurrentListPath = "/lists/a.lsh" : MainForm.ListFolder = "\Other.bsh"
+        MainForm.ServerSyncEnabled = "0" : MainForm.CurrentListPath = "/lists/a.lsh" : MainForm.DatabaseFileName = "\Other.bsh"
         MainForm.InstallId = "20260101" : MainForm.LicenseKeyPart2 = "Lee" : MainForm.LicenseKeyPart1 = "Ann" : MainForm.LicenseKey = "K"
         ConfigFile.Save(file)
         MainForm.ImportDirectory = "" : MainForm.DefaultDirectory = "" : MainForm.StartupAction = "" : MainForm.ServerSyncEnabled = ""
-        MainForm.CurrentListPath = "" : MainForm.ListFolder = "" : MainForm.InstallId = "" : MainForm.LicenseKeyPart2 = ""
+        MainForm.CurrentListPath = "" : MainForm.DatabaseFileName = "" : MainForm.InstallId = "" : MainForm.LicenseKeyPart2 = ""
         MainForm.LicenseKeyPart1 = "" : MainForm.LicenseKey = ""
         ConfigFile.Load(file)
         Assert.Equal({"/sync", "/lists", "3", "0", "/lists/a.lsh", "\Other.bsh", "20260101", "Lee", "Ann", "K"},
                      {MainForm.ImportDirectory, MainForm.DefaultDirectory, MainForm.StartupAction, MainForm.ServerSyncEnabled, MainForm.CurrentListPath,
-                      MainForm.ListFolder, MainForm.InstallId, MainForm.LicenseKeyPart2, MainForm.LicenseKeyPart1, MainForm.LicenseKey})
-        Assert.Equal("/app\Other.bsh", MainForm.CurrentListFullPath)
+                      MainForm.DatabaseFileName, MainForm.InstallId, MainForm.LicenseKeyPart2, MainForm.LicenseKeyPart1, MainForm.LicenseKey})
+        Assert.Equal("/app\Other.bsh", MainForm.DatabasePath)
         Dim told As Boolean
         Steps(Upon("System.Windows.Forms.MessageBox+MessageBoxForm", Sub(f)
                                                                        told = True

@@ -55,7 +55,7 @@ Public Class ArticlePanel
         LoadArticles()
     End Sub
 
-    ''' <summary>Reads the database MainForm.CurrentListFullPath names (T, M, U, C and A lines) and shows it.</summary>
+    ''' <summary>Reads the database MainForm.DatabasePath names (T, M, U, C and A lines) and shows it.</summary>
     Public Sub LoadArticles()
         UtilityHelpers.ClearProducts(Products)
         UtilityHelpers.ClearCartEntries(Categories)
@@ -69,7 +69,7 @@ Public Class ArticlePanel
         Dim fields() As String
         Dim column As Integer
         Try
-            Dim reader As New StreamReader(MainForm.CurrentListFullPath, System.Text.Encoding.UTF8)
+            Dim reader As New StreamReader(MainForm.DatabasePath, System.Text.Encoding.UTF8)
             Dim line As String = reader.ReadLine
             Do Until line Is Nothing
                 fields = Split(line, ";")
@@ -213,14 +213,14 @@ Public Class ArticlePanel
 
     ''' <summary>Writes the change to the current database, reloads the bar and updates its title.</summary>
     Private Sub SaveAndShow()
-        Save(MainForm.CurrentListFullPath, True)
+        Save(MainForm.DatabasePath, True)
         ShowTitle()
     End Sub
 
     ''' <summary>Titles the bar with the current database and its article count.</summary>
     Friend Sub ShowTitle()
         For Each f As Form In Application.OpenForms
-            If TypeOf f Is MainForm Then CType(f, MainForm).UpdateListBarTitle(Mid(MainForm.ListFolder, 2), lvArt1.Items.Count)
+            If TypeOf f Is MainForm Then CType(f, MainForm).UpdateListBarTitle(Mid(MainForm.DatabaseFileName, 2), lvArt1.Items.Count)
         Next
     End Sub
 End Class

@@ -28,7 +28,7 @@ Module ConfigFile
                         Case "DerListe"
                             MainForm.CurrentListPath = dX(1)
                         Case "Fichier"
-                            MainForm.ListFolder = dX(1)
+                            MainForm.DatabaseFileName = dX(1)
                         Case "TypeListe"
                             MainForm.PendingName = dX(1)
                         Case "Nom"
@@ -42,9 +42,9 @@ Module ConfigFile
                     End Select
                 End If
             End While
-            ' Plain concatenation with no separator added, so AppDirectory must end with one, e.g.
-            ' "C:\App\" + "Lists" gives "C:\App\Lists".
-            MainForm.CurrentListFullPath = MainForm.AppDirectory + MainForm.ListFolder
+            ' Plain concatenation with no separator added, so DatabaseFileName starts with one, e.g.
+            ' "C:\App" + "\Maison.bsh" gives "C:\App\Maison.bsh".
+            MainForm.DatabasePath = MainForm.AppDirectory + MainForm.DatabaseFileName
 
         Catch e As System.Exception
             ' Any read or parse failure lands here, and settings read before the failure stay
@@ -99,7 +99,7 @@ Module ConfigFile
 
             dX.WriteStartElement("cfg")
             dX.WriteAttributeString("Key", "Fichier")
-            dX.WriteAttributeString("Value", MainForm.ListFolder)
+            dX.WriteAttributeString("Value", MainForm.DatabaseFileName)
             dX.WriteEndElement()
 
             dX.WriteStartElement("cfg")

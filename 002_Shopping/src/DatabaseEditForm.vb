@@ -81,9 +81,9 @@ Public Class DatabaseEditForm
 
         Dim oldFolder As String = "\" & DatabaseList.SelectedItem & MainForm.DataFileExtension
         IO.File.Move(MainForm.AppDirectory & oldFolder, MainForm.AppDirectory & "\" & newName & MainForm.DataFileExtension)
-        If oldFolder = MainForm.ListFolder Then
-            MainForm.ListFolder = "\" & newName & MainForm.DataFileExtension
-            MainForm.CurrentListFullPath = MainForm.AppDirectory & MainForm.ListFolder
+        If oldFolder = MainForm.DatabaseFileName Then
+            MainForm.DatabaseFileName = "\" & newName & MainForm.DataFileExtension
+            MainForm.DatabasePath = MainForm.AppDirectory & MainForm.DatabaseFileName
             ConfigFile.Save(MainForm.AppDirectory + MainForm.SettingsFileName)
             MainForm.ArticlesView.ShowTitle()
         End If

@@ -3,7 +3,7 @@ Imports System.IO
 
 ''' <summary>
 ''' Dialog that names a new database file, can fill it from an existing database, then writes it; it
-''' leaves the new file name in MainForm.NewListName.
+''' leaves the new file name in MainForm.NewDatabaseName.
 ''' </summary>
 Public Class DatabaseNameDialog
     Inherits RootForm
@@ -40,8 +40,8 @@ Public Class DatabaseNameDialog
     End Sub
 
     Private Sub CancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
-        ' Cancel leaves NewListName empty.
-        MainForm.NewListName = ""
+        ' Cancel leaves NewDatabaseName empty.
+        MainForm.NewDatabaseName = ""
         Close()
     End Sub
 
@@ -77,10 +77,10 @@ Public Class DatabaseNameDialog
                 If Not LectureDansFichier(MainForm.AppDirectory & "\" & DatabaseListBox.SelectedItem & MainForm.DataFileExtension, AllDataRadio.Checked, True, True, True) Then Exit Sub
             End If
         End If
-        MainForm.NewListName = DatabaseNameBox.Text & MainForm.DataFileExtension
+        MainForm.NewDatabaseName = DatabaseNameBox.Text & MainForm.DataFileExtension
 
         ' Without a source list, everything is still empty, so this writes an empty file.
-        EcrireDansFichier(MainForm.AppDirectory & "\" & MainForm.NewListName)
+        EcrireDansFichier(MainForm.AppDirectory & "\" & MainForm.NewDatabaseName)
 
         ' Valide on quitte
         Close()
@@ -90,7 +90,7 @@ Public Class DatabaseNameDialog
     Private Sub fNewBdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Clear any name left over from an earlier use of this dialog.
-        MainForm.NewListName = ""
+        MainForm.NewDatabaseName = ""
 
         ' On recherche les différents bases de données disponibles pour recuperation des données
 

@@ -24,7 +24,7 @@ Inherits RootForm
 
     Private Sub DatabaseSelectionForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Initialiser le fichier BdD par défaut
-        MainForm.NewListName = ""
+        MainForm.NewDatabaseName = ""
 
         Dim diBdd As New IO.DirectoryInfo(MainForm.AppDirectory)
         Dim fi As IO.FileInfo
@@ -51,7 +51,7 @@ Inherits RootForm
                 DeleteDatabaseFile(DatabaseList.SelectedItem)
             Else
                 'Choisir le BdD
-                MainForm.NewListName = DatabaseList.SelectedItem & MainForm.DataFileExtension
+                MainForm.NewDatabaseName = DatabaseList.SelectedItem & MainForm.DataFileExtension
             End If
             ' In delete mode the dialog closes even when the user answered No.
             Me.Close()
@@ -60,7 +60,7 @@ Inherits RootForm
 
     Private Sub CancelPanel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelPanel.Click
         'Initialiser le fichier BdD par défaut
-        MainForm.NewListName = ""
+        MainForm.NewDatabaseName = ""
 
         Me.Close()
     End Sub
@@ -73,15 +73,15 @@ Inherits RootForm
             DeleteDatabaseFile(DatabaseList.SelectedItem)
         Else
             'Choisir le BdD
-            MainForm.NewListName = DatabaseList.SelectedItem & MainForm.DataFileExtension
+            MainForm.NewDatabaseName = DatabaseList.SelectedItem & MainForm.DataFileExtension
         End If
         Me.Close()
     End Sub
 
     Private Sub DeleteDatabaseFile(ByVal sNomFichier As Object)
-        ' The default file is protected only when ListFolder holds exactly a backslash, the name
+        ' The default file is protected only when DatabaseFileName holds exactly a backslash, the name
         ' and the extension, not a full path.
-        If ("\" & sNomFichier & MainForm.DataFileExtension = MainForm.ListFolder) Then
+        If ("\" & sNomFichier & MainForm.DataFileExtension = MainForm.DatabaseFileName) Then
             'Impossible de supprimer ce fichier BdD
             Dim sMessage As String = GetLocalizedText("ImpossibleSupBdD")
             UtilityHelpers.ShowMessage(sMessage)

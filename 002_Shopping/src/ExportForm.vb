@@ -59,7 +59,7 @@ Public Class ExportForm
 
     'Récup des données sauvegardées de la conception
     Try
-      fic = New IO.StreamReader(MainForm.CurrentListFullPath, System.Text.Encoding.UTF8)
+      fic = New IO.StreamReader(MainForm.DatabasePath, System.Text.Encoding.UTF8)
       Do
         gcc = fic.ReadLine
         If gcc Is Nothing = False Then

@@ -19,10 +19,10 @@ Public Class MainForm
     Public Shared ListFileExtension As String
     Public Shared EditionCode As String
 
-    Public Shared ListFolder As String
-    Public Shared NewListName As String 'Nom de la base de données
+    Public Shared DatabaseFileName As String
+    Public Shared NewDatabaseName As String 'Nom de la base de données
     Public Shared PendingName As String
-    Public Shared CurrentListFullPath As String 'Répertoire + nom de la BDD
+    Public Shared DatabasePath As String 'Répertoire + nom de la BDD
     Public Shared InstallId As String
     Public Shared LicenseKeyPart2 As String
     Public Shared LicenseKeyPart1 As String
@@ -34,7 +34,7 @@ Public Class MainForm
     Public RegistryKeyInfix As String
 
     Public Shared IsTrialExpired As Boolean
-    Public Shared LicenseServerStatus As String
+    Public Shared AvailableVersion As String
     Public Shared ImportStatus As String
     Public Shared PendingListPath As String
     Public Shared PendingListKind As String
@@ -130,7 +130,6 @@ Public Class MainForm
         ZeroIncrementText = GetLocalizedText("ValNulInc")
         FileAlreadyOpenText = GetLocalizedText("FichierDeja")
 
-        Dim n As String = System.IO.Path.GetFileName(local.Location)
         ' InstallId is tested right after the settings load. When it is empty, it is created
         ' and saved at once, so later starts reuse the same value.
         If InstallId = "" Then
@@ -171,13 +170,13 @@ Public Class MainForm
             OnlineService.ReportUsage(Valeurs)
 
             ' Each line of the reply is split as "code;status". Every line whose first field
-            ' equals ShopCode sets LicenseServerStatus, so the last matching line wins.
+            ' equals ShopCode sets AvailableVersion, so the last matching line wins.
             Dim sp() As String = Split(OnlineService.FetchInfo(), vbLf)
             Dim iii As Integer
             For iii = 0 To sp.Length - 1
                 Dim spx() As String = Split(sp(iii), ";")
                 If spx(0) = ShopCode Then
-                    LicenseServerStatus = spx(1)
+                    AvailableVersion = spx(1)
                 End If
             Next
         Else
@@ -195,7 +194,7 @@ Public Class MainForm
             ImagePositionCode = 0
             BuildIconBar()
             BuildMenuBar()
-            barRecettes()
+            BuildRecipesBar()
 
             'Recharger la position des barres si elle existe
             Try
@@ -282,7 +281,7 @@ Public Class MainForm
         f.Text = NomListe
 
         ' With more than one child the windows are tiled horizontally. The layout is recorded
-        ' so that ShOnglets continues its cycle from here.
+        ' so that CycleWindowLayout continues its cycle from here.
         If MdiChildren.Length > 1 Then
 
             Me.LayoutMdi(MdiLayout.TileHorizontal) : CurrentLayout = MdiLayout.TileHorizontal
@@ -291,8 +290,8 @@ Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Item names such as "bSave" are the keys that munuClick switches on. Renaming an item
-    ''' here without changing munuClick leaves it doing nothing.
+    ''' Item names such as "bSave" are the keys that menuClick switches on. Renaming an item
+    ''' here without changing menuClick leaves it doing nothing.
     ''' </summary>
     Public Sub BuildMenuBar()
         ' The manager holds a single image list. Since this runs after BuildIconBar,
@@ -423,7 +422,7 @@ Public Class MainForm
 
     ''' <summary>
     ''' Toolbar names "bSave2" and "bPrint2" differ from the menu names but lead to the same
-    ''' actions in munuClick. A copy of each button is also registered with the manager.
+    ''' actions in menuClick. A copy of each button is also registered with the manager.
     ''' </summary>
     Public Sub BuildIconBar()
         Dim b As DevComponents.DotNetBar.Bar = New DevComponents.DotNetBar.Bar("Icons")
@@ -483,7 +482,7 @@ Public Class MainForm
         test.Category = "Standard"
         BarManager.Items.Add(test.Copy)
 
-        ' This button has no name, so clicking it does nothing, because munuClick exits on an
+        ' This button has no name, so clicking it does nothing, because menuClick exits on an
         ' empty name. Only its sub items act.
         test = New DevComponents.DotNetBar.ButtonItem()
         b.Items.Add(test)
@@ -588,16 +587,16 @@ Public Class MainForm
         b.Items.Add(dci)
         dci.ImageIndex = 2
         dci.Control = ArticlesView
-        ' Mid drops the leading backslash of ListFolder, so "\Maison.bsh" becomes
+        ' Mid drops the leading backslash of DatabaseFileName, so "\Maison.bsh" becomes
         ' "Maison.bsh". UpdateListBarTitle then cuts the extension.
-        UpdateListBarTitle(Mid(ListFolder, 2, Len(ListFolder) - 1), ArticlesView.lvArt1.Items.Count)
+        UpdateListBarTitle(Mid(DatabaseFileName, 2, Len(DatabaseFileName) - 1), ArticlesView.lvArt1.Items.Count)
         dci.Width = 350
 
         dci.MinimumSize = New Size(310, 310)
 
     End Sub
 
-    Private Sub barRecettes()
+    Private Sub BuildRecipesBar()
         Dim b As DevComponents.DotNetBar.Bar = New DevComponents.DotNetBar.Bar("Recettes")
         b.Name = "JCBar1"
         b.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2003
@@ -627,7 +626,7 @@ Public Class MainForm
     End Sub
 
     'Click sur un menu ou un bouton
-    Private Sub munuClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles BarManager.ItemClick
+    Private Sub menuClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles BarManager.ItemClick
         Dim Menu As DevComponents.DotNetBar.BaseItem = CType(sender, DevComponents.DotNetBar.BaseItem)
 
         If Menu Is Nothing Or Menu.Name = "" Or Menu.SystemItem Then Exit Sub
@@ -668,7 +667,7 @@ Public Class MainForm
                 Me.Close()
 
             Case "bFenetres"
-                ShOnglets()
+                CycleWindowLayout()
             Case "bWinit"
                 InitBarres()
 
@@ -1006,7 +1005,7 @@ Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' The dialog returns its result through the shared NewListName, and an empty value means
+    ''' The dialog returns its result through the shared NewDatabaseName, and an empty value means
     ''' nothing was chosen.
     ''' </summary>
     Private Sub nouvelleBdd()
@@ -1014,19 +1013,19 @@ Public Class MainForm
         Dim x As New DatabaseNameDialog
         x.ShowDialog()
 
-        If NewListName = "" Then
+        If NewDatabaseName = "" Then
             Exit Sub
         End If
 
-        ' ListFolder keeps its leading backslash so it can be appended to AppDirectory.
-        ' CurrentListFullPath must be set before LoadArticles.
-        ListFolder = "\" & NewListName
-        CurrentListFullPath = AppDirectory & ListFolder
+        ' DatabaseFileName keeps its leading backslash so it can be appended to AppDirectory.
+        ' DatabasePath must be set before LoadArticles.
+        DatabaseFileName = "\" & NewDatabaseName
+        DatabasePath = AppDirectory & DatabaseFileName
 
         ArticlesView.LoadArticles()
         ConfigFile.Save(AppDirectory + SettingsFileName)
 
-        UpdateListBarTitle(NewListName, ArticlesView.lvArt1.Items.Count)
+        UpdateListBarTitle(NewDatabaseName, ArticlesView.lvArt1.Items.Count)
 
     End Sub
 
@@ -1036,14 +1035,14 @@ Public Class MainForm
 
         x.ShowDialog()
 
-        If NewListName = "" Then Exit Sub
+        If NewDatabaseName = "" Then Exit Sub
 
-        ListFolder = "\" & NewListName
-        CurrentListFullPath = AppDirectory & ListFolder
+        DatabaseFileName = "\" & NewDatabaseName
+        DatabasePath = AppDirectory & DatabaseFileName
 
         ArticlesView.LoadArticles()
         ConfigFile.Save(AppDirectory + SettingsFileName)
-        UpdateListBarTitle(NewListName, ArticlesView.lvArt1.Items.Count)
+        UpdateListBarTitle(NewDatabaseName, ArticlesView.lvArt1.Items.Count)
     End Sub
 
     Private Sub DeleteBdd()
@@ -1071,7 +1070,7 @@ Public Class MainForm
     ''' </summary>
     Private Sub OnglMenus(ByVal x As Object)
         Dim d As New ShoppingForm
-        d.DataFilePath = CurrentListFullPath
+        d.DataFilePath = DatabasePath
         If x = "TabCateg" Then
             d.OptionsTabs.SelectedTab = d.CategTab
         End If
@@ -1190,7 +1189,7 @@ Public Class MainForm
     End Function
 
     'Permet d'ameliorer le redimensionnement auto des fenetres
-    Private Sub ShOnglets()
+    Private Sub CycleWindowLayout()
 
         ' The layouts cycle from horizontal to vertical to cascade and back. The menu's layout
         ' items do not update CurrentLayout, so the cycle resumes from the last layout set
@@ -1243,14 +1242,14 @@ Public Class MainForm
         If HasPendingImportFile Then
             Dim y As DatabaseNameDialog = New DatabaseNameDialog
 
-            NewListName = PendingImportBaseName & ".bsh"
-            CurrentListFullPath = ImportDirectory & "\Shopping.cou"
+            NewDatabaseName = PendingImportBaseName & ".bsh"
+            DatabasePath = ImportDirectory & "\Shopping.cou"
             ArticlesView.LoadArticles()
-            ListFolder = "\" & NewListName
-            CurrentListFullPath = AppDirectory & ListFolder
+            DatabaseFileName = "\" & NewDatabaseName
+            DatabasePath = AppDirectory & DatabaseFileName
             ConfigFile.Save(AppDirectory + SettingsFileName)
-            UpdateListBarTitle(NewListName, ArticlesView.lvArt1.Items.Count)
-            ArticlesView.Save(AppDirectory & ListFolder, True)
+            UpdateListBarTitle(NewDatabaseName, ArticlesView.lvArt1.Items.Count)
+            ArticlesView.Save(AppDirectory & DatabaseFileName, True)
             HasPendingImportFile = False
         End If
 

@@ -113,7 +113,7 @@ Partial Public Class PrintForm
 
         'lecture fichier
         Try
-            Liires = New IO.StreamReader(MainForm.CurrentListFullPath, System.Text.Encoding.UTF8)
+            Liires = New IO.StreamReader(MainForm.DatabasePath, System.Text.Encoding.UTF8)
             Do
                 ligne = Liires.ReadLine
                 If ligne Is Nothing Then

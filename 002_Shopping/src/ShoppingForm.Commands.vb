@@ -262,8 +262,8 @@ Partial Public Class ShoppingForm
         For i = 0 To premierfiltre.Length - 1
             secfiltre = Split(premierfiltre(i), ";")
             If secfiltre(0) = RootForm.ShopCode Then
-                MainForm.LicenseServerStatus = secfiltre(1)
-                AvailableVersionValueLabel.Text = MainForm.LicenseServerStatus
+                MainForm.AvailableVersion = secfiltre(1)
+                AvailableVersionValueLabel.Text = MainForm.AvailableVersion
             End If
         Next
         ' The note follows the shared InternetAvailable flag, not the reply above.

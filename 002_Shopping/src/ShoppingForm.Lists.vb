@@ -33,7 +33,7 @@ Partial Public Class ShoppingForm
             CheckInternetBox.Checked = True
         End If
         UsedVersionValueLabel.Text = MainForm.AppTitle
-        AvailableVersionValueLabel.Text = MainForm.LicenseServerStatus
+        AvailableVersionValueLabel.Text = MainForm.AvailableVersion
         ' The shop list is filled only when ShopCode is "S".
         If RootForm.ShopCode = "S" Then
             FillShopList()
@@ -211,7 +211,7 @@ Partial Public Class ShoppingForm
                 SyncUnitNames()
                 ' The data file is written before the settings file and before the articles view
                 ' reloads.
-                SaveData(MainForm.CurrentListFullPath)
+                SaveData(MainForm.DatabasePath)
                 ConfigFile.Save(MainForm.AppDirectory & MainForm.SettingsFileName)
                 MainForm.ArticlesView.Reload()
                 Me.Close()
@@ -245,7 +245,7 @@ Partial Public Class ShoppingForm
                 FolderPathBox.Text
                 SyncCategoryNames()
                 SyncUnitNames()
-                SaveData(MainForm.CurrentListFullPath)
+                SaveData(MainForm.DatabasePath)
                 ConfigFile.Save(MainForm.AppDirectory & MainForm.SettingsFileName)
                 MainForm.ArticlesView.Reload()
                 UtilityHelpers.SetPanelEnabled(ApplyButton, False)
