@@ -13,7 +13,7 @@ Public Class AboutForm
         _lNomAppli2.Text = MainForm.AppTitle
         _lDateAppli.Text = MainForm.ReleaseDate
         _lEmail.Text = MainForm.SupportEmail
-        _lSite.Text = CStr("http://" + MainForm.WebsiteUrl)
+        _lSite.Text = "http://" + MainForm.WebsiteUrl
     End Sub
 
  

@@ -57,10 +57,10 @@ Public Class ArticlePanel
 
     ''' <summary>Reads the database MainForm.DatabasePath names (T, M, U, C and A lines) and shows it.</summary>
     Public Sub LoadArticles()
-        UtilityHelpers.ClearProducts(Products)
-        UtilityHelpers.ClearCartEntries(Categories)
-        UtilityHelpers.ClearOrders(Units)
-        UtilityHelpers.ClearCartLines(Shops)
+        UtilityHelpers.ClearCollection(Products)
+        UtilityHelpers.ClearCollection(Categories)
+        UtilityHelpers.ClearCollection(Units)
+        UtilityHelpers.ClearCollection(Shops)
         ReDim Placements(2, 0)
         lvArt1.Items.Clear()
         CategoryList.Items.Clear()

@@ -140,10 +140,10 @@ Public Class DatabaseNameDialog
         ' Start each read from one empty column and empty collections, so a second read doesn't
         ' add to the first.
         ReDim Placements(2, 0)
-        UtilityHelpers.ClearProducts(ArticleItems)
-        UtilityHelpers.ClearCartEntries(CategoryItems)
-        UtilityHelpers.ClearCartLines(UnitItems)
-        UtilityHelpers.ClearOrders(ShopItems)
+        UtilityHelpers.ClearCollection(ArticleItems)
+        UtilityHelpers.ClearCollection(CategoryItems)
+        UtilityHelpers.ClearCollection(UnitItems)
+        UtilityHelpers.ClearCollection(ShopItems)
 
         Dim MaLigne As String
         Dim MonTexte As StreamReader = Nothing

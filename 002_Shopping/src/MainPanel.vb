@@ -34,8 +34,7 @@ Public Class MainPanel
     ''' Returns Nothing when id is not in the resources.
     ''' </summary>
     Protected Function GetResourceText(ByVal id As String) As String
-        Dim str As String = Resources.GetString(id)
-        Return str
+        Return Resources.GetString(id)
     End Function
 
 End Class

@@ -56,7 +56,7 @@ Partial Public Class PrintForm
     Public _isContinuation As Boolean = False
     Public _continuationMarker As String
 
-    Private Sub f_load1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PrintForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Must run before any printing, since it fills _articleRows and the store list.
         lbAfficheMagPrint()
         PreviewDialog.Icon = Me.Icon

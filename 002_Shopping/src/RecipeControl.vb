@@ -69,7 +69,7 @@ Public Class RecipeControl
             ReDim _treeRows(1, 0)
 
             'Vidage de la liste des recettes.
-            UtilityHelpers.ClearCustomers(_recipes)
+            UtilityHelpers.ClearCollection(_recipes)
 
             Do
                 line = reader.ReadLine()

@@ -56,10 +56,10 @@ Partial Public Class ShoppingForm
     End Sub
 
     Public Sub LoadData(ByVal NomFichier As String)
-        UtilityHelpers.ClearProducts(Products)
-        UtilityHelpers.ClearCartEntries(Categories)
-        UtilityHelpers.ClearCartLines(Units)
-        UtilityHelpers.ClearOrders(_shops)
+        UtilityHelpers.ClearCollection(Products)
+        UtilityHelpers.ClearCollection(Categories)
+        UtilityHelpers.ClearCollection(Units)
+        UtilityHelpers.ClearCollection(_shops)
         ' Leaves one all-zero column at index 0. SaveData skips columns whose shop number is 0, so
         ' this column is never written back.
         ReDim Placements(2, 0)
@@ -260,15 +260,10 @@ Partial Public Class ShoppingForm
         CategListView.BeginUpdate()
         For Each _currentCategory In Categories
             Dim unItemTypesec As New ListViewItem(_currentCategory.Label)
-            ' These shared fields serve as temporaries, and every instance of the form shares
-            ' them.
-            Red = Val(_currentCategory.Red)
-            Green = Val(_currentCategory.Green)
-            Blue = Val(_currentCategory.Blue)
             unItemTypesec.SubItems.Add(CStr(_currentCategory.Number))
             unItemTypesec.SubItems.Add(_currentCategory.Label)
             unItemTypesec.BackColor = _
-            System.Drawing.Color.FromArgb(Red, Green, Blue)
+            System.Drawing.Color.FromArgb(_currentCategory.Red, _currentCategory.Green, _currentCategory.Blue)
             unItemTypesec.Tag = _currentCategory
             CategListView.Items.Add(unItemTypesec)
         Next
@@ -293,7 +288,7 @@ Partial Public Class ShoppingForm
     End Sub
 
     Public Sub ReadCategoriesFromList()
-        UtilityHelpers.ClearCartEntries(Categories)
+        UtilityHelpers.ClearCollection(Categories)
         Dim ind As Integer
         Dim uneCateg As NamedColorStyle
         For ind = 0 To CategListView.Items.Count - 1
@@ -303,9 +298,9 @@ Partial Public Class ShoppingForm
             uneCateg.Number = Val(CategListView.Items(ind).SubItems(1).Text)
             ' Colour is kept only in BackColor, so it is read back from there. Subitem 1 supplies
             ' the category number, and the list order becomes the saved order.
-            uneCateg.Red = Val(CategListView.Items(ind).BackColor.R.ToString)
-            uneCateg.Green = Val(CategListView.Items(ind).BackColor.G.ToString)
-            uneCateg.Blue = Val(CategListView.Items(ind).BackColor.B.ToString)
+            uneCateg.Red = CategListView.Items(ind).BackColor.R
+            uneCateg.Green = CategListView.Items(ind).BackColor.G
+            uneCateg.Blue = CategListView.Items(ind).BackColor.B
             ' Two rows with the same label make Collection.Add raise an error.
             Categories.Add(uneCateg, uneCateg.Label)
             CategListView.Items(ind).Tag = uneCateg
@@ -313,7 +308,7 @@ Partial Public Class ShoppingForm
     End Sub
 
     Public Sub ReadUnitsFromList()
-        UtilityHelpers.ClearCartLines(Units)
+        UtilityHelpers.ClearCollection(Units)
         Dim ind As Integer
         Dim uneUnite As DefaultColorStyle
         For ind = 0 To UnitListView.Items.Count - 1
@@ -326,7 +321,7 @@ Partial Public Class ShoppingForm
     End Sub
 
     Public Sub ReadShopsFromList()
-        UtilityHelpers.ClearOrders(_shops)
+        UtilityHelpers.ClearCollection(_shops)
         Dim ind As Integer
         Dim unMagas As Note
         For ind = 0 To ShopListView.Items.Count - 1
@@ -488,8 +483,8 @@ Partial Public Class ShoppingForm
                                 ' number.
                                 unItemTypesec.SubItems.Add(CStr(selNumSuivant))
                                 unItemTypesec.BackColor = _
-                                System.Drawing.Color.FromArgb(Val(_currentCategory.Red), _
-                                Val(_currentCategory.Green), Val(_currentCategory.Blue))
+                                System.Drawing.Color.FromArgb(_currentCategory.Red, _
+                                _currentCategory.Green, _currentCategory.Blue)
                                 CategOrderListView.Items.Add(unItemTypesec)
                                 ' Marks categories already placed so the second pass appends only
                                 ' the unplaced ones.
@@ -506,8 +501,8 @@ Partial Public Class ShoppingForm
             If Not _currentCategory.IsPlaced Then
                 Dim unItemTypesec As New ListViewItem(_currentCategory.Label)
                 unItemTypesec.BackColor = _
-                System.Drawing.Color.FromArgb(Val(_currentCategory.Red), _
-                Val(_currentCategory.Green), Val(_currentCategory.Blue))
+                System.Drawing.Color.FromArgb(_currentCategory.Red, _
+                _currentCategory.Green, _currentCategory.Blue)
                 unItemTypesec.SubItems.Add(CStr(_currentCategory.Number))
                 unItemTypesec.SubItems.Add(CStr(selNumSuivant))
                 CategOrderListView.Items.Add(unItemTypesec)

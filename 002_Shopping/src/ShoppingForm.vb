@@ -218,14 +218,6 @@ Partial Public Class ShoppingForm
     Public _categChanged As Boolean = False
     Public _unitChanged As Boolean = False
     Public _shopChanged As Boolean = False
-    ''' <summary>
-    ''' These colour components are Shared, so every instance of this form reads and writes the same
-    ''' values. Each starts at 255, the top of the 0 to 255 range, which makes the default colour
-    ''' white.
-    ''' </summary>
-    Public Shared Red As Integer = 255
-    Public Shared Green As Integer = 255
-    Public Shared Blue As Integer = 255
     Public _selectedShopNumber As Integer
     Public CategoryCounter As Integer = 0
     Public UnitCounter As Integer = 0

@@ -35,23 +35,7 @@ Module UtilityHelpers
         Return False
     End Function
 
-    Public Sub ClearProducts(ByVal items As Collection)
-        items.Clear()
-    End Sub
-
-    Public Sub ClearCartEntries(ByVal items As Collection)
-        items.Clear()
-    End Sub
-
-    Public Sub ClearCartLines(ByVal items As Collection)
-        items.Clear()
-    End Sub
-
-    Public Sub ClearOrders(ByVal items As Collection)
-        items.Clear()
-    End Sub
-
-    Public Sub ClearCustomers(ByVal items As Collection)
+    Public Sub ClearCollection(ByVal items As Collection)
         items.Clear()
     End Sub
 End Module
