@@ -169,7 +169,7 @@ Public Class MainForm
 
             OnlineService.ReportUsage(Valeurs)
 
-            ' Each line of the reply is split as "code;status". Every line whose first field
+            ' Each line of the reply is split as "code;version". Every line whose first field
             ' equals ShopCode sets AvailableVersion, so the last matching line wins.
             Dim sp() As String = Split(OnlineService.FetchInfo(), vbLf)
             Dim iii As Integer

@@ -93,7 +93,7 @@ Partial Public Class ShoppingForm
     End Function
 
     ''' <summary>
-    ''' Column 0 is never examined. Each column whose row 0 equals the category number has all three
+    ''' Column 0 is never examined. Each column whose row 0 equals the shop number has all three
     ''' rows set to 0, so Placements needs at least three rows.
     ''' </summary>
     Public Sub ClearPlacementsFor(ByVal iShopNumber As Integer)
@@ -242,7 +242,7 @@ Partial Public Class ShoppingForm
 
     ''' <summary>
     ''' The reply is split into lines on LF and fields on ";". The first field is matched against
-    ''' ShopCode and the second becomes the status, so "X;active" with ShopCode X shows "active". If
+    ''' ShopCode and the second becomes the available version, so "X;3.1" with ShopCode X shows "3.1". If
     ''' several lines match, the last one wins. The second field is read only on a match.
     ''' </summary>
     Private Sub CheckOnlineStatus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckInternetButton.Click
