@@ -28,10 +28,14 @@ Public Class ParametersTests
     Public Sub CategoriesAreAddedRenamedRecolouredAndAUsedOneIsKept()
         Dim main = Start()
         Dim added As Color
+        Dim order As String = Nothing
         Steps(Upon("ShoppingForm", Sub(f)
                                        Dim d = CType(f, ShoppingForm)
                                        Press(d.NewCategButton)
                                        added = d.CategListView.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Bakery").BackColor
+                                       d.OptionsTabs.SelectedTab = d.ShopTab
+                                       SelectRow(d.ShopListView, "Market")
+                                       order = String.Join(",", d.CategOrderListView.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
                                        Press(d.NewCategButton)
                                        EditLabel(d.CategListView, "Dairy", "Milk products")
                                        SelectRow(d.CategListView, "Milk products")
@@ -51,6 +55,7 @@ Public Class ParametersTests
         Assert.Equal({"Another category already has this name.", used, used}, Messages)
         Dim lines = Database()
         Assert.Equal(Color.FromArgb(250, 200, 100).ToArgb(), added.ToArgb())
+        Assert.Equal("Dairy,Fruit and vegetables,Household,Bakery", order)
         Assert.Contains("C;Bakery;4;10;20;30", lines)
         Assert.Contains("C;Milk products;2;255;255;200", lines)
         Assert.Contains("A;Milk;l;0.95;Milk products;0", lines)

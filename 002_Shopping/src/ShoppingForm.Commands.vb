@@ -448,8 +448,7 @@ Partial Public Class ShoppingForm
         NewListViewItem.Tag = CategNew
         CategListView.Items.Add(NewListViewItem)
         CategListView.EndUpdate()
-        ' Clear removes the columns as well as the items, unlike Items.Clear used elsewhere.
-        CategOrderListView.Clear()
+        CategOrderListView.Items.Clear()
         _hasChanges = True
         SetPanelsEnabled(True)
 
